@@ -1,0 +1,4 @@
+Partial Public Class MdiMainForm
+    Inherits ESH.Tools.Form
+
+End Class

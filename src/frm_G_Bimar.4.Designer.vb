@@ -1,0 +1,4 @@
+Partial Class frm_G_Bimar
+    Inherits ESH.Tools.Form
+
+End Class

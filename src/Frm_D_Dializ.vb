@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frm_D_Dializ
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer

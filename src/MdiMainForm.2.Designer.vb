@@ -1,5 +1,5 @@
 Partial Class MdiMainForm
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents مديريتToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -45,9 +45,9 @@ Partial Class MdiMainForm
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Mt_ST_U_Tarif As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents Z_SMS1 As RALVELIN.SMS.Z_SMS
-    Friend WithEvents Z_Chat1 As RALVELIN.Chat.Z_Chat
-    Friend WithEvents Z_Email1 As RALVELIN.Email.Z_Email
+    Friend WithEvents Z_SMS1 As ESH.SMS.Z_SMS
+    Friend WithEvents Z_Chat1 As ESH.Chat.Z_Chat
+    Friend WithEvents Z_Email1 As ESH.Email.Z_Email
     Friend WithEvents سامانهپيامكToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents سامانهپيامكToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Mt_SMS_Setting As System.Windows.Forms.ToolStripMenuItem

@@ -1,13 +1,13 @@
 Imports System.Drawing.Printing
-Imports ralvelin.Tools
-Imports ralvelin.Email
-Imports RALVELIN.Chat
-Imports RALVELIN.Public
-Imports ralvelin.SMS
-Imports ralvelin.Data
+Imports ESH.Tools
+Imports ESH.Email
+Imports ESH.Chat
+Imports ESH.Public
+Imports ESH.SMS
+Imports ESH.Data
 
 Partial Public Class MdiMainForm
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
 #Region "دیتابیس"
 
@@ -26,7 +26,7 @@ Partial Public Class MdiMainForm
                 ' A successful restore ends the process with End. FormClosing and other shutdown
                 ' handlers are skipped, and the user has to start the program again to work on the
                 ' restored data. A False result leaves the program running.
-                If RALVELIN_Back.Restore_Data(RALVELIN_Data) Then
+                If ESH_Back.Restore_Data(ESH_Data) Then
                     End
                 End If
             Case Mt_S_B_Setting.Name
@@ -68,14 +68,14 @@ Partial Public Class MdiMainForm
 
     Private Sub Mt_S_B_SQL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mt_S_B_SQL.Click
         If InputBox("Please Enter Pass:", Me.Text) = "<SQL_TOOL_PASSWORD>" Then
-            MDL_Form_Load(Me, New RALVELIN.Tools.frm_ST_SQL(RALVELIN_User.z_User.Code_User), True, True)
+            MDL_Form_Load(Me, New ESH.Tools.frm_ST_SQL(ESH_User.z_User.Code_User), True, True)
         End If
     End Sub
    
     Private Sub Mt_G_C_Report_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mt_G_C_Report.Click
         MDL_Form_Load(Me, New frm_G_Bimar, True, True)
     End Sub
-    Private Sub Z_Chat1_Recive_Chat(ByVal Sender As System.Object, ByVal MSG As RALVELIN.Chat.MessageEventArgs)
+    Private Sub Z_Chat1_Recive_Chat(ByVal Sender As System.Object, ByVal MSG As ESH.Chat.MessageEventArgs)
         If Z_Chat1.Mini_Hide Then
 
         End If
@@ -125,7 +125,7 @@ Partial Public Class MdiMainForm
         ' The date label is refreshed only on a tick whose TimeOfDay equals midnight to the
         ' second.
         If TimeOfDay = #12:00:00 AM# Then
-            TslDate.Text = RALVELIN_Date.Mdl_Date_sale(MeDate, "")
+            TslDate.Text = ESH_Date.Mdl_Date_sale(MeDate, "")
         End If
         ' TS_Time uses a fixed 24-hour pattern. TssTime shows TimeOfDay through the current
         ' culture's default time text.
@@ -160,7 +160,7 @@ Partial Public Class MdiMainForm
                 MDL_Form_Load(Me, New frm_SMS_Setting, True, True)
 
             Case Mt_SMS_Setting.Name, "TS_Setting"
-                Dim x As New ralvelin.SMS.frm_SMS_Internet(Z_SMS1)
+                Dim x As New ESH.SMS.frm_SMS_Internet(Z_SMS1)
                 ' The internet settings form raises Panel_SMA to get a selection. SMA_Panel writes
                 ' the chosen code back through its ByRef argument.
                 AddHandler x.Panel_SMA, AddressOf SMA_Panel
@@ -235,7 +235,7 @@ Partial Public Class MdiMainForm
     ''' <summary>
     ''' Sender.Mail_Fori fills the last log field, where the SMS log passes a fixed 1I.
     ''' </summary>
-    Private Sub Z_Email1_Send_Complete(ByVal Sender As ralvelin.Email.EmailClass.ZE_Mail, ByVal Is_Error As Boolean, ByVal Str_Error As String) Handles Z_Email1.Send_Complete
+    Private Sub Z_Email1_Send_Complete(ByVal Sender As ESH.Email.EmailClass.ZE_Mail, ByVal Is_Error As Boolean, ByVal Str_Error As String) Handles Z_Email1.Send_Complete
         Select Case Is_Error
             Case False
                 MDL_Event_Viwer(Zen_Noe_Event.Email, 0, Sender.Mail_Subject & vbCrLf & Sender.Mail_Add, MeDate & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second, Sender.Mail_Fori)

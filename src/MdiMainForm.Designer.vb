@@ -1,5 +1,5 @@
 Partial Class MdiMainForm
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -148,9 +148,9 @@ Partial Class MdiMainForm
     Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
     Me.ToolStripStatusLabel5 = New System.Windows.Forms.ToolStripStatusLabel()
     Me.Show_Panel = New System.Windows.Forms.Button()
-    Me.Z_SMS1 = New RALVELIN.SMS.Z_SMS()
-    Me.Z_Chat1 = New RALVELIN.Chat.Z_Chat()
-    Me.Z_Email1 = New RALVELIN.Email.Z_Email()
+    Me.Z_SMS1 = New ESH.SMS.Z_SMS()
+    Me.Z_Chat1 = New ESH.Chat.Z_Chat()
+    Me.Z_Email1 = New ESH.Email.Z_Email()
     Me.CMS_Shortcut.SuspendLayout()
     Me.MenuStrip1.SuspendLayout()
     Me.StatusStrip1.SuspendLayout()

@@ -1,9 +1,9 @@
 Option Explicit On
-Imports RALVELIN.Tools
-Imports RALVELIN.Data
-Imports RALVELIN.Public
-Imports RalveLin.Error
-Imports RALVELIN.Lock
+Imports ESH.Tools
+Imports ESH.Data
+Imports ESH.Public
+Imports ESH.Error
+Imports ESH.Lock
 Imports System.Data.SqlClient
 
 Module MdlsBackUP
@@ -18,7 +18,7 @@ Module MdlsBackUP
     Function MDL_Back_UP_Setting() As Boolean
         Dim DS As New DataSet
         ' There is no filter, so only the first row returned is used.
-        If Not RALVELIN_Data.Open_Data(frm_ST_Load, DS, "Select * from Setting ", Nothing, "DB") Then Return False
+        If Not ESH_Data.Open_Data(frm_ST_Load, DS, "Select * from Setting ", Nothing, "DB") Then Return False
         Dim DT As DataTable = DS.Tables("DB")
         ' Returning False here leaves the module values unchanged.
         If DT.Rows.Count = 0 Then
@@ -30,13 +30,13 @@ Module MdlsBackUP
         Back_UP_Sub = DT.Rows(0)("Back_Sub")
         Back_Client = DT.Rows(0)("Back_Client")
         Back_UP_Enc = DT.Rows(0)("Back_Enc")
-        Back_UP_Pass = RALVELIN_Public.Mdl_DecryptStr(DT.Rows(0)("Back_Pass").ToString, Encript_Back)
+        Back_UP_Pass = ESH_Public.Mdl_DecryptStr(DT.Rows(0)("Back_Pass").ToString, Encript_Back)
 
-        ' Back_Client and Back_UP_Auto stay in this module and are not copied to RALVELIN_Back.
-        RALVELIN_Back.Back_UP_Dir = Back_UP_Dir
-        RALVELIN_Back.Back_UP_Sub = Back_UP_Sub
-        RALVELIN_Back.Back_UP_Enc = Back_UP_Enc
-        RALVELIN_Back.Back_UP_Pass = Back_UP_Pass
+        ' Back_Client and Back_UP_Auto stay in this module and are not copied to ESH_Back.
+        ESH_Back.Back_UP_Dir = Back_UP_Dir
+        ESH_Back.Back_UP_Sub = Back_UP_Sub
+        ESH_Back.Back_UP_Enc = Back_UP_Enc
+        ESH_Back.Back_UP_Pass = Back_UP_Pass
         DT = Nothing
         Return True
     End Function

@@ -53,10 +53,10 @@ Public Class Z_Atach
                     Dim SaveStreamFile As FileStream = New FileStream(SaveFiledialog1.FileName, FileMode.Create, FileAccess.Write, FileShare.None)
                     SaveStreamFile.Write(Me.FileByte, 0, Me.FileByte.Length)
                     SaveStreamFile.Close()
-                    RALVELIN_Error.MDL_MsgBox("ذخیره با موفقیت انجام شد" & vbNewLine & SaveFiledialog1.FileName)
+                    ESH_Error.MDL_MsgBox("ذخیره با موفقیت انجام شد" & vbNewLine & SaveFiledialog1.FileName)
                     Return True
                 Catch ex As Exception
-                    RALVELIN_Error.Error_Box(ex)
+                    ESH_Error.Error_Box(ex)
                     Return False
                 End Try
             Else

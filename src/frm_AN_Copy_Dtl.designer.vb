@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frm_AN_Copy_Dtl
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     'Form reemplaza a Dispose para limpiar la lista de componentes.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -25,7 +25,7 @@ Partial Class frm_AN_Copy_Dtl
         Me.CmdSave = New System.Windows.Forms.Button
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Z_Users = New AltaVia.Z_SH
-        Me.txtAdd = New RALVELIN.Tools.Textbox
+        Me.txtAdd = New ESH.Tools.Textbox
         Me.Label1 = New System.Windows.Forms.Label
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
@@ -96,7 +96,7 @@ Partial Class frm_AN_Copy_Dtl
         'txtAdd
         '
         Me.txtAdd.IS_NextFocus = True
-        Me.txtAdd.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.None
+        Me.txtAdd.IS_Number = ESH.Tools.Textbox.Noe_Text.None
         Me.txtAdd.IS_Validate = False
         Me.txtAdd.Location = New System.Drawing.Point(13, 88)
         Me.txtAdd.MaxLength = 50
@@ -137,6 +137,6 @@ Partial Class frm_AN_Copy_Dtl
     Friend WithEvents CmdExit As System.Windows.Forms.Button
     Friend WithEvents CmdSave As System.Windows.Forms.Button
     Friend WithEvents Z_Users As AltaVia.Z_SH
-    Friend WithEvents txtAdd As RALVELIN.Tools.Textbox
+    Friend WithEvents txtAdd As ESH.Tools.Textbox
     Friend WithEvents Label1 As System.Windows.Forms.Label
 End Class

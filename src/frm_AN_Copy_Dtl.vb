@@ -32,7 +32,7 @@ Public Class frm_AN_Copy_Dtl
 
     Public Sub CmdSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdSave.Click
         If Z_Users.Text = "" Then
-            RALVELIN_Error.EmptyError(Z_Users, Z_Users.Caption, "")
+            ESH_Error.EmptyError(Z_Users, Z_Users.Caption, "")
             Exit Sub
         End If
 
@@ -52,15 +52,15 @@ Public Class frm_AN_Copy_Dtl
 #Region " Function : ( L_DATA , Find_rec1 , S_DATA , Show_Data , CmdDel_Click , S_Data2 )  " '----------------------------------------------------' 
 
     Sub L_data()
-        Z_Users.ID = RALVELIN_Data.Find_Dual_Data(Me, "Select " & Z_Users.Name_Code & ",Matn_ANC From " & TMP_Ronevesht & " Where Code_ANC =" & Code_ANC, txtAdd.Text, Nothing, Nothing, Nothing, Nothing)
+        Z_Users.ID = ESH_Data.Find_Dual_Data(Me, "Select " & Z_Users.Name_Code & ",Matn_ANC From " & TMP_Ronevesht & " Where Code_ANC =" & Code_ANC, txtAdd.Text, Nothing, Nothing, Nothing, Nothing)
         If Z_Users.ID > 0 Then Editable = True
     End Sub
 
     Private Function S_Data() As Boolean
         If Editable = True Then
-            Return RALVELIN_Data.Sql_Command(Me, "Update " & TMP_Ronevesht & " Set " & Z_Users.Name_Code & "= " & Z_Users.ID & ",Matn_ANC='" & txtAdd.Text.Trim.Replace("'", "''") & "'  Where Code_ANC =" & Code_ANC, True, "", Nothing)
+            Return ESH_Data.Sql_Command(Me, "Update " & TMP_Ronevesht & " Set " & Z_Users.Name_Code & "= " & Z_Users.ID & ",Matn_ANC='" & txtAdd.Text.Trim.Replace("'", "''") & "'  Where Code_ANC =" & Code_ANC, True, "", Nothing)
         Else
-            Return RALVELIN_Data.Sql_Command(Me, "Insert into " & TMP_Ronevesht & " (" & Z_Users.Name_Code & ",Matn_ANC) Values (" & Z_Users.ID & ",'" & txtAdd.Text.Trim.Replace("'", "''") & "')", True, "", Nothing)
+            Return ESH_Data.Sql_Command(Me, "Insert into " & TMP_Ronevesht & " (" & Z_Users.Name_Code & ",Matn_ANC) Values (" & Z_Users.ID & ",'" & txtAdd.Text.Trim.Replace("'", "''") & "')", True, "", Nothing)
         End If
     End Function
 

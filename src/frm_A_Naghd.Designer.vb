@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frm_A_Naghd
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
 
     'Form overrides dispose to clean up the component list.
@@ -25,30 +25,30 @@ Partial Class frm_A_Naghd
         Me.Label2 = New System.Windows.Forms.Label
         Me.ToltHelp = New System.Windows.Forms.ToolTip(Me.components)
         Me.CmdSave = New System.Windows.Forms.Button
-        Me.txtCode = New RALVELIN.Tools.Textbox
+        Me.txtCode = New ESH.Tools.Textbox
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Label3 = New System.Windows.Forms.Label
         Me.Label10 = New System.Windows.Forms.Label
-        Me.txtMatn = New RALVELIN.Tools.Textbox
+        Me.txtMatn = New ESH.Tools.Textbox
         Me.Label1 = New System.Windows.Forms.Label
         Me.lblHorof = New System.Windows.Forms.Label
-        Me.CheckBox1 = New RALVELIN.Tools.Checkbox
-        Me.txtCheck = New RALVELIN.Tools.Textbox
+        Me.CheckBox1 = New ESH.Tools.Checkbox
+        Me.txtCheck = New ESH.Tools.Textbox
         Me.Label5 = New System.Windows.Forms.Label
-        Me.txtBank = New RALVELIN.Tools.Textbox
+        Me.txtBank = New ESH.Tools.Textbox
         Me.Label6 = New System.Windows.Forms.Label
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.Z_Date2 = New AltaVia.Z_Date
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
-        Me.xTXTCode = New RALVELIN.Tools.Textbox
-        Me.xtxtPrice = New RALVELIN.Tools.Z_Price
-        Me.xTxtDate = New RALVELIN.Tools.Textbox
+        Me.xTXTCode = New ESH.Tools.Textbox
+        Me.xtxtPrice = New ESH.Tools.Z_Price
+        Me.xTxtDate = New ESH.Tools.Textbox
         Me.Label17 = New System.Windows.Forms.Label
-        Me.xtxtAdd = New RALVELIN.Tools.Textbox
+        Me.xtxtAdd = New ESH.Tools.Textbox
         Me.Label9 = New System.Windows.Forms.Label
-        Me.xTxtMande = New RALVELIN.Tools.Z_Price
+        Me.xTxtMande = New ESH.Tools.Z_Price
         Me.Label14 = New System.Windows.Forms.Label
-        Me.Z_Price_Vahed = New RALVELIN.Tools.Z_Price
+        Me.Z_Price_Vahed = New ESH.Tools.Z_Price
         Me.Z_Bimar = New AltaVia.Z_SH
         Me.Z_Date1 = New AltaVia.Z_Date
         Me.Z_SL_Sandogh = New AltaVia.Z_Select
@@ -105,7 +105,7 @@ Partial Class frm_A_Naghd
         'txtCode
         '
         Me.txtCode.IS_NextFocus = True
-        Me.txtCode.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtCode.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtCode.IS_Validate = False
         Me.txtCode.Location = New System.Drawing.Point(687, 38)
         Me.txtCode.MaxLength = 6
@@ -148,7 +148,7 @@ Partial Class frm_A_Naghd
         'txtMatn
         '
         Me.txtMatn.IS_NextFocus = True
-        Me.txtMatn.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtMatn.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtMatn.IS_Validate = False
         Me.txtMatn.Location = New System.Drawing.Point(12, 310)
         Me.txtMatn.MaxLength = 200
@@ -196,7 +196,7 @@ Partial Class frm_A_Naghd
         '
         Me.txtCheck.Enabled = False
         Me.txtCheck.IS_NextFocus = True
-        Me.txtCheck.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtCheck.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtCheck.IS_Validate = False
         Me.txtCheck.Location = New System.Drawing.Point(230, 25)
         Me.txtCheck.MaxLength = 15
@@ -219,7 +219,7 @@ Partial Class frm_A_Naghd
         '
         Me.txtBank.Enabled = False
         Me.txtBank.IS_NextFocus = True
-        Me.txtBank.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtBank.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtBank.IS_Validate = False
         Me.txtBank.Location = New System.Drawing.Point(6, 69)
         Me.txtBank.MaxLength = 50
@@ -287,7 +287,7 @@ Partial Class frm_A_Naghd
         Me.xTXTCode.BackColor = System.Drawing.Color.LightGray
         Me.xTXTCode.Font = New System.Drawing.Font("B Traffic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.xTXTCode.IS_NextFocus = True
-        Me.xTXTCode.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.xTXTCode.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.xTXTCode.IS_Validate = False
         Me.xTXTCode.Location = New System.Drawing.Point(173, 80)
         Me.xTXTCode.MaxLength = 200
@@ -315,7 +315,7 @@ Partial Class frm_A_Naghd
         Me.xTxtDate.BackColor = System.Drawing.Color.LightGray
         Me.xTxtDate.Font = New System.Drawing.Font("B Traffic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.xTxtDate.IS_NextFocus = True
-        Me.xTxtDate.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.xTxtDate.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.xTxtDate.IS_Validate = False
         Me.xTxtDate.Location = New System.Drawing.Point(94, 80)
         Me.xTxtDate.MaxLength = 200
@@ -340,7 +340,7 @@ Partial Class frm_A_Naghd
         Me.xtxtAdd.BackColor = System.Drawing.Color.LightGray
         Me.xtxtAdd.Font = New System.Drawing.Font("B Traffic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.xtxtAdd.IS_NextFocus = True
-        Me.xtxtAdd.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.xtxtAdd.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.xtxtAdd.IS_Validate = False
         Me.xtxtAdd.Location = New System.Drawing.Point(7, 34)
         Me.xtxtAdd.MaxLength = 200
@@ -508,34 +508,34 @@ Partial Class frm_A_Naghd
     End Sub
     Friend WithEvents ToltHelp As System.Windows.Forms.ToolTip
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents txtCode As RALVELIN.Tools.Textbox
+    Friend WithEvents txtCode As ESH.Tools.Textbox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents CmdExit As System.Windows.Forms.Button
     Friend WithEvents CmdSave As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
-    Friend WithEvents txtMatn As RALVELIN.Tools.Textbox
+    Friend WithEvents txtMatn As ESH.Tools.Textbox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Z_Date1 As Z_Date
-    Friend WithEvents Z_Price_Vahed As RALVELIN.Tools.Z_Price
+    Friend WithEvents Z_Price_Vahed As ESH.Tools.Z_Price
     Friend WithEvents lblHorof As System.Windows.Forms.Label
-    Friend WithEvents txtCheck As RALVELIN.Tools.Textbox
+    Friend WithEvents txtCheck As ESH.Tools.Textbox
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents txtBank As RALVELIN.Tools.Textbox
+    Friend WithEvents txtBank As ESH.Tools.Textbox
     Friend WithEvents Z_Date2 As Z_Date
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents xTxtMande As RALVELIN.Tools.Z_Price
+    Friend WithEvents xTxtMande As ESH.Tools.Z_Price
     Friend WithEvents Label14 As System.Windows.Forms.Label
-    Friend WithEvents xtxtAdd As RALVELIN.Tools.Textbox
+    Friend WithEvents xtxtAdd As ESH.Tools.Textbox
     Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents xTxtDate As RALVELIN.Tools.Textbox
+    Friend WithEvents xTxtDate As ESH.Tools.Textbox
     Friend WithEvents Label17 As System.Windows.Forms.Label
-    Friend WithEvents xtxtPrice As RALVELIN.Tools.Z_Price
-    Friend WithEvents xTXTCode As RALVELIN.Tools.Textbox
+    Friend WithEvents xtxtPrice As ESH.Tools.Z_Price
+    Friend WithEvents xTXTCode As ESH.Tools.Textbox
     Friend WithEvents Z_Bimar As Z_SH
-    Friend WithEvents CheckBox1 As RALVELIN.Tools.Checkbox
+    Friend WithEvents CheckBox1 As ESH.Tools.Checkbox
     Friend WithEvents Z_SL_Sandogh As Z_Select
     Friend WithEvents Z_Sl_Komak As Z_Select
     Friend WithEvents cmdKartex As System.Windows.Forms.Button

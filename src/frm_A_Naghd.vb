@@ -32,14 +32,14 @@ Public Class frm_A_Naghd
         If TableCode > 0 Then
             L_data()
         Else
-            txtCode.Text = RALVELIN_Data.Max_Data(Me, "N_Komak", "Code_NK", 1)
+            txtCode.Text = ESH_Data.Max_Data(Me, "N_Komak", "Code_NK", 1)
         End If
     End Sub
 
     Public Sub CmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSave.Click
         If txtCode.Check_Validate(Nothing) = False Then Exit Sub
         If Z_SL_Sandogh.Check_Validate() = False Then Exit Sub
-        If Z_Price_Vahed.z_Price = 0 Then RALVELIN_Error.EmptyError(Z_Price_Vahed, Label3.Text, "") : Exit Sub
+        If Z_Price_Vahed.z_Price = 0 Then ESH_Error.EmptyError(Z_Price_Vahed, Label3.Text, "") : Exit Sub
         If Z_Bimar.Check_Validate() = False Then Exit Sub
         ' Setting DialogResult closes a modal form; on failure it stays open for correction.
         If S_Data() = True Then Me.DialogResult = Windows.Forms.DialogResult.Yes Else Exit Sub
@@ -59,7 +59,7 @@ Public Class frm_A_Naghd
     Sub L_data()
         On Error GoTo L0
         Dim Ds As New DataSet
-        If RALVELIN_Data.Open_Data(Me, Ds, "Select * from N_Komak Where Code_NK = " & Val(TableCode), , "DB") = False Then Exit Sub
+        If ESH_Data.Open_Data(Me, Ds, "Select * from N_Komak Where Code_NK = " & Val(TableCode), , "DB") = False Then Exit Sub
         Dim Dt As DataTable = Ds.Tables("DB")
         With Dt
 
@@ -72,7 +72,7 @@ Public Class frm_A_Naghd
             Z_SL_Sandogh.ID = .Rows(0)!Code_SL_Sandogh
             ' Adds the two columns; this works only because saving always writes Null to the
             ' unused column, so the total equals whichever ID is filled.
-            Z_Bimar.ID = (RALVELIN_Public.Null_Load(.Rows(0)!Code_M)) + (RALVELIN_Public.Null_Load(.Rows(0)!Code_EH))
+            Z_Bimar.ID = (ESH_Public.Null_Load(.Rows(0)!Code_M)) + (ESH_Public.Null_Load(.Rows(0)!Code_EH))
             txtCheck.Text = .Rows(0)!Code_Check.ToString
             txtBank.Text = .Rows(0)!Bank_Check.ToString
             Z_Date2.Text = .Rows(0)!Date_Check.ToString
@@ -84,7 +84,7 @@ Public Class frm_A_Naghd
         ' Stops here so a successful load never falls into the error handler.
         Exit Sub
 L0:
-        RALVELIN_Error.Error_Box(Err, Me, "L_Data_" & Text)
+        ESH_Error.Error_Box(Err, Me, "L_Data_" & Text)
     End Sub
     Private Function S_Data() As Boolean
         On Error GoTo L0
@@ -106,7 +106,7 @@ L0:
             Sql &= ", Code_SL_Komak = " & Z_Sl_Komak.ID
             Sql &= ", Matn_NK ='" & txtMatn.Text.Trim.Replace("'", "''") & "'"
             Sql &= ", BGN = 1"
-            Sql &= ", Code_User = " & RALVELIN_User.z_User.Code_User
+            Sql &= ", Code_User = " & ESH_User.z_User.Code_User
             Sql &= ", Date_Edit = GetDate()"
             Sql &= ", Save_Setting = " & Save_Setting
             ' Matches on the loaded TableCode, not txtCode, so editing the receipt number
@@ -114,7 +114,7 @@ L0:
             Sql &= "  Where Code_NK =" & Val(TableCode)
         Else
             ' Leaving here returns the default False, so the form stays open without saving.
-            If RALVELIN_Data.New_Find_Code(Me, txtCode, "N_Komak", "Code_NK") Then Exit Function
+            If ESH_Data.New_Find_Code(Me, txtCode, "N_Komak", "Code_NK") Then Exit Function
             ' No column list is given, so the values below must stay in the exact column order of
             ' N_Komak.
             Sql = "Insert into N_Komak values("
@@ -130,23 +130,23 @@ L0:
             Sql &= ", " & Z_Sl_Komak.ID
             Sql &= ", '" & txtMatn.Text.Trim.Replace("'", "''") & "'"
             Sql &= ", 1"
-            Sql &= ", " & RALVELIN_User.z_User.Code_User
+            Sql &= ", " & ESH_User.z_User.Code_User
             Sql &= ", GetDate()"
             Sql &= ", " & Save_Setting
             Sql &= ")"
         End If
-        Return RALVELIN_Data.Sql_Command(Me, Sql)
+        Return ESH_Data.Sql_Command(Me, Sql)
 ' Reached only on error (success returns above); the function then yields False.
 L0:
-        RALVELIN_Error.Error_Box(Err, Me, "S_Data_" & Text)
+        ESH_Error.Error_Box(Err, Me, "S_Data_" & Text)
     End Function
 
     Private Sub Z_S_Hesab_Z_Change(ByVal sender As System.Object) Handles Z_Bimar.Z_Change
         Dim Date_NK As String = Nothing, Price As Double
         Dim T_Bimar As Double
-        xtxtAdd.Text = RALVELIN_Data.Find_Dual_Data(Me, "Select Name_Father,dbo.Get_Jame_Komak(Code_M,'" + Z_Bimar.Name_Table + "') From " + Z_Bimar.Name_Table + " Where " + Z_Bimar.Name_Code + " = " & Val(Z_Bimar.ID), T_Bimar)
+        xtxtAdd.Text = ESH_Data.Find_Dual_Data(Me, "Select Name_Father,dbo.Get_Jame_Komak(Code_M,'" + Z_Bimar.Name_Table + "') From " + Z_Bimar.Name_Table + " Where " + Z_Bimar.Name_Code + " = " & Val(Z_Bimar.ID), T_Bimar)
         ' Top 1 by Date_NK descending gives the most recent payment for this person.
-        xTXTCode.Text = RALVELIN_Data.Find_Dual_Data(Me, "Select Top 1 Code_NK,Date_NK,Price From N_Komak Where " + Z_Bimar.Name_Code + " =" & Val(Z_Bimar.ID) & " Order By Date_NK Desc", Date_NK, Price)
+        xTXTCode.Text = ESH_Data.Find_Dual_Data(Me, "Select Top 1 Code_NK,Date_NK,Price From N_Komak Where " + Z_Bimar.Name_Code + " =" & Val(Z_Bimar.ID) & " Order By Date_NK Desc", Date_NK, Price)
         xTxtDate.Text = Date_NK
         xTxtMande.z_Price = (T_Bimar)
         xtxtPrice.z_Price = Price

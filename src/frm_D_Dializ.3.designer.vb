@@ -1,4 +1,4 @@
 Partial Class frm_D_Dializ
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
 End Class

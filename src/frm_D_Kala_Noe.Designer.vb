@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frm_D_Kala_Noe
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -27,16 +27,16 @@ Partial Class frm_D_Kala_Noe
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.Z_SL_Vahed = New AltaVia.Z_Select()
         Me.lbl_Min = New System.Windows.Forms.Label()
-        Me.txtMin = New RALVELIN.Tools.Textbox()
+        Me.txtMin = New ESH.Tools.Textbox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.txtMatn = New RALVELIN.Tools.Textbox()
+        Me.txtMatn = New ESH.Tools.Textbox()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
-        Me.Z_Price1 = New RALVELIN.Tools.Z_Price()
+        Me.Z_Price1 = New ESH.Tools.Z_Price()
         Me.lbl_Max = New System.Windows.Forms.Label()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.Label5 = New System.Windows.Forms.Label()
-        Me.txtName = New RALVELIN.Tools.Textbox()
-        Me.txtCode = New RALVELIN.Tools.Textbox()
+        Me.txtName = New ESH.Tools.Textbox()
+        Me.txtCode = New ESH.Tools.Textbox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
@@ -133,7 +133,7 @@ Partial Class frm_D_Kala_Noe
         '
         Me.txtMin.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMin.IS_NextFocus = True
-        Me.txtMin.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Number_Tabe
+        Me.txtMin.IS_Number = ESH.Tools.Textbox.Noe_Text.Number_Tabe
         Me.txtMin.IS_Validate = True
         Me.txtMin.Location = New System.Drawing.Point(460, 35)
         Me.txtMin.MaxLength = 5
@@ -157,7 +157,7 @@ Partial Class frm_D_Kala_Noe
         '
         Me.txtMatn.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtMatn.IS_NextFocus = True
-        Me.txtMatn.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.ALL
+        Me.txtMatn.IS_Number = ESH.Tools.Textbox.Noe_Text.ALL
         Me.txtMatn.IS_Validate = False
         Me.txtMatn.Location = New System.Drawing.Point(10, 285)
         Me.txtMatn.MaxLength = 50
@@ -231,7 +231,7 @@ Partial Class frm_D_Kala_Noe
         'txtName
         '
         Me.txtName.IS_NextFocus = True
-        Me.txtName.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.ALL
+        Me.txtName.IS_Number = ESH.Tools.Textbox.Noe_Text.ALL
         Me.txtName.IS_Validate = True
         Me.txtName.Location = New System.Drawing.Point(12, 30)
         Me.txtName.MaxLength = 50
@@ -242,7 +242,7 @@ Partial Class frm_D_Kala_Noe
         'txtCode
         '
         Me.txtCode.IS_NextFocus = True
-        Me.txtCode.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Number_Tabe
+        Me.txtCode.IS_Number = ESH.Tools.Textbox.Noe_Text.Number_Tabe
         Me.txtCode.IS_Validate = True
         Me.txtCode.Location = New System.Drawing.Point(580, 30)
         Me.txtCode.MaxLength = 5
@@ -289,16 +289,16 @@ Partial Class frm_D_Kala_Noe
     Friend WithEvents CmdSave As System.Windows.Forms.Button
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents lbl_Min As System.Windows.Forms.Label
-    Friend WithEvents txtMin As RALVELIN.Tools.Textbox
+    Friend WithEvents txtMin As ESH.Tools.Textbox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents txtMatn As RALVELIN.Tools.Textbox
+    Friend WithEvents txtMatn As ESH.Tools.Textbox
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents lbl_Max As System.Windows.Forms.Label
     Friend WithEvents Z_SL_Vahed As AltaVia.Z_Select
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
-    Friend WithEvents txtName As RALVELIN.Tools.Textbox
-    Friend WithEvents txtCode As RALVELIN.Tools.Textbox
+    Friend WithEvents txtName As ESH.Tools.Textbox
+    Friend WithEvents txtCode As ESH.Tools.Textbox
     Friend WithEvents Label6 As System.Windows.Forms.Label
-    Friend WithEvents Z_Price1 As RALVELIN.Tools.Z_Price
+    Friend WithEvents Z_Price1 As ESH.Tools.Z_Price
 End Class

@@ -1,6 +1,6 @@
-Imports RALVELIN.Mdls.MdlsPoblic
-Imports RALVELIN.Mdls.Mdls_Amval
-Imports RALVELIN.Tools
+Imports ESH.Mdls.MdlsPoblic
+Imports ESH.Mdls.Mdls_Amval
+Imports ESH.Tools
 Public Class frm_D_Kala_Noe
 #Region "Define"
 
@@ -26,7 +26,7 @@ Public Class frm_D_Kala_Noe
         If TableCode > 0 Then
             Call L_data()
         Else
-            Me.txtCode.Text = RALVELIN_Data.Max_Data(Me, "D_Kala", "Code_Kala", 1)
+            Me.txtCode.Text = ESH_Data.Max_Data(Me, "D_Kala", "Code_Kala", 1)
         End If
     End Sub
 #End Region
@@ -40,7 +40,7 @@ Public Class frm_D_Kala_Noe
     Public Sub L_data()
         On Error GoTo Err_
         Dim DT As New DataSet
-        If RALVELIN_Data.Open_Data(Me, DT, "Select * from D_Kala Where Code_Kala = " & TableCode, , "DB") = False Then Exit Sub
+        If ESH_Data.Open_Data(Me, DT, "Select * from D_Kala Where Code_Kala = " & TableCode, , "DB") = False Then Exit Sub
         Dim DTb As DataTable = DT.Tables("DB")
         ' No matching row leaves EditMode False, so a later save inserts a new record instead of
         ' updating.
@@ -57,7 +57,7 @@ Public Class frm_D_Kala_Noe
         DTb = Nothing
         Exit Sub
 Err_:
-        RALVELIN_Error.Error_Box(Err, Me, "L_Data_" & Me.Text)
+        ESH_Error.Error_Box(Err, Me, "L_Data_" & Me.Text)
     End Sub
     Private Function S_Data() As Boolean
         Dim Sql As String = ""
@@ -73,7 +73,7 @@ Err_:
             Sql &= ",Num_Kala = " & txtMin.Z_Val()
             Sql &= ",Price_Kala = " & Z_Price1.z_Price
             Sql &= ",Matn_Kala = '" & txtMatn.Text.Trim.Replace("'", "''") & "'"
-            Sql &= ",Code_User =" & RALVELIN_User.z_User.Code_User
+            Sql &= ",Code_User =" & ESH_User.z_User.Code_User
             Sql &= ",Date_Update = Getdate()"
             Sql &= ",Save_Setting =" & Save_Setting
             ' Filters on the code the form was opened with, not txtCode, so an edit can change
@@ -90,14 +90,14 @@ Err_:
             Sql &= "," & txtMin.Z_Val()
             Sql &= "," & Z_Price1.z_Price
             Sql &= ",'" & txtMatn.Text.Trim.Replace("'", "''") & "'"
-            Sql &= "," & RALVELIN_User.z_User.Code_User
+            Sql &= "," & ESH_User.z_User.Code_User
             Sql &= ",Getdate()"
             Sql &= "," & Save_Setting
             Sql &= ",1" '-------------------------- Code_Action
             Sql &= ")"
 
         End If
-        Return RALVELIN_Data.Sql_Command(Me, Sql, True, "", Nothing)
+        Return ESH_Data.Sql_Command(Me, Sql, True, "", Nothing)
 
     End Function
 

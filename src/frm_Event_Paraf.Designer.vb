@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frm_Event_Paraf
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -25,7 +25,7 @@ Partial Class frm_Event_Paraf
         Me.CmdSave = New System.Windows.Forms.Button
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.Label3 = New System.Windows.Forms.Label
-        Me.txtMatn = New RALVELIN.Tools.Textbox
+        Me.txtMatn = New ESH.Tools.Textbox
         Me.Z_Users = New AltaVia.Z_SH
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
@@ -137,6 +137,6 @@ Partial Class frm_Event_Paraf
     Friend WithEvents CmdExit As System.Windows.Forms.Button
     Friend WithEvents CmdSave As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents txtMatn As RALVELIN.Tools.Textbox
+    Friend WithEvents txtMatn As ESH.Tools.Textbox
     Friend WithEvents Z_Users As AltaVia.Z_SH
 End Class

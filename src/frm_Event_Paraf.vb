@@ -21,11 +21,11 @@ Public Class frm_Event_Paraf
     End Sub
     Public Sub CmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSave.Click
         If Z_Users.Text = "" Then
-            RALVELIN_Error.EmptyError(Z_Users, Z_Users.Caption, "")
+            ESH_Error.EmptyError(Z_Users, Z_Users.Caption, "")
             Exit Sub
         End If
         If txtMatn.Text.Trim = "" Then
-            RALVELIN_Error.EmptyError(txtMatn, Label3.Text, "")
+            ESH_Error.EmptyError(txtMatn, Label3.Text, "")
             Exit Sub
         End If
         If S_Data() = True Then
@@ -43,6 +43,6 @@ Public Class frm_Event_Paraf
         ' ID_Event as its ID_Event_G. Quotes are doubled so the note stays one SQL literal. If no
         ' row matches, nothing is inserted.
         SQL &= " Select " & Val(Z_Users.ID) & "," & 50 & ",Status_Event,Getdate(),Code_ANS,Code_ANR,Code_Mail,Code_Gharar,Code_Jalase,Code_S_Jalase,Code_SP,ID_RCV,ID_Event,'" & txtMatn.Text.Trim.Replace("'", "''") & "' From E_Event Where ID_Event = " & ID_Event_G
-        Return RALVELIN_Data.Sql_Command(Me, SQL, True, "", Nothing)
+        Return ESH_Data.Sql_Command(Me, SQL, True, "", Nothing)
     End Function
 End Class

@@ -1,15 +1,15 @@
 Option Explicit On
 Option Infer On
 
-Imports RALVELIN.Tools
-Imports RALVELIN.Data
-Imports RALVELIN.Public
+Imports ESH.Tools
+Imports ESH.Data
+Imports ESH.Public
 
 Partial Public Class frm_Kartex
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     Public Sub New(ByVal Mefrom As System.Windows.Forms.Form, ByVal Code_M As Long)
-        Call RALVELIN_Public.Mdl_Wait(Mefrom, "لطفا چند لحظه صبر كنيد...")
+        Call ESH_Public.Mdl_Wait(Mefrom, "لطفا چند لحظه صبر كنيد...")
         ' Code_M is stored here so that Frm_Load, which runs later, can choose between loading a
         ' record and proposing a new code.
         Me.Code_M = Code_M
@@ -21,7 +21,7 @@ Partial Public Class frm_Kartex
         ' These first-item selections are the defaults for a new record; L_data later overwrites
         ' the text for an existing patient.
         Z_C_Erhash.SelectedIndex = 0
-        Call RALVELIN_Public.Mdl_Wait_Remove(Mefrom)
+        Call ESH_Public.Mdl_Wait_Remove(Mefrom)
     End Sub
 
     Private Sub Frm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -30,7 +30,7 @@ Partial Public Class frm_Kartex
         Else
             ' A Code_M of zero or less means a new patient, so no record is loaded and the code
             ' box is prefilled from Max_Data over T_Bimaran.Code_M.
-            txtCode.Text = CStr(RALVELIN_Data.Max_Data(Me, "T_Bimaran", "Code_M", 1))
+            txtCode.Text = CStr(ESH_Data.Max_Data(Me, "T_Bimaran", "Code_M", 1))
         End If
         txtCode.Focus()
     End Sub
@@ -40,7 +40,7 @@ Partial Public Class frm_Kartex
         Dim dt As DataTable
         ' Code_M is a Long, so it enters the SQL text as a plain number. BGN_Bimar is computed in
         ' the query for the status label.
-        If RALVELIN_Data.Open_Data(Me, db, "Select *,dbo.Get_Bimar(Code_M,BGN) AS BGN_Bimar from T_Bimaran Where Code_M = " & Code_M, Nothing, "DB") = False Then
+        If ESH_Data.Open_Data(Me, db, "Select *,dbo.Get_Bimar(Code_M,BGN) AS BGN_Bimar from T_Bimaran Where Code_M = " & Code_M, Nothing, "DB") = False Then
             ' A failed open exits without touching the form.
             Exit Sub
         End If
@@ -117,7 +117,7 @@ Partial Public Class frm_Kartex
         dt = Nothing
         Exit Sub
 L0:
-        RALVELIN_Error.Error_Box(Err, Me, "L_Data_" & Me.Text, True, "")
+        ESH_Error.Error_Box(Err, Me, "L_Data_" & Me.Text, True, "")
     End Sub
 #Region "Manage_Button"
     Public Sub CmdExit_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdExit.Click
@@ -125,7 +125,7 @@ L0:
     End Sub
 #End Region
     Public Sub SMA_Komak()
-        MSH_MAL.xCon = RALVELIN_Data.Con
+        MSH_MAL.xCon = ESH_Data.Con
         Dim xSql As String
         xSql = "Select Code_NK as [رسید],Date_NK as [تاریخ],dbo.Get_Child(Code_SL_Sandogh) as [صندوق],dbo.Get_Child(Code_SL_Komak) as [سرفصل],Price as [مبلغ] From N_Komak Where Code_M = " & Code_M
         MSH_MAL.Initialize(xSql, True, "4", "", "", -1, Nothing, "")
@@ -133,7 +133,7 @@ L0:
         MSH_MAL.Find_Visible = False
     End Sub
     Public Sub SMA_ANdikator()
-        MSH_AND.xCon = RALVELIN_Data.Con
+        MSH_AND.xCon = ESH_Data.Con
         Dim xSql As String
         xSql = " Select 'صادره' as [نوع],Code_ANS as [شماره نامه],Code_Dabir as [شماره دبیرخانه],Date_ANS as [تاریخ],dbo.Get_Name_Contact(Code_TC) as [مخاطب],dbo.Get_Name_User(Code_User_E) as [کاربر],dbo.Get_Child(Code_SL_Mozo) As [موضوع نامه],KeyMatn as [کلمات کلیدی] From AN_Send Where Code_M = " & Code_M
         ' Union All needs both halves to keep the same column count and order. The sent half takes
@@ -144,7 +144,7 @@ L0:
         MSH_AND.Grid.GroupByBoxVisible = False
     End Sub
     Public Sub SMA_Azmayesh()
-        MSH_Azma.xCon = RALVELIN_Data.Con
+        MSH_Azma.xCon = ESH_Data.Con
         Dim xSql As String
         xSql = "Select Code_CA as [کد],Date_CA as [تاریخ],dbo.Get_Child(Code_SL_Lab) as [آزمایشگاه],dbo.Get_Child(Code_SL_Elat_CA) as [علت آزمایش],dbo.Get_Name_Dr(Code_Dr) as [پزشک],Matn_CA as [توضیحات] From C_Azmayesh Where Code_M = " & Code_M
         MSH_Azma.Initialize(xSql, False, "", "", "", -1, Nothing, "")
@@ -152,7 +152,7 @@ L0:
         MSH_Azma.Find_Visible = False
     End Sub
     Public Sub SMA_Daro()
-        MSH_Daro.xCon = RALVELIN_Data.Con
+        MSH_Daro.xCon = ESH_Data.Con
         Dim xSql As String
         ' In SQL, Price + Price_D is NULL when either column is NULL, so such rows show no amount.
         xSql = "Select Code_DV as [رسید],Date_DV as [تاریخ],dbo.Get_Child(Code_SL_DrugStore) as [داروخانه],dbo.Get_Child(Code_SL_Noe) as [سرفصل],Price + Price_D as [مبلغ] From N_Daro Where Code_M = " & Code_M
@@ -165,7 +165,7 @@ L0:
         Me.cmdPrint.Tag = "Daro"
     End Sub
     Public Sub SMA_Naghd()
-        MSH_Naghd.xCon = RALVELIN_Data.Con
+        MSH_Naghd.xCon = ESH_Data.Con
         Dim xSql As String
         ' Rows with IS_Pardakht = 1 go to the receipts column and rows with 0 go to the payments
         ' column, each with a zero in the other column. Rows with any other value or NULL appear
@@ -181,7 +181,7 @@ L0:
         Me.cmdPrint.Tag = "Naghd"
     End Sub
     Public Sub SMA_Peyvand()
-        MSH_Peyvand.xCon = RALVELIN_Data.Con
+        MSH_Peyvand.xCon = ESH_Data.Con
         Dim xSql As String
         ' Both CASE expressions test the same isnull(Code_EH,0) condition, so the donor code and
         ' name always come from the same source. They use Code_J when Code_EH is NULL or 0, and
@@ -194,7 +194,7 @@ L0:
         Me.cmdPrint.Tag = "Peyvand"
     End Sub
     Public Sub SMA_Moshavere()
-        MSH_Moshaver.xCon = RALVELIN_Data.Con
+        MSH_Moshaver.xCon = ESH_Data.Con
         Dim xSql As String
         xSql = "Select Code_MV as [رسید],Date_MV as [تاریخ],SN_MV as [درخواست],dbo.Get_Child(Code_SL_Noe_MV) as [داروخانه],dbo.Get_Child(Code_SL_Natije_MV) as [سرفصل],dbo.Get_Name_Dr(Code_Dr) as [پزشک] From C_Moshavere Where Code_M = " & Code_M
         MSH_Moshaver.Initialize(xSql, False, "", "", "", -1, Nothing, "")

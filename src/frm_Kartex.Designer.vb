@@ -1,5 +1,5 @@
 Partial Class frm_Kartex
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -10,18 +10,18 @@ Partial Class frm_Kartex
         Me.CmdExit = New System.Windows.Forms.Button
         Me.Label2 = New System.Windows.Forms.Label
         Me.ToltHelp = New System.Windows.Forms.ToolTip(Me.components)
-        Me.txtName = New RALVELIN.Tools.Textbox
+        Me.txtName = New ESH.Tools.Textbox
         Me.Label1 = New System.Windows.Forms.Label
-        Me.txtCode = New RALVELIN.Tools.Textbox
+        Me.txtCode = New ESH.Tools.Textbox
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.lblVaziat = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
         Me.TabControl1 = New System.Windows.Forms.TabControl
         Me.TP_1 = New System.Windows.Forms.TabPage
-        Me.Z_Pic1 = New RALVELIN.Tools.Z_Pic
+        Me.Z_Pic1 = New ESH.Tools.Z_Pic
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
         Me.Label30 = New System.Windows.Forms.Label
-        Me.txtMatn_Enteghal = New RALVELIN.Tools.Textbox
+        Me.txtMatn_Enteghal = New ESH.Tools.Textbox
         Me.Label27 = New System.Windows.Forms.Label
         Me.Z_D_Entaghal = New AltaVia.Z_Date
         Me.RadioButton2 = New System.Windows.Forms.RadioButton
@@ -29,34 +29,34 @@ Partial Class frm_Kartex
         Me.RadioButton1 = New System.Windows.Forms.RadioButton
         Me.GRP_Fot = New System.Windows.Forms.GroupBox
         Me.Label29 = New System.Windows.Forms.Label
-        Me.txtMatn_Fote = New RALVELIN.Tools.Textbox
+        Me.txtMatn_Fote = New ESH.Tools.Textbox
         Me.Z_SL_Fote = New AltaVia.Z_Select
         Me.Label28 = New System.Windows.Forms.Label
         Me.Z_D_Fote = New AltaVia.Z_Date
         Me.Label10 = New System.Windows.Forms.Label
-        Me.txtMobile = New RALVELIN.Tools.Textbox
+        Me.txtMobile = New ESH.Tools.Textbox
         Me.Z_SL_City = New AltaVia.Z_Select
         Me.Label22 = New System.Windows.Forms.Label
         Me.Z_SL_Meliat = New AltaVia.Z_Select
         Me.Label9 = New System.Windows.Forms.Label
-        Me.txtFather = New RALVELIN.Tools.Textbox
-        Me.txtTelJop = New RALVELIN.Tools.Textbox
-        Me.txtTel = New RALVELIN.Tools.Textbox
+        Me.txtFather = New ESH.Tools.Textbox
+        Me.txtTelJop = New ESH.Tools.Textbox
+        Me.txtTel = New ESH.Tools.Textbox
         Me.Label6 = New System.Windows.Forms.Label
-        Me.txtMatn = New RALVELIN.Tools.Textbox
+        Me.txtMatn = New ESH.Tools.Textbox
         Me.Label8 = New System.Windows.Forms.Label
         Me.TP_Madad = New System.Windows.Forms.TabPage
         Me.Label18 = New System.Windows.Forms.Label
         Me.Label14 = New System.Windows.Forms.Label
-        Me.txtADD_Jop = New RALVELIN.Tools.Textbox
+        Me.txtADD_Jop = New ESH.Tools.Textbox
         Me.Label12 = New System.Windows.Forms.Label
-        Me.txtADD = New RALVELIN.Tools.Textbox
+        Me.txtADD = New ESH.Tools.Textbox
         Me.Label7 = New System.Windows.Forms.Label
-        Me.txtAele = New RALVELIN.Tools.Textbox
+        Me.txtAele = New ESH.Tools.Textbox
         Me.Label20 = New System.Windows.Forms.Label
-        Me.txtMatn_Madad = New RALVELIN.Tools.Textbox
+        Me.txtMatn_Madad = New ESH.Tools.Textbox
         Me.Label19 = New System.Windows.Forms.Label
-        Me.txtBime = New RALVELIN.Tools.Textbox
+        Me.txtBime = New ESH.Tools.Textbox
         Me.Z_SL_Tahsilat_H = New AltaVia.Z_Select
         Me.Z_SL_Jop_H = New AltaVia.Z_Select
         Me.Z_SL_Jop_P = New AltaVia.Z_Select
@@ -69,20 +69,20 @@ Partial Class frm_Kartex
         Me.Z_SL_Tahol = New AltaVia.Z_Select
         Me.Z_SL_Tahsilat = New AltaVia.Z_Select
         Me.TP_Pezeshk = New System.Windows.Forms.TabPage
-        Me.Z_List_Sabeghe = New RALVELIN.Tools.Z_List
-        Me.Z_List_Daro = New RALVELIN.Tools.Z_List
+        Me.Z_List_Sabeghe = New ESH.Tools.Z_List
+        Me.Z_List_Daro = New ESH.Tools.Z_List
         Me.Label33 = New System.Windows.Forms.Label
-        Me.Z_C_Erhash = New RALVELIN.Tools.ComboBox
-        Me.CHB_HIV = New RALVELIN.Tools.Checkbox
+        Me.Z_C_Erhash = New ESH.Tools.ComboBox
+        Me.CHB_HIV = New ESH.Tools.Checkbox
         Me.Label32 = New System.Windows.Forms.Label
-        Me.txtNumDializ = New RALVELIN.Tools.Textbox
+        Me.txtNumDializ = New ESH.Tools.Textbox
         Me.Label31 = New System.Windows.Forms.Label
         Me.Label17 = New System.Windows.Forms.Label
-        Me.txtMatnPezeshk = New RALVELIN.Tools.Textbox
+        Me.txtMatnPezeshk = New ESH.Tools.Textbox
         Me.Label16 = New System.Windows.Forms.Label
-        Me.txtOther = New RALVELIN.Tools.Textbox
+        Me.txtOther = New ESH.Tools.Textbox
         Me.Label15 = New System.Windows.Forms.Label
-        Me.Z_C_Blod = New RALVELIN.Tools.ComboBox
+        Me.Z_C_Blod = New ESH.Tools.ComboBox
         Me.Label4 = New System.Windows.Forms.Label
         Me.Z_SL_Hepatit = New AltaVia.Z_Select
         Me.Z_Hosbital = New AltaVia.Z_SH
@@ -96,28 +96,28 @@ Partial Class frm_Kartex
         Me.Z_D_Start = New AltaVia.Z_Date
         Me.Z_Doctor = New AltaVia.Z_SH
         Me.TP_Maly = New System.Windows.Forms.TabPage
-        Me.MSH_MAL = New RALVELIN.Tools.RALVELINDataGridView
+        Me.MSH_MAL = New ESH.Tools.ESHDataGridView
         Me.TP_Naghd = New System.Windows.Forms.TabPage
-        Me.MSH_Naghd = New RALVELIN.Tools.RALVELINDataGridView
+        Me.MSH_Naghd = New ESH.Tools.ESHDataGridView
         Me.TP_Daro = New System.Windows.Forms.TabPage
-        Me.MSH_Daro = New RALVELIN.Tools.RALVELINDataGridView
+        Me.MSH_Daro = New ESH.Tools.ESHDataGridView
         Me.TP_Andikator = New System.Windows.Forms.TabPage
-        Me.MSH_AND = New RALVELIN.Tools.RALVELINDataGridView
+        Me.MSH_AND = New ESH.Tools.ESHDataGridView
         Me.TP_Azmayesh = New System.Windows.Forms.TabPage
-        Me.MSH_Azma = New RALVELIN.Tools.RALVELINDataGridView
+        Me.MSH_Azma = New ESH.Tools.ESHDataGridView
         Me.TP_Moshaver = New System.Windows.Forms.TabPage
-        Me.MSH_Moshaver = New RALVELIN.Tools.RALVELINDataGridView
+        Me.MSH_Moshaver = New ESH.Tools.ESHDataGridView
         Me.TP_Peyvand = New System.Windows.Forms.TabPage
-        Me.MSH_Peyvand = New RALVELIN.Tools.RALVELINDataGridView
+        Me.MSH_Peyvand = New ESH.Tools.ESHDataGridView
         Me.TP_Ehda = New System.Windows.Forms.TabPage
-        Me.MSH_Ehda = New RALVELIN.Tools.RALVELINDataGridView
+        Me.MSH_Ehda = New ESH.Tools.ESHDataGridView
         Me.Label13 = New System.Windows.Forms.Label
         Me.CMS = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.TMI_New = New System.Windows.Forms.ToolStripMenuItem
         Me.TMI_Edit = New System.Windows.Forms.ToolStripMenuItem
         Me.TMI_Delet = New System.Windows.Forms.ToolStripMenuItem
         Me.Label21 = New System.Windows.Forms.Label
-        Me.txtFame = New RALVELIN.Tools.Textbox
+        Me.txtFame = New ESH.Tools.Textbox
         Me.Z_D_M = New AltaVia.Z_Date
         Me.cmdPrint = New System.Windows.Forms.Button
         Me.GroupBox1.SuspendLayout()
@@ -173,7 +173,7 @@ Partial Class frm_Kartex
         Me.txtName.Enabled = False
         Me.txtName.IS_NextFocus = True
         Me.txtName.IS_No_Clear = False
-        Me.txtName.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtName.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtName.IS_Validate = True
         Me.txtName.Location = New System.Drawing.Point(538, 23)
         Me.txtName.MaxLength = 50
@@ -199,7 +199,7 @@ Partial Class frm_Kartex
         Me.txtCode.Enabled = False
         Me.txtCode.IS_NextFocus = True
         Me.txtCode.IS_No_Clear = False
-        Me.txtCode.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Number
+        Me.txtCode.IS_Number = ESH.Tools.Textbox.Noe_Text.Number
         Me.txtCode.IS_Validate = True
         Me.txtCode.Location = New System.Drawing.Point(746, 23)
         Me.txtCode.MaxLength = 7
@@ -340,7 +340,7 @@ Partial Class frm_Kartex
         Me.txtMatn_Enteghal.Font = New System.Drawing.Font("B Traffic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.txtMatn_Enteghal.IS_NextFocus = False
         Me.txtMatn_Enteghal.IS_No_Clear = False
-        Me.txtMatn_Enteghal.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtMatn_Enteghal.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtMatn_Enteghal.IS_Validate = False
         Me.txtMatn_Enteghal.Location = New System.Drawing.Point(9, 63)
         Me.txtMatn_Enteghal.MaxLength = 50
@@ -439,7 +439,7 @@ Partial Class frm_Kartex
         '
         Me.txtMatn_Fote.IS_NextFocus = False
         Me.txtMatn_Fote.IS_No_Clear = False
-        Me.txtMatn_Fote.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtMatn_Fote.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtMatn_Fote.IS_Validate = False
         Me.txtMatn_Fote.Location = New System.Drawing.Point(6, 72)
         Me.txtMatn_Fote.MaxLength = 100
@@ -507,7 +507,7 @@ Partial Class frm_Kartex
         Me.txtMobile.Enabled = False
         Me.txtMobile.IS_NextFocus = True
         Me.txtMobile.IS_No_Clear = False
-        Me.txtMobile.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Number
+        Me.txtMobile.IS_Number = ESH.Tools.Textbox.Noe_Text.Number
         Me.txtMobile.IS_Validate = False
         Me.txtMobile.Location = New System.Drawing.Point(190, 66)
         Me.txtMobile.MaxLength = 11
@@ -583,7 +583,7 @@ Partial Class frm_Kartex
         Me.txtFather.Enabled = False
         Me.txtFather.IS_NextFocus = True
         Me.txtFather.IS_No_Clear = False
-        Me.txtFather.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtFather.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtFather.IS_Validate = False
         Me.txtFather.Location = New System.Drawing.Point(6, 21)
         Me.txtFather.MaxLength = 50
@@ -597,7 +597,7 @@ Partial Class frm_Kartex
         Me.txtTelJop.Enabled = False
         Me.txtTelJop.IS_NextFocus = True
         Me.txtTelJop.IS_No_Clear = False
-        Me.txtTelJop.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Number
+        Me.txtTelJop.IS_Number = ESH.Tools.Textbox.Noe_Text.Number
         Me.txtTelJop.IS_Validate = False
         Me.txtTelJop.Location = New System.Drawing.Point(404, 66)
         Me.txtTelJop.MaxLength = 11
@@ -612,7 +612,7 @@ Partial Class frm_Kartex
         Me.txtTel.Enabled = False
         Me.txtTel.IS_NextFocus = True
         Me.txtTel.IS_No_Clear = False
-        Me.txtTel.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Number
+        Me.txtTel.IS_Number = ESH.Tools.Textbox.Noe_Text.Number
         Me.txtTel.IS_Validate = False
         Me.txtTel.Location = New System.Drawing.Point(692, 66)
         Me.txtTel.MaxLength = 11
@@ -637,7 +637,7 @@ Partial Class frm_Kartex
         '
         Me.txtMatn.IS_NextFocus = True
         Me.txtMatn.IS_No_Clear = False
-        Me.txtMatn.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtMatn.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtMatn.IS_Validate = False
         Me.txtMatn.Location = New System.Drawing.Point(190, 105)
         Me.txtMatn.MaxLength = 0
@@ -721,7 +721,7 @@ Partial Class frm_Kartex
         Me.txtADD_Jop.Font = New System.Drawing.Font("B Traffic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.txtADD_Jop.IS_NextFocus = True
         Me.txtADD_Jop.IS_No_Clear = False
-        Me.txtADD_Jop.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtADD_Jop.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtADD_Jop.IS_Validate = False
         Me.txtADD_Jop.Location = New System.Drawing.Point(10, 225)
         Me.txtADD_Jop.MaxLength = 100
@@ -748,7 +748,7 @@ Partial Class frm_Kartex
         Me.txtADD.Font = New System.Drawing.Font("B Traffic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.txtADD.IS_NextFocus = True
         Me.txtADD.IS_No_Clear = False
-        Me.txtADD.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtADD.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtADD.IS_Validate = False
         Me.txtADD.Location = New System.Drawing.Point(439, 225)
         Me.txtADD.MaxLength = 100
@@ -776,7 +776,7 @@ Partial Class frm_Kartex
         Me.txtAele.Font = New System.Drawing.Font("B Traffic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.txtAele.IS_NextFocus = True
         Me.txtAele.IS_No_Clear = False
-        Me.txtAele.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtAele.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtAele.IS_Validate = False
         Me.txtAele.Location = New System.Drawing.Point(141, 72)
         Me.txtAele.MaxLength = 2
@@ -803,7 +803,7 @@ Partial Class frm_Kartex
         Me.txtMatn_Madad.Font = New System.Drawing.Font("B Traffic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.txtMatn_Madad.IS_NextFocus = False
         Me.txtMatn_Madad.IS_No_Clear = False
-        Me.txtMatn_Madad.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtMatn_Madad.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtMatn_Madad.IS_Validate = False
         Me.txtMatn_Madad.Location = New System.Drawing.Point(10, 276)
         Me.txtMatn_Madad.MaxLength = 250
@@ -832,7 +832,7 @@ Partial Class frm_Kartex
         Me.txtBime.Font = New System.Drawing.Font("B Traffic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(178, Byte))
         Me.txtBime.IS_NextFocus = True
         Me.txtBime.IS_No_Clear = False
-        Me.txtBime.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Number
+        Me.txtBime.IS_Number = ESH.Tools.Textbox.Noe_Text.Number
         Me.txtBime.IS_Validate = False
         Me.txtBime.Location = New System.Drawing.Point(294, 123)
         Me.txtBime.MaxLength = 15
@@ -1173,7 +1173,7 @@ Partial Class frm_Kartex
         Me.txtNumDializ.Enabled = False
         Me.txtNumDializ.IS_NextFocus = True
         Me.txtNumDializ.IS_No_Clear = False
-        Me.txtNumDializ.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Number
+        Me.txtNumDializ.IS_Number = ESH.Tools.Textbox.Noe_Text.Number
         Me.txtNumDializ.IS_Validate = False
         Me.txtNumDializ.Location = New System.Drawing.Point(294, 70)
         Me.txtNumDializ.MaxLength = 1
@@ -1211,7 +1211,7 @@ Partial Class frm_Kartex
         Me.txtMatnPezeshk.Enabled = False
         Me.txtMatnPezeshk.IS_NextFocus = True
         Me.txtMatnPezeshk.IS_No_Clear = False
-        Me.txtMatnPezeshk.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtMatnPezeshk.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtMatnPezeshk.IS_Validate = False
         Me.txtMatnPezeshk.Location = New System.Drawing.Point(8, 318)
         Me.txtMatnPezeshk.MaxLength = 100
@@ -1237,7 +1237,7 @@ Partial Class frm_Kartex
         Me.txtOther.Enabled = False
         Me.txtOther.IS_NextFocus = True
         Me.txtOther.IS_No_Clear = False
-        Me.txtOther.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtOther.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtOther.IS_Validate = False
         Me.txtOther.Location = New System.Drawing.Point(82, 218)
         Me.txtOther.MaxLength = 50
@@ -1772,7 +1772,7 @@ Partial Class frm_Kartex
         Me.txtFame.Enabled = False
         Me.txtFame.IS_NextFocus = True
         Me.txtFame.IS_No_Clear = False
-        Me.txtFame.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtFame.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtFame.IS_Validate = True
         Me.txtFame.Location = New System.Drawing.Point(259, 23)
         Me.txtFame.MaxLength = 50

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frm_Prv
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -26,7 +26,7 @@ Partial Class frm_Prv
         Me.cmdPrint = New System.Windows.Forms.Button
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.lbl_Error = New System.Windows.Forms.Label
-        Me.MSH = New RALVELIN.Tools.RALVELINDataGridView
+        Me.MSH = New ESH.Tools.ESHDataGridView
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -111,7 +111,7 @@ Partial Class frm_Prv
         Me.MSH.SelectedIndex = 0
         Me.MSH.Size = New System.Drawing.Size(1062, 535)
         Me.MSH.TabIndex = 54
-        Me.MSH.Text = "RalvelinDataGridView1"
+        Me.MSH.Text = "ESHDataGridView1"
         Me.MSH.Toolbar_Expand = False
         Me.MSH.VisualStyle = CType(2, Janus.Windows.GridEX.VisualStyle)
         Me.MSH.xCon = Nothing
@@ -135,5 +135,5 @@ Partial Class frm_Prv
     Friend WithEvents cmdPrint As System.Windows.Forms.Button
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents lbl_Error As System.Windows.Forms.Label
-    Friend WithEvents MSH As RALVELIN.Tools.RALVELINDataGridView
+    Friend WithEvents MSH As ESH.Tools.ESHDataGridView
 End Class

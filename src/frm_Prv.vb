@@ -1,8 +1,8 @@
 Imports Janus.Windows.GridEX
-Imports RALVELIN.Tools
-Imports RALVELIN.Data
+Imports ESH.Tools
+Imports ESH.Data
 Imports System.IO.File
-Imports RALVELIN.Error
+Imports ESH.Error
 Imports System.Data.SqlClient
 
 Public Class frm_Prv
@@ -24,7 +24,7 @@ Public Class frm_Prv
         Me.Noe_Report = CType(Noe_Report, Mdls_Amval.Zen_Noe_Prv)
         Name_tmp_G_Report = Name_tmp_Report
         MSH.BGN.Visible = False
-        MSH.xCon = RALVELIN_Data.Con
+        MSH.xCon = ESH_Data.Con
     End Sub
     Private MainName As String
     Private Name_tmp_G_Report As String
@@ -79,7 +79,7 @@ Public Class frm_Prv
         Exit Sub
 
 L0:
-        RALVELIN_Error.Error_Box(Err, Me, "SMA_" + Me.Text, True, "")
+        ESH_Error.Error_Box(Err, Me, "SMA_" + Me.Text, True, "")
     End Sub
 
 
@@ -122,7 +122,7 @@ L0:
             Select Case Noe_Report
 
                 Case Mdls_Amval.Zen_Noe_Prv.Users
-                    If Not RALVELIN_Data.Open_Data(Me, Ds0, "SELECT ID_SU AS [كد عمليات], Code_User AS [كد كاربر], DTF AS تاريخ, Name_Com AS [نام كامپيوتر], Noe_SU AS نوع,dbo.Get_User_OP(Noe_SU) as [نوع عمليات], Time_SU AS [تاريخ و ساعت], Code_SU AS [كد حذفي], Matn_SU AS توضيحات FROM " + Name_tmp_G_Report, Nothing, "عمليات كاربران") Then Exit Sub
+                    If Not ESH_Data.Open_Data(Me, Ds0, "SELECT ID_SU AS [كد عمليات], Code_User AS [كد كاربر], DTF AS تاريخ, Name_Com AS [نام كامپيوتر], Noe_SU AS نوع,dbo.Get_User_OP(Noe_SU) as [نوع عمليات], Time_SU AS [تاريخ و ساعت], Code_SU AS [كد حذفي], Matn_SU AS توضيحات FROM " + Name_tmp_G_Report, Nothing, "عمليات كاربران") Then Exit Sub
                     str_Sarfasl = "C_User_OP"
 
                 ' This case fills no DataSet. The report reads the temp table passed as
@@ -135,7 +135,7 @@ L0:
                     str_Sarfasl = "T_Bimar"
 
                 Case Mdls_Amval.Zen_Noe_Prv.Peyvand
-                    If Not RALVELIN_Data.Open_Data(Me, Ds0, "SELECT Code_PV as [شماره],Date_PV as [تاریخ],NUM_PV as [نوبت پیوند],(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Noe) as [وضعیت],Code_M as [کد بیمار],Code_MP as [کد مجوز],Code_EH as [کد اهداءکننده],Code_J as [کد مرگ مغزی],Code_HB as [کد بیمارستان],Code_DR as [کد پزشک],dbo.Get_List(Code_List_Daro," & 127 & ") as [لیست دارو],Matn_PV as [توضیحات],Code_User as [کد کاربر],Date_Edit as [آخرین تغییر]  FROM " + Name_tmp_G_Report, Nothing, "پیوند") Then Exit Sub
+                    If Not ESH_Data.Open_Data(Me, Ds0, "SELECT Code_PV as [شماره],Date_PV as [تاریخ],NUM_PV as [نوبت پیوند],(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Noe) as [وضعیت],Code_M as [کد بیمار],Code_MP as [کد مجوز],Code_EH as [کد اهداءکننده],Code_J as [کد مرگ مغزی],Code_HB as [کد بیمارستان],Code_DR as [کد پزشک],dbo.Get_List(Code_List_Daro," & 127 & ") as [لیست دارو],Matn_PV as [توضیحات],Code_User as [کد کاربر],Date_Edit as [آخرین تغییر]  FROM " + Name_tmp_G_Report, Nothing, "پیوند") Then Exit Sub
                     str_Sarfasl = "C_Peyvand"
                     Mah = "0"
                     Gro_Com = "0"
@@ -143,7 +143,7 @@ L0:
                     Gro_Gro = "0"
 
                 Case Mdls_Amval.Zen_Noe_Prv.KomakKol
-                    If Not RALVELIN_Data.Open_Data(Me, Ds0, "Select Code_K as [شماره],Date_K as [تاریخ],Code_M as [کد بیمار],dbo.Get_Name_Bimar(Code_M) as [بیمار],Sarfasl as [سرفصل],Price as [مبلغ],Noe_K as [نوع],Matn_K as [توضیحات] ,Code_User as [کد کاربر],Date_Edit as [آخرین تغییر]  FROM " + Name_tmp_G_Report, Nothing, "کل کمکها") Then Exit Sub
+                    If Not ESH_Data.Open_Data(Me, Ds0, "Select Code_K as [شماره],Date_K as [تاریخ],Code_M as [کد بیمار],dbo.Get_Name_Bimar(Code_M) as [بیمار],Sarfasl as [سرفصل],Price as [مبلغ],Noe_K as [نوع],Matn_K as [توضیحات] ,Code_User as [کد کاربر],Date_Edit as [آخرین تغییر]  FROM " + Name_tmp_G_Report, Nothing, "کل کمکها") Then Exit Sub
                     str_Sarfasl = "KomakKol"
                     Mah = "0"
 
@@ -153,12 +153,12 @@ L0:
                     Exit Sub
 
                 Case Mdls_Amval.Zen_Noe_Prv.Anbar
-                    If Not RALVELIN_Data.Open_Data(Me, Ds0, "SELECT Code_Havale as [کد حواله] ,Date_Havale as [تاریخ حواله] ,Serial_Havale as [سریال] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Nurse) as [تحویل گیرنده] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Forosh) as [فروشنده] ,Matn_Havale as [توضیحات] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Anbar) as [انباردار] ,Noe_Havale ,Name_Havale as [نوع] FROM " + Name_tmp_G_Report, Nothing, "حواله") Then Exit Sub
+                    If Not ESH_Data.Open_Data(Me, Ds0, "SELECT Code_Havale as [کد حواله] ,Date_Havale as [تاریخ حواله] ,Serial_Havale as [سریال] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Nurse) as [تحویل گیرنده] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Forosh) as [فروشنده] ,Matn_Havale as [توضیحات] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Anbar) as [انباردار] ,Noe_Havale ,Name_Havale as [نوع] FROM " + Name_tmp_G_Report, Nothing, "حواله") Then Exit Sub
                     ' Value and Price are cast to bigint before multiplying so a large line total
                     ' does not overflow int. For example, 50,000 × 100,000 = 5,000,000,000, which
                     ' is above 2,147,483,647. The detail rows go into the same DataSet as a second
                     ' table, limited to items listed in the temp table.
-                    Cmd.SelectCommand = New SqlCommand("SELECT ID_Kala as [کد اقلام] ,Code_Havale as [کد حواله] ,Code_Kala as [کد کالا] ,Value as [تعداد] ,Price as [مبلغ] ,cast(Value as bigint) * cast(Price as Bigint) as [جمع] ,Matn_KA as [توضیحات]   FROM D_Havale_Dtl Where ID_Kala in(Select ID_Kala From " + Name_tmp_G_Report + ")", RALVELIN_Data.Con)
+                    Cmd.SelectCommand = New SqlCommand("SELECT ID_Kala as [کد اقلام] ,Code_Havale as [کد حواله] ,Code_Kala as [کد کالا] ,Value as [تعداد] ,Price as [مبلغ] ,cast(Value as bigint) * cast(Price as Bigint) as [جمع] ,Matn_KA as [توضیحات]   FROM D_Havale_Dtl Where ID_Kala in(Select ID_Kala From " + Name_tmp_G_Report + ")", ESH_Data.Con)
                     Cmd.Fill(Ds0, "اقلام")
                     str_Sarfasl = "D_Anbar"
                     Gro_SGro = "0"
@@ -169,7 +169,7 @@ L0:
                     ' and 12. The window ORDER BY must match the outer Order By, or the balance
                     ' column will not follow the printed row order. ROWS framing needs SQL Server
                     ' 2012 or later.
-                    If Not RALVELIN_Data.Open_Data(Me, Ds0, "SELECT Code_AN as [کد حواله] ,Date_AN as [تاریخ حواله] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Nurse) as [پرستار] ,Code_Kala as [کد کالا] ,Num_AN as [تعداد],Matn_KA as [توضیحات],Noe_Havale ,Name_Havale as [نوع] 
+                    If Not ESH_Data.Open_Data(Me, Ds0, "SELECT Code_AN as [کد حواله] ,Date_AN as [تاریخ حواله] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Nurse) as [پرستار] ,Code_Kala as [کد کالا] ,Num_AN as [تعداد],Matn_KA as [توضیحات],Noe_Havale ,Name_Havale as [نوع] 
                         , Input as [ورودی],OutPut as [خروجی]
                         ,SUM(Input-OutPut) OVER (ORDER BY Date_AN,Radif,Num_AN ROWS BETWEEN UNBOUNDED PRECEDING  AND  0  PRECEDING) as [مانده] 
                         FROM " + Name_tmp_G_Report + " Order By Date_AN,Radif,Num_AN ", Nothing, "انبار دیالیز") Then Exit Sub
@@ -177,7 +177,7 @@ L0:
                     Gro_SGro = "0"
 
                 Case Mdls_Amval.Zen_Noe_Prv.Daro
-                    If Not RALVELIN_Data.Open_Data(Me, Ds0, "Select Code_DV as [شماره],Date_DV as [تاریخ],Code_M as [کد بیمار],dbo.Get_Name_Bimar(Code_M) as [بیمار] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_DrugStore) as [داروخانه],(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Noe) as [سرفصل],Price as [انجمن مبلغ],Price as [مبلغ داروخانه],Price as [مبلغ مددکاری],Matn_DV as [توضیحات] ,Code_User as [کد کاربر],Date_Edit as [آخرین تغییر]  FROM " + Name_tmp_G_Report, Nothing, "حواله دارو") Then Exit Sub
+                    If Not ESH_Data.Open_Data(Me, Ds0, "Select Code_DV as [شماره],Date_DV as [تاریخ],Code_M as [کد بیمار],dbo.Get_Name_Bimar(Code_M) as [بیمار] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_DrugStore) as [داروخانه],(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Noe) as [سرفصل],Price as [انجمن مبلغ],Price as [مبلغ داروخانه],Price as [مبلغ مددکاری],Matn_DV as [توضیحات] ,Code_User as [کد کاربر],Date_Edit as [آخرین تغییر]  FROM " + Name_tmp_G_Report, Nothing, "حواله دارو") Then Exit Sub
                     str_Sarfasl = "Daro"
                     Mah = "0"
 
@@ -185,7 +185,7 @@ L0:
                     Exit Sub
             End Select
         Catch ex As Exception
-            RALVELIN_Error.Error_Box(ex, Me, True, "", Nothing)
+            ESH_Error.Error_Box(ex, Me, True, "", Nothing)
         End Try
         ' In every case, each statement that can throw comes before str_Sarfasl is set. After a
         ' caught exception it is still Nothing, so no report is loaded.

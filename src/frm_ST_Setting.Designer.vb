@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frm_ST_Setting
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -23,24 +23,24 @@ Partial Class frm_ST_Setting
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Me.txtadd = New RALVELIN.Tools.Textbox
+        Me.txtadd = New ESH.Tools.Textbox
         Me.Label5 = New System.Windows.Forms.Label
         Me.ToltHelp = New System.Windows.Forms.ToolTip(Me.components)
         Me.CmdExit = New System.Windows.Forms.Button
-        Me.txtmatn = New RALVELIN.Tools.Textbox
-        Me.txtname = New RALVELIN.Tools.Textbox
+        Me.txtmatn = New ESH.Tools.Textbox
+        Me.txtname = New ESH.Tools.Textbox
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.CmdSave = New System.Windows.Forms.Button
         Me.Label4 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
-        Me.Z_Pic1 = New RALVELIN.Tools.Z_Pic
+        Me.Z_Pic1 = New ESH.Tools.Z_Pic
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
         '
         'txtadd
         '
-        Me.txtadd.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtadd.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtadd.IS_Validate = False
         Me.txtadd.Location = New System.Drawing.Point(270, 159)
         Me.txtadd.MaxLength = 200
@@ -84,7 +84,7 @@ Partial Class frm_ST_Setting
         '
         'txtmatn
         '
-        Me.txtmatn.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtmatn.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtmatn.IS_Validate = False
         Me.txtmatn.Location = New System.Drawing.Point(7, 88)
         Me.txtmatn.MaxLength = 100
@@ -94,7 +94,7 @@ Partial Class frm_ST_Setting
         '
         'txtname
         '
-        Me.txtname.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtname.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtname.IS_Validate = True
         Me.txtname.Location = New System.Drawing.Point(7, 35)
         Me.txtname.MaxLength = 50
@@ -192,16 +192,16 @@ Partial Class frm_ST_Setting
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents txtadd As RALVELIN.Tools.Textbox
+    Friend WithEvents txtadd As ESH.Tools.Textbox
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents ToltHelp As System.Windows.Forms.ToolTip
     Friend WithEvents CmdExit As System.Windows.Forms.Button
-    Friend WithEvents txtmatn As RALVELIN.Tools.Textbox
-    Friend WithEvents txtname As RALVELIN.Tools.Textbox
+    Friend WithEvents txtmatn As ESH.Tools.Textbox
+    Friend WithEvents txtname As ESH.Tools.Textbox
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents CmdSave As System.Windows.Forms.Button
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents Z_Pic1 As RALVELIN.Tools.Z_Pic
+    Friend WithEvents Z_Pic1 As ESH.Tools.Z_Pic
 End Class

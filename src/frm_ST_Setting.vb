@@ -25,7 +25,7 @@ Public Class frm_ST_Setting
     Public Sub L_data()
         On Error GoTo L0
         Dim DS As New DataSet
-        If Not RALVELIN_Data.Open_Data(Me, DS, "Select * from Setting Where Code_Set = 1", Nothing, "DB") Then Exit Sub
+        If Not ESH_Data.Open_Data(Me, DS, "Select * from Setting Where Code_Set = 1", Nothing, "DB") Then Exit Sub
         ' With no Code_Set = 1 row the fields stay empty, and a later save updates no row.
         If DS.Tables(0).Rows.Count = 0 Then Exit Sub
         txtname.Text = DS.Tables(0).Rows(0)("Titr_Report").ToString
@@ -34,7 +34,7 @@ Public Class frm_ST_Setting
         Z_Pic1.Image = MDL_Load_Image(DS.Tables(0).Rows(0)("Company_Logo"))
         Exit Sub
 L0:
-        RALVELIN_Error.Error_Box(Err, Me, "L_Data_" & Me.Text, True, "")
+        ESH_Error.Error_Box(Err, Me, "L_Data_" & Me.Text, True, "")
 
     End Sub
     Private Function S_Data() As Boolean
@@ -45,7 +45,7 @@ L0:
         ' Each single quote is doubled so text containing one stays inside its SQL string literal.
         ' Values are trimmed first, and only the Code_Set = 1 row is changed.
         Q = "Update Setting Set Titr_Report = '" & txtname.Text.Trim.Replace("'", "''") & "',Company_Desc ='" & txtmatn.Text.Trim.Replace("'", "''") & "',Company_ADD ='" & txtadd.Text.Trim.Replace("'", "''") & "' Where Code_Set = 1"
-        If RALVELIN_Data.Sql_Command(Me, Q, True, "", Nothing) Then
+        If ESH_Data.Sql_Command(Me, Q, True, "", Nothing) Then
             ' The logo is written only when a picture is set, so an empty picture leaves the
             ' stored logo as it was.
             If Z_Pic1.Image IsNot Nothing Then
@@ -57,7 +57,7 @@ L0:
         End If
         Return False
 L0:
-        RALVELIN_Error.Error_Box(Err, Me, "S_Data_" & Me.Text, True, "")
+        ESH_Error.Error_Box(Err, Me, "S_Data_" & Me.Text, True, "")
 
     End Function
     Private Sub TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtname.KeyPress, txtmatn.KeyPress

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frm_Splash
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -28,8 +28,8 @@ Partial Class frm_Splash
         Me.Timer3 = New System.Windows.Forms.Timer(Me.components)
         Me.cmdCancel = New System.Windows.Forms.Button()
         Me.cmdOK = New System.Windows.Forms.Button()
-        Me.TextBoxPassword = New RALVELIN.Tools.Textbox()
-        Me.TextBoxUsername = New RALVELIN.Tools.Textbox()
+        Me.TextBoxPassword = New ESH.Tools.Textbox()
+        Me.TextBoxUsername = New ESH.Tools.Textbox()
         Me.PasswordLabel = New System.Windows.Forms.Label()
         Me.UsernameLabel = New System.Windows.Forms.Label()
         Me.PnlUser = New System.Windows.Forms.Panel()
@@ -96,7 +96,7 @@ Partial Class frm_Splash
         Me.TextBoxPassword.Font = New System.Drawing.Font("Symbol", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(2, Byte))
         Me.TextBoxPassword.IS_NextFocus = True
         Me.TextBoxPassword.IS_No_Clear = False
-        Me.TextBoxPassword.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.All
+        Me.TextBoxPassword.IS_Number = ESH.Tools.Textbox.Noe_Text.All
         Me.TextBoxPassword.IS_Validate = False
         Me.TextBoxPassword.Location = New System.Drawing.Point(12, 55)
         Me.TextBoxPassword.Name = "TextBoxPassword"
@@ -110,7 +110,7 @@ Partial Class frm_Splash
         Me.TextBoxUsername.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
         Me.TextBoxUsername.IS_NextFocus = True
         Me.TextBoxUsername.IS_No_Clear = False
-        Me.TextBoxUsername.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.All
+        Me.TextBoxUsername.IS_Number = ESH.Tools.Textbox.Noe_Text.All
         Me.TextBoxUsername.IS_Validate = False
         Me.TextBoxUsername.Location = New System.Drawing.Point(12, 16)
         Me.TextBoxUsername.Name = "TextBoxUsername"
@@ -206,8 +206,8 @@ Partial Class frm_Splash
     Friend WithEvents Timer3 As System.Windows.Forms.Timer
     Friend WithEvents cmdCancel As System.Windows.Forms.Button
     Friend WithEvents cmdOK As System.Windows.Forms.Button
-    Friend WithEvents TextBoxPassword As RALVELIN.Tools.Textbox
-    Friend WithEvents TextBoxUsername As RALVELIN.Tools.Textbox
+    Friend WithEvents TextBoxPassword As ESH.Tools.Textbox
+    Friend WithEvents TextBoxUsername As ESH.Tools.Textbox
     Friend WithEvents PasswordLabel As System.Windows.Forms.Label
     Friend WithEvents UsernameLabel As System.Windows.Forms.Label
     Friend WithEvents PnlUser As System.Windows.Forms.Panel

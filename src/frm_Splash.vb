@@ -11,9 +11,9 @@ Public NotInheritable Class frm_Splash
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        AddHandler MdlsPoblic.RALVELIN_Public.User_Log_Event, AddressOf MdlUser.Amval_User_Log
+        AddHandler MdlsPoblic.ESH_Public.User_Log_Event, AddressOf MdlUser.Amval_User_Log
         ' These handlers are wired before any load step can raise these events.
-        AddHandler MdlsPoblic.RALVELIN_User.MSG_Box, AddressOf subMain.MSH_BOX
+        AddHandler MdlsPoblic.ESH_User.MSG_Box, AddressOf subMain.MSH_BOX
         Version.Text = My.Application.Info.Version.ToString
 
     End Sub
@@ -45,14 +45,14 @@ Public NotInheritable Class frm_Splash
                 Case 0
                     ' A failing check calls End, which stops the whole process at once without
                     ' closing forms.
-                    If RALVELIN_Data.Dir_Server = False Then End
+                    If ESH_Data.Dir_Server = False Then End
                     Text_Box = "در حال دریافت تنظیمات فایل"
                 Case 1
                     If Mdls_Amval.Mdl_Setting_File_Load() = False Then End
-                    Text_Box = UCase(RALVELIN_Data.db_ServerName) & " : در حال اتصال به سرور"
+                    Text_Box = UCase(ESH_Data.db_ServerName) & " : در حال اتصال به سرور"
 
                 Case 2
-                    If RALVELIN_Data.Database_Open(RALVELIN_Data.db_Name, RALVELIN_Data.db_Name, "\") = False Then End
+                    If ESH_Data.Database_Open(ESH_Data.db_Name, ESH_Data.db_Name, "\") = False Then End
                     Text_Box = "در حال اجرای بروزرسانی بانک اطلاعاتی"
                 Case 3
                     Mdls_Update.Mdl_Setting_Update_Master()
@@ -69,8 +69,8 @@ Public NotInheritable Class frm_Splash
                     Text_Box = "در حال بررسی پشتیبانگیری"
 
                 Case 6
-                    RALVELIN_Back = New RALVELIN.Data.BackUP(RALVELIN_Data.Con, RALVELIN_Data.IS_Server)
-                    Dim Set_New As New RALVELIN.Tools.Set_New(RALVELIN_Data, RALVELIN_Public, RALVELIN_Error, RALVELIN_User)
+                    ESH_Back = New ESH.Data.BackUP(ESH_Data.Con, ESH_Data.IS_Server)
+                    Dim Set_New As New ESH.Tools.Set_New(ESH_Data, ESH_Public, ESH_Error, ESH_User)
                     MDL_Back_UP_Setting()
                     Text_Box = "در حال بررسی دسترسی سریع"
                 Case 7
@@ -118,7 +118,7 @@ Public NotInheritable Class frm_Splash
             T.Interval = 10
             T.Enabled = True
         Catch ex As Exception
-            RALVELIN_Error.Error_Box(ex, frm_ST_Load, True)
+            ESH_Error.Error_Box(ex, frm_ST_Load, True)
             End
         End Try
     End Function
@@ -135,7 +135,7 @@ Public NotInheritable Class frm_Splash
             MdiMainForm.Show()
             Me.Close()
         Else
-            RALVELIN_Error.MDL_MsgBox("اطلاعات كاربري شما اشتباه است", RALVELIN.Error.RALVELIN_Error.Noe_Msgbox.Critical, "امنيت برنامه")
+            ESH_Error.MDL_MsgBox("اطلاعات كاربري شما اشتباه است", ESH.Error.ESH_Error.Noe_Msgbox.Critical, "امنيت برنامه")
             ErrTry += 1
             ' ErrTry is never reset, so this runs only on the third failure.
             If ErrTry = 3 Then Mdl_TryUser()
@@ -162,7 +162,7 @@ Public NotInheritable Class frm_Splash
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        RALVELIN_Lock.Logout()
+        ESH_Lock.Logout()
         End
     End Sub
 End Class

@@ -1,6 +1,6 @@
-Imports RALVELIN
+Imports ESH
 Partial Public Class frm_T_Bimar
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     ''' <summary>
     ''' Zero or below means a new record; any positive value is loaded as an existing record in
@@ -36,7 +36,7 @@ Partial Public Class frm_T_Bimar
         Else
             ' A new record gets its code from Max_Data on Code_M of T_Bimaran, and staff can still
             ' edit it.
-            Me.txtCode.Text = RALVELIN_Data.Max_Data(Me, "T_Bimaran", "Code_M", 1)
+            Me.txtCode.Text = ESH_Data.Max_Data(Me, "T_Bimaran", "Code_M", 1)
         End If
 
         txtCode.Focus()

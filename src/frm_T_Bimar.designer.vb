@@ -1,5 +1,5 @@
 Partial Class frm_T_Bimar
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -11,54 +11,54 @@ Partial Class frm_T_Bimar
         Me.Label2 = New System.Windows.Forms.Label()
         Me.ToltHelp = New System.Windows.Forms.ToolTip(Me.components)
         Me.CmdSave = New System.Windows.Forms.Button()
-        Me.txtName = New RALVELIN.Tools.Textbox()
+        Me.txtName = New ESH.Tools.Textbox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.txtCode = New RALVELIN.Tools.Textbox()
+        Me.txtCode = New ESH.Tools.Textbox()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.Z_C_Foriat = New RALVELIN.Tools.ComboBox()
+        Me.Z_C_Foriat = New ESH.Tools.ComboBox()
         Me.Label38 = New System.Windows.Forms.Label()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TP_1 = New System.Windows.Forms.TabPage()
         Me.Z_SL_VDializ = New Z_Select()
         Me.Label36 = New System.Windows.Forms.Label()
-        Me.txt_EN_Father = New RALVELIN.Tools.Textbox()
+        Me.txt_EN_Father = New ESH.Tools.Textbox()
         Me.Label35 = New System.Windows.Forms.Label()
-        Me.txt_EN_Name = New RALVELIN.Tools.Textbox()
-        Me.Z_ACC1 = New RALVELIN.Tools.Z_ACC()
+        Me.txt_EN_Name = New ESH.Tools.Textbox()
+        Me.Z_ACC1 = New ESH.Tools.Z_ACC()
         Me.Label11 = New System.Windows.Forms.Label()
-        Me.txtTelEm = New RALVELIN.Tools.Textbox()
+        Me.txtTelEm = New ESH.Tools.Textbox()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.Label23 = New System.Windows.Forms.Label()
-        Me.txtShenasname = New RALVELIN.Tools.Textbox()
+        Me.txtShenasname = New ESH.Tools.Textbox()
         Me.Label24 = New System.Windows.Forms.Label()
-        Me.txtMobile = New RALVELIN.Tools.Textbox()
-        Me.txtTavalod = New RALVELIN.Tools.Textbox()
+        Me.txtMobile = New ESH.Tools.Textbox()
+        Me.txtTavalod = New ESH.Tools.Textbox()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Label9 = New System.Windows.Forms.Label()
-        Me.txtFather = New RALVELIN.Tools.Textbox()
-        Me.txtTelJop = New RALVELIN.Tools.Textbox()
-        Me.txtTel = New RALVELIN.Tools.Textbox()
-        Me.Z_Pic1 = New RALVELIN.Tools.Z_Pic()
+        Me.txtFather = New ESH.Tools.Textbox()
+        Me.txtTelJop = New ESH.Tools.Textbox()
+        Me.txtTel = New ESH.Tools.Textbox()
+        Me.Z_Pic1 = New ESH.Tools.Z_Pic()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.txtMatn = New RALVELIN.Tools.Textbox()
+        Me.txtMatn = New ESH.Tools.Textbox()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.Z_D_Tavalod = New Z_Date()
-        Me.txtCodeMeli = New RALVELIN.Tools.Textbox()
+        Me.txtCodeMeli = New ESH.Tools.Textbox()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.TP_Madad = New System.Windows.Forms.TabPage()
-        Me.Z_C_Am = New RALVELIN.Tools.ComboBox()
+        Me.Z_C_Am = New ESH.Tools.ComboBox()
         Me.Label18 = New System.Windows.Forms.Label()
         Me.Label14 = New System.Windows.Forms.Label()
-        Me.txtADD_Jop = New RALVELIN.Tools.Textbox()
+        Me.txtADD_Jop = New ESH.Tools.Textbox()
         Me.Label12 = New System.Windows.Forms.Label()
-        Me.txtADD = New RALVELIN.Tools.Textbox()
+        Me.txtADD = New ESH.Tools.Textbox()
         Me.Label7 = New System.Windows.Forms.Label()
-        Me.txtAele = New RALVELIN.Tools.Textbox()
+        Me.txtAele = New ESH.Tools.Textbox()
         Me.Label20 = New System.Windows.Forms.Label()
-        Me.txtMatn_Madad = New RALVELIN.Tools.Textbox()
+        Me.txtMatn_Madad = New ESH.Tools.Textbox()
         Me.Label19 = New System.Windows.Forms.Label()
-        Me.txtBime = New RALVELIN.Tools.Textbox()
+        Me.txtBime = New ESH.Tools.Textbox()
         Me.Z_SL_Tahsilat_H = New Z_Select()
         Me.Z_SL_Jop_H = New Z_Select()
         Me.Z_SL_Jop_P = New Z_Select()
@@ -71,20 +71,20 @@ Partial Class frm_T_Bimar
         Me.Z_SL_Tahsilat = New Z_Select()
         Me.TP_Pezeshk = New System.Windows.Forms.TabPage()
         Me.Label37 = New System.Windows.Forms.Label()
-        Me.Z_List_Sabeghe = New RALVELIN.Tools.Z_List()
-        Me.Z_List_Daro = New RALVELIN.Tools.Z_List()
+        Me.Z_List_Sabeghe = New ESH.Tools.Z_List()
+        Me.Z_List_Daro = New ESH.Tools.Z_List()
         Me.Label33 = New System.Windows.Forms.Label()
-        Me.Z_C_Erhash = New RALVELIN.Tools.ComboBox()
-        Me.CHB_HIV = New RALVELIN.Tools.Checkbox()
+        Me.Z_C_Erhash = New ESH.Tools.ComboBox()
+        Me.CHB_HIV = New ESH.Tools.Checkbox()
         Me.Label32 = New System.Windows.Forms.Label()
-        Me.txtNumDializ = New RALVELIN.Tools.Textbox()
+        Me.txtNumDializ = New ESH.Tools.Textbox()
         Me.Label31 = New System.Windows.Forms.Label()
         Me.Label17 = New System.Windows.Forms.Label()
-        Me.txtMatnPezeshk = New RALVELIN.Tools.Textbox()
+        Me.txtMatnPezeshk = New ESH.Tools.Textbox()
         Me.Label16 = New System.Windows.Forms.Label()
-        Me.txtOther = New RALVELIN.Tools.Textbox()
+        Me.txtOther = New ESH.Tools.Textbox()
         Me.Label15 = New System.Windows.Forms.Label()
-        Me.Z_C_Blod = New RALVELIN.Tools.ComboBox()
+        Me.Z_C_Blod = New ESH.Tools.ComboBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Z_SL_Hepatit = New Z_Select()
         Me.Z_Hosbital = New Z_SH()
@@ -100,22 +100,22 @@ Partial Class frm_T_Bimar
         Me.TP_Kheyrie = New System.Windows.Forms.TabPage()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.Label30 = New System.Windows.Forms.Label()
-        Me.txtMatn_Enteghal = New RALVELIN.Tools.Textbox()
+        Me.txtMatn_Enteghal = New ESH.Tools.Textbox()
         Me.Label27 = New System.Windows.Forms.Label()
         Me.Radi_Ente = New System.Windows.Forms.RadioButton()
         Me.Radio_Fote = New System.Windows.Forms.RadioButton()
         Me.Radio_Zende = New System.Windows.Forms.RadioButton()
         Me.GRP_Fot = New System.Windows.Forms.GroupBox()
         Me.Label29 = New System.Windows.Forms.Label()
-        Me.txtMatn_Fote = New RALVELIN.Tools.Textbox()
+        Me.txtMatn_Fote = New ESH.Tools.Textbox()
         Me.Z_SL_Fote = New Z_Select()
         Me.Label28 = New System.Windows.Forms.Label()
         Me.Z_D_Fote = New Z_Date()
         Me.Z_D_Entaghal = New Z_Date()
-        Me.Z_Price_M = New RALVELIN.Tools.Z_Price()
+        Me.Z_Price_M = New ESH.Tools.Z_Price()
         Me.Label26 = New System.Windows.Forms.Label()
         Me.Label25 = New System.Windows.Forms.Label()
-        Me.txtHesab = New RALVELIN.Tools.Textbox()
+        Me.txtHesab = New ESH.Tools.Textbox()
         Me.Z_SL_Bank = New Z_Select()
         Me.Z_SL_Prdakht = New Z_Select()
         Me.Z_SL_Vaziat = New Z_Select()
@@ -125,8 +125,8 @@ Partial Class frm_T_Bimar
         Me.TMI_Edit = New System.Windows.Forms.ToolStripMenuItem()
         Me.TMI_Delet = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label21 = New System.Windows.Forms.Label()
-        Me.txtFame = New RALVELIN.Tools.Textbox()
-        Me.Z_C_Jens = New RALVELIN.Tools.ComboBox()
+        Me.txtFame = New ESH.Tools.Textbox()
+        Me.Z_C_Jens = New ESH.Tools.ComboBox()
         Me.Label34 = New System.Windows.Forms.Label()
         Me.Z_SL_City = New Z_Select()
         Me.Z_SL_Meliat = New Z_Select()
@@ -189,7 +189,7 @@ Partial Class frm_T_Bimar
         'txtName
         '
         Me.txtName.IS_NextFocus = True
-        Me.txtName.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtName.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtName.IS_Validate = True
         Me.txtName.Location = New System.Drawing.Point(538, 23)
         Me.txtName.MaxLength = 50
@@ -212,7 +212,7 @@ Partial Class frm_T_Bimar
         '
         Me.txtCode.BackColor = System.Drawing.Color.White
         Me.txtCode.IS_NextFocus = True
-        Me.txtCode.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Numric
+        Me.txtCode.IS_Number = ESH.Tools.Textbox.Noe_Text.Numric
         Me.txtCode.IS_Validate = True
         Me.txtCode.Location = New System.Drawing.Point(707, 23)
         Me.txtCode.MaxLength = 7
@@ -335,7 +335,7 @@ Partial Class frm_T_Bimar
         'txt_EN_Father
         '
         Me.txt_EN_Father.IS_NextFocus = True
-        Me.txt_EN_Father.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txt_EN_Father.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txt_EN_Father.IS_Validate = False
         Me.txt_EN_Father.Location = New System.Drawing.Point(211, 270)
         Me.txt_EN_Father.MaxLength = 50
@@ -356,7 +356,7 @@ Partial Class frm_T_Bimar
         'txt_EN_Name
         '
         Me.txt_EN_Name.IS_NextFocus = True
-        Me.txt_EN_Name.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txt_EN_Name.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txt_EN_Name.IS_Validate = True
         Me.txt_EN_Name.Location = New System.Drawing.Point(540, 270)
         Me.txt_EN_Name.MaxLength = 50
@@ -389,7 +389,7 @@ Partial Class frm_T_Bimar
         'txtTelEm
         '
         Me.txtTelEm.IS_NextFocus = True
-        Me.txtTelEm.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Numric
+        Me.txtTelEm.IS_Number = ESH.Tools.Textbox.Noe_Text.Numric
         Me.txtTelEm.IS_Validate = False
         Me.txtTelEm.Location = New System.Drawing.Point(364, 123)
         Me.txtTelEm.MaxLength = 11
@@ -420,7 +420,7 @@ Partial Class frm_T_Bimar
         'txtShenasname
         '
         Me.txtShenasname.IS_NextFocus = True
-        Me.txtShenasname.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtShenasname.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtShenasname.IS_Validate = False
         Me.txtShenasname.Location = New System.Drawing.Point(200, 18)
         Me.txtShenasname.MaxLength = 15
@@ -441,7 +441,7 @@ Partial Class frm_T_Bimar
         'txtMobile
         '
         Me.txtMobile.IS_NextFocus = True
-        Me.txtMobile.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Numric
+        Me.txtMobile.IS_Number = ESH.Tools.Textbox.Noe_Text.Numric
         Me.txtMobile.IS_Validate = False
         Me.txtMobile.Location = New System.Drawing.Point(620, 124)
         Me.txtMobile.MaxLength = 11
@@ -452,7 +452,7 @@ Partial Class frm_T_Bimar
         'txtTavalod
         '
         Me.txtTavalod.IS_NextFocus = False
-        Me.txtTavalod.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtTavalod.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtTavalod.IS_Validate = False
         Me.txtTavalod.Location = New System.Drawing.Point(6, 21)
         Me.txtTavalod.MaxLength = 30
@@ -483,7 +483,7 @@ Partial Class frm_T_Bimar
         'txtFather
         '
         Me.txtFather.IS_NextFocus = True
-        Me.txtFather.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtFather.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtFather.IS_Validate = False
         Me.txtFather.Location = New System.Drawing.Point(403, 21)
         Me.txtFather.MaxLength = 50
@@ -494,7 +494,7 @@ Partial Class frm_T_Bimar
         'txtTelJop
         '
         Me.txtTelJop.IS_NextFocus = True
-        Me.txtTelJop.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Numric
+        Me.txtTelJop.IS_Number = ESH.Tools.Textbox.Noe_Text.Numric
         Me.txtTelJop.IS_Validate = False
         Me.txtTelJop.Location = New System.Drawing.Point(138, 71)
         Me.txtTelJop.MaxLength = 11
@@ -505,7 +505,7 @@ Partial Class frm_T_Bimar
         'txtTel
         '
         Me.txtTel.IS_NextFocus = True
-        Me.txtTel.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Numric
+        Me.txtTel.IS_Number = ESH.Tools.Textbox.Noe_Text.Numric
         Me.txtTel.IS_Validate = False
         Me.txtTel.Location = New System.Drawing.Point(403, 71)
         Me.txtTel.MaxLength = 11
@@ -549,7 +549,7 @@ Partial Class frm_T_Bimar
         'txtMatn
         '
         Me.txtMatn.IS_NextFocus = True
-        Me.txtMatn.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtMatn.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtMatn.IS_Validate = False
         Me.txtMatn.Location = New System.Drawing.Point(211, 175)
         Me.txtMatn.MaxLength = 1000
@@ -584,7 +584,7 @@ Partial Class frm_T_Bimar
         '
         Me.txtCodeMeli.BackColor = System.Drawing.Color.White
         Me.txtCodeMeli.IS_NextFocus = True
-        Me.txtCodeMeli.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Mixed
+        Me.txtCodeMeli.IS_Number = ESH.Tools.Textbox.Noe_Text.Mixed
         Me.txtCodeMeli.IS_Validate = False
         Me.txtCodeMeli.Location = New System.Drawing.Point(620, 21)
         Me.txtCodeMeli.MaxLength = 12
@@ -668,7 +668,7 @@ Partial Class frm_T_Bimar
         'txtADD_Jop
         '
         Me.txtADD_Jop.IS_NextFocus = True
-        Me.txtADD_Jop.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtADD_Jop.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtADD_Jop.IS_Validate = False
         Me.txtADD_Jop.Location = New System.Drawing.Point(10, 225)
         Me.txtADD_Jop.MaxLength = 100
@@ -689,7 +689,7 @@ Partial Class frm_T_Bimar
         'txtADD
         '
         Me.txtADD.IS_NextFocus = True
-        Me.txtADD.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtADD.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtADD.IS_Validate = False
         Me.txtADD.Location = New System.Drawing.Point(439, 225)
         Me.txtADD.MaxLength = 100
@@ -711,7 +711,7 @@ Partial Class frm_T_Bimar
         '
         Me.txtAele.BackColor = System.Drawing.Color.White
         Me.txtAele.IS_NextFocus = True
-        Me.txtAele.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtAele.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtAele.IS_Validate = False
         Me.txtAele.Location = New System.Drawing.Point(141, 72)
         Me.txtAele.MaxLength = 2
@@ -732,7 +732,7 @@ Partial Class frm_T_Bimar
         'txtMatn_Madad
         '
         Me.txtMatn_Madad.IS_NextFocus = False
-        Me.txtMatn_Madad.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtMatn_Madad.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtMatn_Madad.IS_Validate = False
         Me.txtMatn_Madad.Location = New System.Drawing.Point(10, 276)
         Me.txtMatn_Madad.MaxLength = 1000
@@ -756,7 +756,7 @@ Partial Class frm_T_Bimar
         '
         Me.txtBime.BackColor = System.Drawing.Color.White
         Me.txtBime.IS_NextFocus = True
-        Me.txtBime.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Numric
+        Me.txtBime.IS_Number = ESH.Tools.Textbox.Noe_Text.Numric
         Me.txtBime.IS_Validate = False
         Me.txtBime.Location = New System.Drawing.Point(294, 123)
         Me.txtBime.MaxLength = 15
@@ -1045,7 +1045,7 @@ Partial Class frm_T_Bimar
         '
         Me.txtNumDializ.BackColor = System.Drawing.Color.White
         Me.txtNumDializ.IS_NextFocus = True
-        Me.txtNumDializ.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Numric
+        Me.txtNumDializ.IS_Number = ESH.Tools.Textbox.Noe_Text.Numric
         Me.txtNumDializ.IS_Validate = False
         Me.txtNumDializ.Location = New System.Drawing.Point(294, 62)
         Me.txtNumDializ.MaxLength = 1
@@ -1077,7 +1077,7 @@ Partial Class frm_T_Bimar
         'txtMatnPezeshk
         '
         Me.txtMatnPezeshk.IS_NextFocus = True
-        Me.txtMatnPezeshk.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtMatnPezeshk.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtMatnPezeshk.IS_Validate = False
         Me.txtMatnPezeshk.Location = New System.Drawing.Point(8, 270)
         Me.txtMatnPezeshk.MaxLength = 100
@@ -1099,7 +1099,7 @@ Partial Class frm_T_Bimar
         'txtOther
         '
         Me.txtOther.IS_NextFocus = True
-        Me.txtOther.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtOther.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtOther.IS_Validate = False
         Me.txtOther.Location = New System.Drawing.Point(82, 186)
         Me.txtOther.MaxLength = 50
@@ -1360,7 +1360,7 @@ Partial Class frm_T_Bimar
         'txtMatn_Enteghal
         '
         Me.txtMatn_Enteghal.IS_NextFocus = False
-        Me.txtMatn_Enteghal.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtMatn_Enteghal.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtMatn_Enteghal.IS_Validate = False
         Me.txtMatn_Enteghal.Location = New System.Drawing.Point(9, 63)
         Me.txtMatn_Enteghal.MaxLength = 50
@@ -1437,7 +1437,7 @@ Partial Class frm_T_Bimar
         'txtMatn_Fote
         '
         Me.txtMatn_Fote.IS_NextFocus = False
-        Me.txtMatn_Fote.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtMatn_Fote.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtMatn_Fote.IS_Validate = False
         Me.txtMatn_Fote.Location = New System.Drawing.Point(6, 72)
         Me.txtMatn_Fote.MaxLength = 100
@@ -1534,7 +1534,7 @@ Partial Class frm_T_Bimar
         '
         Me.txtHesab.BackColor = System.Drawing.Color.White
         Me.txtHesab.IS_NextFocus = True
-        Me.txtHesab.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtHesab.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtHesab.IS_Validate = False
         Me.txtHesab.Location = New System.Drawing.Point(285, 77)
         Me.txtHesab.MaxLength = 15
@@ -1640,7 +1640,7 @@ Partial Class frm_T_Bimar
         '
         Me.txtFame.BackColor = System.Drawing.Color.White
         Me.txtFame.IS_NextFocus = True
-        Me.txtFame.IS_Number = RALVELIN.Tools.Textbox.Noe_Text.Text
+        Me.txtFame.IS_Number = ESH.Tools.Textbox.Noe_Text.Text
         Me.txtFame.IS_Validate = True
         Me.txtFame.Location = New System.Drawing.Point(259, 23)
         Me.txtFame.MaxLength = 50

@@ -1,5 +1,5 @@
 Partial Public Class frm_T_Ehda
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     Public Sub New(ByVal TableCode As Long)
         ' New forms start outside edit mode whatever TableCode is passed.
@@ -44,7 +44,7 @@ Partial Public Class frm_T_Ehda
             L_data()
         Else
             ' A new record is offered the next free Code_EH value from T_Ehda.
-            txtCode.Text = RALVELIN_Data.Max_Data(Me, "T_Ehda", "Code_EH", 1)
+            txtCode.Text = ESH_Data.Max_Data(Me, "T_Ehda", "Code_EH", 1)
         End If
         GRP_Show()
         txtCode.Focus()

@@ -1,5 +1,5 @@
 Partial Public Class frm_T_Ehda
-    Inherits RALVELIN.Tools.Form
+    Inherits ESH.Tools.Form
 
     ''' <summary>
     ''' Keeps the disease field usable only while the checkbox is ticked.

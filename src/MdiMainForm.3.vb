@@ -3,7 +3,7 @@ Imports ESH.Data
 Partial Public Class MdiMainForm
     Inherits ESH.Tools.Form
 
-    Private Sub خروجToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub خروجToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles خروجToolStripMenuItem1.Click
         ' Closing this way still raises FormClosing, so the exit question is asked here too.
         Me.Close()
     End Sub

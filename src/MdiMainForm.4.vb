@@ -75,7 +75,7 @@ Partial Public Class MdiMainForm
     Private Sub Mt_G_C_Report_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mt_G_C_Report.Click
         MDL_Form_Load(Me, New frm_G_Bimar, True, True)
     End Sub
-    Private Sub Z_Chat1_Recive_Chat(ByVal Sender As System.Object, ByVal MSG As ESH.Chat.MessageEventArgs)
+    Private Sub Z_Chat1_Recive_Chat(ByVal Sender As System.Object, ByVal MSG As ESH.Chat.MessageEventArgs) Handles Z_Chat1.Recive_Chat
         If Z_Chat1.Mini_Hide Then
 
         End If
@@ -190,6 +190,11 @@ Partial Public Class MdiMainForm
         End Select
     End Sub
    
+    ' The report of sent SMS that frm_SMS_G_Send hands back goes to the report viewer.
+    Private Sub SMS_Send_Report(ByVal Sender As Object, ByVal DS As DataSet, ByVal Caption As String)
+        Mdl_Reprot_Load(Sender, DS, "SMS_Send", Caption)
+    End Sub
+
     ''' <summary>
     ''' This is meant for a one-shot timer. It connects Z_SMS1 once, then disables and disposes the
     ''' sender so it cannot fire again. The sender is late-bound and must expose Enabled and

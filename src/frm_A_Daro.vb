@@ -21,7 +21,7 @@ Public Class frm_A_Daro
                 Me.Z_Bimar.Noe_Form = Z_SH.Noe_SMA.T_Bimar
                 Me.Z_Bimar.Caption = "بیمار"
                 Me.Text = "ثبت حواله دارو به بیماران"
-            Case Z_SH.Noe_SMA.A_Naghd_Ehda
+            Case Z_SH.Noe_SMA.A_Daro_Ehda
                 Me.Z_Bimar.Noe_Form = Z_SH.Noe_SMA.T_Ehda
                 Me.Z_Bimar.Caption = "اهداءکننده"
                 Me.Text = "ثبت حواله دارو به اهداءکنندگان"

@@ -16,7 +16,7 @@ Public Class frm_C_Moshavere
                 Me.Z_Bimar.Noe_Form = Z_SH.Noe_SMA.T_Bimar
                 Me.Z_Bimar.Caption = "بیماران"
                 Me.Text = "ثبت مشاوره و معاینات بیماران"
-            Case Z_SH.Noe_SMA.A_Naghd_Ehda
+            Case Z_SH.Noe_SMA.C_Moshavere_Ehda
                 Me.Z_Bimar.Noe_Form = Z_SH.Noe_SMA.T_Ehda
                 Me.Z_Bimar.Caption = "اهداءکنندگان"
                 Me.Text = "ثبت مشاوره و معاینات اهداءکنندگان"

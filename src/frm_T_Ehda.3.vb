@@ -200,4 +200,114 @@ Line_Error:
         ' on differently titled windows reports separately.
         ESH_Error.Error_Box(Err, Me, "L_Data_" & Me.Text, True, "")
     End Sub
+
+    ''' <summary>
+    ''' Inserts (new record) or updates (EditMode; the code itself may change) the T_Ehda row with the
+    ''' columns L_data reads, then stores the photo. Returns True only when the row is saved.
+    ''' </summary>
+    Private Function S_Data() As Boolean
+        If (Not EditMode OrElse Val(txtCode.Text) <> TableCode) AndAlso ESH_Data.New_Find_Code(Me, txtCode, "T_Ehda", "Code_EH") Then Return False
+        Dim Cmd As New SqlClient.SqlCommand("", ESH_Data.Con)
+        ' Each parameter is named after its column; the column lists below are built from them.
+        With Cmd.Parameters
+            .Add("@Code_EH", SqlDbType.Int).Value = Val(txtCode.Text)
+            .Add("@Name_EH", SqlDbType.VarChar).Value = txtName.Text.Trim
+            .Add("@Fame_EH", SqlDbType.VarChar).Value = txtFame.Text.Trim
+            .Add("@Date_EH", SqlDbType.VarChar).Value = Z_D_Ehda.Text
+            .Add("@Jensiat", SqlDbType.TinyInt).Value = Z_C_Jens.SelectedIndex
+            .Add("@Code_SL_Meliat", SqlDbType.Int).Value = Z_SL_Meliat.ID
+            .Add("@Code_SL_City", SqlDbType.Int).Value = Z_SL_City.ID
+            .Add("@Code_Meli", SqlDbType.VarChar).Value = txtCode_Meli.Text.Trim
+            .Add("@Name_Father", SqlDbType.VarChar).Value = txtFather.Text.Trim
+            .Add("@Code_Shenasname", SqlDbType.VarChar).Value = txtShenasname.Text.Trim
+            .Add("@Mohal_Tavalod", SqlDbType.VarChar).Value = txtTavalod.Text.Trim
+            .Add("@Date_Tavalod", SqlDbType.VarChar).Value = Z_D_Tavalod.Text
+            .Add("@Tel_Home", SqlDbType.VarChar).Value = txtTelHome.Text.Trim
+            .Add("@Tel_Jop", SqlDbType.VarChar).Value = txtTelJop.Text.Trim
+            .Add("@Tel_Em", SqlDbType.VarChar).Value = txtTel_Em.Text.Trim
+            .Add("@Mobile", SqlDbType.VarChar).Value = txtMobile.Text.Trim
+            .Add("@ADD_Home", SqlDbType.VarChar).Value = txtADD.Text.Trim
+            .Add("@Matn", SqlDbType.VarChar).Value = txtMatn.Text.Trim
+            .Add("@Code_SL_Poshesh", SqlDbType.Int).Value = Z_SL_Poshesh.ID
+            .Add("@Code_SL_Jop", SqlDbType.Int).Value = Z_SL_Jop.ID
+            .Add("@Code_SL_Tahsilat", SqlDbType.Int).Value = Z_SL_Tahsilat.ID
+            .Add("@Code_SL_Tahol", SqlDbType.Int).Value = Z_SL_Tahol.ID
+            .Add("@Code_SL_Nesbat", SqlDbType.Int).Value = Z_SL_Nesbat.ID
+            .Add("@Code_SL_Rezayat", SqlDbType.Int).Value = Z_SL_Rezayat.ID
+            .Add("@Code_SL_Bime", SqlDbType.Int).Value = Z_SL_Bime.ID
+            .Add("@Code_Bime", SqlDbType.VarChar).Value = txtBime.Text.Trim
+            .Add("@Code_SL_BimeTakmili", SqlDbType.Int).Value = Z_SL_Bime_Takmili.ID
+            .Add("@Code_Hesab", SqlDbType.VarChar).Value = txtHesab.Text.Trim
+            .Add("@Code_SL_Bank", SqlDbType.Int).Value = Z_SL_Bank.ID
+            .Add("@Code_SL_Elat_Ehda", SqlDbType.Int).Value = Z_SL_Elat.ID
+            .Add("@Code_Dr", SqlDbType.Int).Value = Val(Z_Doctor.ID)
+            .Add("@Matn_Madad", SqlDbType.VarChar).Value = txtMatn_Madad.Text.Trim
+            .Add("@GR_Blode", SqlDbType.VarChar).Value = Z_C_Blod.Text
+            .Add("@GR_Erhash", SqlDbType.VarChar).Value = Z_C_Erhash.Text
+            .Add("@Vazn", SqlDbType.Int).Value = Val(txtVazn.Text)
+            .Add("@Ghad", SqlDbType.Int).Value = Val(txtGhad.Text)
+            .Add("@Natije", SqlDbType.TinyInt).Value = Z_C_Natije.SelectedIndex
+            .Add("@IS_Etiad", SqlDbType.Bit).Value = CHB_Etiad.Checked
+            .Add("@Etiad_Modat", SqlDbType.VarChar).Value = txtEtiad.Text.Trim
+            .Add("@Code_SL_Etiad", SqlDbType.Int).Value = Z_SL_Etiad.ID
+            .Add("@IS_Sigar", SqlDbType.Bit).Value = CHB_Sigar.Checked
+            .Add("@Sigar_Modat", SqlDbType.VarChar).Value = txtSigar.Text.Trim
+            .Add("@IS_HTN", SqlDbType.Bit).Value = CHB_HTN.Checked
+            .Add("@HTN_Modat", SqlDbType.VarChar).Value = txtHTN.Text.Trim
+            .Add("@IS_DM", SqlDbType.Bit).Value = CHB_DM.Checked
+            .Add("@IS_IDDM", SqlDbType.Bit).Value = CHB_DM_IDDM.Checked
+            .Add("@IS_NIDDM", SqlDbType.Bit).Value = CHB_DM_NIDDM.Checked
+            .Add("@DM_Modat", SqlDbType.VarChar).Value = txtDM.Text.Trim
+            .Add("@IS_Bimari", SqlDbType.Bit).Value = CHB_Other.Checked
+            .Add("@Sharh_Bimari", SqlDbType.VarChar).Value = txtOther.Text.Trim
+            .Add("@IS_Ghabl", SqlDbType.Bit).Value = CHB_Ghabl.Checked
+            .Add("@Sharh_Ghabl", SqlDbType.VarChar).Value = txtGhabl.Text.Trim
+            .Add("@IS_Bastari", SqlDbType.Bit).Value = CHB_Bastari.Checked
+            .Add("@Sharh_Bastari", SqlDbType.VarChar).Value = txtBastari.Text.Trim
+            .Add("@IS_Jarahi", SqlDbType.Bit).Value = CHB_Jarahi.Checked
+            .Add("@Sharh_Jarahi", SqlDbType.VarChar).Value = txtJarahi.Text.Trim
+            .Add("@IS_Sang", SqlDbType.Bit).Value = CHB_Sang.Checked
+            .Add("@Sharh_Sang", SqlDbType.VarChar).Value = txtSang.Text.Trim
+            .Add("@IS_UTI", SqlDbType.Bit).Value = CHB_UTI.Checked
+            .Add("@Sharh_UTI", SqlDbType.VarChar).Value = txtUTI.Text.Trim
+            .Add("@IS_Daro", SqlDbType.Bit).Value = CHB_Daro.Checked
+            .Add("@Sharh_Daro", SqlDbType.VarChar).Value = txtDaro.Text.Trim
+            .Add("@IS_Zayeman", SqlDbType.Bit).Value = CHB_Zayeman.Checked
+            .Add("@Date_Zayeman", SqlDbType.VarChar).Value = Z_D_Zayeman.Text
+            .Add("@IS_KH_Kidey", SqlDbType.Bit).Value = CHB_KH_Kid.Checked
+            .Add("@Sharh_KH_Kidney", SqlDbType.VarChar).Value = txt_KH_Kid.Text.Trim
+            .Add("@IS_KH_Ers", SqlDbType.Bit).Value = CHB_KH_Ers.Checked
+            .Add("@Sharh_KH_Ers", SqlDbType.VarChar).Value = txt_KH_Ers.Text.Trim
+            .Add("@IS_KH_Other", SqlDbType.Bit).Value = CHB_KH_Other.Checked
+            .Add("@Sharh_KH_Other", SqlDbType.VarChar).Value = txt_KH_Other.Text.Trim
+            .Add("@Sharh_Pezesk", SqlDbType.VarChar).Value = txtMatn_P.Text.Trim
+            ' No linked patient is stored as NULL.
+            .Add("@Code_M", SqlDbType.Int).Value = IIf(CHB_Bimar.Checked AndAlso Val(Z_Bimar.ID) > 0, Val(Z_Bimar.ID), DBNull.Value)
+            ' L_data does not read BGN: a new donor starts active (1) and an edit keeps the stored value.
+            If Not EditMode Then .Add("@BGN", SqlDbType.TinyInt).Value = 1
+            .Add("@Code_User", SqlDbType.Int).Value = ESH_User.z_User.Code_User
+            .Add("@Date_Update", SqlDbType.DateTime).Value = Now
+            .Add("@Save_Setting", SqlDbType.VarChar).Value = Mdls_Amval.Save_Setting
+        End With
+        Dim Cols As String() = (From P As SqlClient.SqlParameter In Cmd.Parameters Select P.ParameterName.Substring(1)).ToArray
+        If EditMode Then
+            Cmd.CommandText = "UPDATE T_Ehda SET " & String.Join(",", (From C In Cols Select C & "=@" & C).ToArray) & " WHERE Code_EH = @STID"
+            Cmd.Parameters.Add("@STID", SqlDbType.Int).Value = TableCode
+        Else
+            Cmd.CommandText = "INSERT INTO T_Ehda (" & String.Join(",", Cols) & ") VALUES (@" & String.Join(",@", Cols) & ")"
+        End If
+        If Not ESH_Data._Save_Command(Me, Cmd) Then Return False
+        MDL_SaveImage(Me, CInt(Val(txtCode.Text)), Z_Pic1.Image, "T_Ehda", "Code_EH", "Pic")
+        Return True
+    End Function
+
+    ''' <summary>Checks the national code and warns when another donor already has it.</summary>
+    Private Sub txtCode_Meli_Z_Keylost(ByVal Sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCode_Meli.Z_Keylost
+        txtCode_Meli.CheckCode_Meli()
+        If txtCode_Meli.Text.Trim <> "" Then
+            Dim dt As DataTable = Z_Select.Get_Table(Me, "Select Code_EH,Name_EH + ' ' + Fame_EH From T_Ehda Where Code_Meli = @p0 AND Code_EH <> @p1", txtCode_Meli.Text.Trim, TableCode)
+            If dt.Rows.Count > 0 Then ESH_Error.MDL_MsgBox("این کد ملی قبلا برای اهداءکننده " & dt.Rows(0)(0) & " - " & dt.Rows(0)(1) & " ثبت شده است", ESH.Error.ESH_Error.Noe_Msgbox.MSG_W, Me.Text)
+        End If
+        txtFather.Focus()
+    End Sub
 End Class

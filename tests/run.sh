@@ -1,19 +1,21 @@
 #!/bin/bash
 # Builds the program, its stand-ins and the tests, starts what the tests need, runs them, stops it.
+# PORT (default 1433) and OUT (default build/tests) let two runs share a machine.
 set -e
 cd "$(dirname "$0")/.."
 ROOT=$PWD
-dotnet build -c Release tests/AltaVia.Tests/AltaVia.Tests.vbproj -o build/tests
-if [ -f stubs/SqlServer/SqlServer.vbproj ]; then
-  dotnet build -c Release stubs/SqlServer/SqlServer.vbproj
-  DATA=$(mktemp -d)
-  dotnet stubs/SqlServer/bin/Release/net10.0/SqlServer.dll --data "$DATA" --port 1433 \
-    --db AltaVia="$ROOT/db/AltaVia.sql" --db Atachment="$ROOT/db/Atachment.sql" > "$DATA/server.log" 2>&1 &
-  SERVER=$!
-  trap 'kill $SERVER 2>/dev/null || true' EXIT
-  for i in $(seq 1 100); do grep -q "listening" "$DATA/server.log" && break; sleep 0.2; done
-fi
-# The runner sits beside the program, so the program's folder (Setting, Error) is build/tests.
-cp -r ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/. build/tests/
-cd build/tests
-MONO_IOMAP=all xvfb-run -a mono xunit.console.exe AltaVia.Tests.dll -noappdomain -parallel none
+PORT=${PORT:-1433}
+OUT=${OUT:-$ROOT/build/tests}
+dotnet build -c Release tests/AltaVia.Tests/AltaVia.Tests.vbproj -o "$OUT"
+sed -i "s/^Port=.*/Port=$PORT/" "$OUT/Setting/Setting.ini"
+dotnet build -c Release stubs/SqlServer/SqlServer.vbproj
+DATA=$(mktemp -d)
+dotnet stubs/SqlServer/bin/Release/net10.0/SqlServer.dll --data "$DATA" --port "$PORT" \
+  --db AltaVia="$ROOT/db/AltaVia.sql" --db Atachment="$ROOT/db/Atachment.sql" > "$DATA/server.log" 2>&1 &
+SERVER=$!
+trap 'kill $SERVER 2>/dev/null || true' EXIT
+for i in $(seq 1 100); do grep -q "listening" "$DATA/server.log" && break; sleep 0.2; done
+# The runner sits beside the program, so the program's folder (Setting, Error) is $OUT.
+cp -r ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/. "$OUT/"
+cd "$OUT"
+MONO_IOMAP=all xvfb-run -a mono xunit.console.exe AltaVia.Tests.dll -noappdomain -parallel none "$@"

@@ -99,11 +99,41 @@ Namespace ESH.Tools
                     End Using
                     e.HasMorePages = Index < Lines.Count
                 End Sub
-            Using Dlg As New PrintPreviewDialog With {.Document = Doc, .Text = If(Report_Caption = "", Rpt_Name, Report_Caption), .WindowState = FormWindowState.Maximized}
-                Dlg.ShowDialog(MeForm)
-            End Using
+            Preview(MeForm, Doc, If(Report_Caption = "", Rpt_Name, Report_Caption))
             Return True
         End Function
+
+        ' The preview: the document's pages drawn on A4 pictures one under the other, with a print button
+        ' for the installed printer (Mono's own preview needs one even to show the pages).
+        Private Shared Sub Preview(ByVal MeForm As Form, ByVal Doc As PrintDocument, ByVal Caption As String)
+            Dim Frm As New System.Windows.Forms.Form With {.Text = Caption, .Size = New Size(880, 700), .StartPosition = FormStartPosition.CenterParent}
+            Dim Pnl As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
+            Dim Bounds As New Rectangle(0, 0, 827, 1169)
+            Do
+                Dim Bmp As New Bitmap(Bounds.Width, Bounds.Height)
+                Dim E As PrintPageEventArgs
+                Using G As Graphics = Graphics.FromImage(Bmp)
+                    G.Clear(Color.White)
+                    E = New PrintPageEventArgs(G, New Rectangle(60, 60, 707, 1029), Bounds, Nothing)
+                    Doc.GetType.GetMethod("OnPrintPage", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Doc, {E})
+                End Using
+                Pnl.Controls.Add(New PictureBox With {.Image = Bmp, .Size = Bmp.Size, .Name = "Page" & Pnl.Controls.Count + 1})
+                If Not E.HasMorePages Then Exit Do
+            Loop
+            Dim Cmd As New Button With {.Text = "چاپ", .Dock = DockStyle.Top}
+            AddHandler Cmd.Click, Sub()
+                                      Try
+                                          If PrinterSettings.InstalledPrinters.Count = 0 Then Throw New InvalidPrinterException(Doc.PrinterSettings)
+                                          Doc.Print()
+                                      Catch ex As Exception
+                                          Set_New.xError.Error_Box(ex, Frm)
+                                      End Try
+                                  End Sub
+            Frm.Controls.Add(Pnl)
+            Frm.Controls.Add(Cmd)
+            Frm.ShowDialog(MeForm)
+            Frm.Dispose()
+        End Sub
 
         ''' <summary>
         ''' Shows a bar chart of the view Chart_View (columns Price, Date_Chart, then grouping columns): per

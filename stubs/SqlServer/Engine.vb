@@ -46,7 +46,7 @@ Class Session
     Shared ReadOnly Starters As New HashSet(Of String)(("SELECT INSERT UPDATE DELETE CREATE ALTER DROP DECLARE SET IF ELSE WHILE BEGIN END RETURN EXEC EXECUTE " &
         "PRINT USE GO COMMIT ROLLBACK TRUNCATE BACKUP RESTORE BREAK CONTINUE SAVE").Split(" "c))
 
-    Sub New(dbName As String, create As Boolean)
+    Sub New(dbName As String)
         Name = dbName
         Dim f = DbFile(dbName)
         Db = New SqliteConnection("Data Source=" & f & ";Pooling=False")
@@ -65,7 +65,7 @@ Class Session
                                                      Vars(CStr(a(0))) = Fx.Conv(VarType(CStr(a(0))), a(1))
                                                      Return 0L
                                                  End Function, False)
-        Run("PRAGMA journal_mode=WAL; PRAGMA busy_timeout=3000; PRAGMA legacy_alter_table=ON")
+        Run("PRAGMA journal_mode=WAL; PRAGMA busy_timeout=3000; PRAGMA legacy_alter_table=ON; PRAGMA foreign_keys=ON")
         Run("CREATE TABLE IF NOT EXISTS _fn (name TEXT PRIMARY KEY COLLATE NOCASE, kind TEXT, def TEXT)")
         For Each o In Directory.GetFiles(DataDir, "*.db")
             If o <> f Then Run("ATTACH DATABASE '" & o.Replace("'", "''") & "' AS """ & Path.GetFileNameWithoutExtension(o) & """")
@@ -275,7 +275,7 @@ Class Session
     End Function
 
     ' Runs one batch; errors go to the client (or to Errors) and the next statement goes on.
-    Sub RunText(sql As String, o As Tds, Optional pv As Dictionary(Of String, Object) = Nothing, Optional proc As String = Nothing)
+    Sub RunText(sql As String, o As Tds, Optional pv As Dictionary(Of String, Object) = Nothing)
         SyncLock Gate
             Out = o
             Vars = If(pv, New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase))
@@ -316,6 +316,8 @@ Class Session
             If m.StartsWith("no such table") Then n = 208
             If m.StartsWith("no such column") Then n = 207
             If m.Contains("syntax error") Then n = 102
+            Dim ae = Text.RegularExpressions.Regex.Match(m, "^(?:table|view|index|trigger) ""?(.+?)""? already exists")
+            If ae.Success Then m = "There is already an object named '" & ae.Groups(1).Value & "' in the database." : n = 2714
         End If
         If Out IsNot Nothing Then Out.Err(m, n) Else Errors.Add(m)
     End Sub
@@ -853,6 +855,9 @@ Class Session
         Else
             Dim keep = Rows("SELECT sql FROM " & tn(0) & ".sqlite_master WHERE type = 'index' AND sql IS NOT NULL AND tbl_name = '" & tn(1).Replace("'", "''") & "' COLLATE NOCASE").Select(Function(r) CStr(r(0))).ToList()
             Dim nw = "_new_" & tn(1), lst = String.Join(",", copy.Select(AddressOf Q))
+            ' keys are checked after the copy, as SQL Server checks existing rows when a key is added
+            Dim fk = TranCount = 0
+            If fk Then Run("PRAGMA foreign_keys=OFF")
             Run("SAVEPOINT rebuild")
             Try
                 Run("CREATE TABLE " & tn(0) & "." & Q(nw) & body)
@@ -860,10 +865,13 @@ Class Session
                 Run("DROP TABLE " & tn(0) & "." & Q(tn(1)))
                 Run("ALTER TABLE " & tn(0) & "." & Q(nw) & " RENAME TO " & Q(tn(1)))
                 For Each x In keep : Run(x.Replace("CREATE INDEX ", "CREATE INDEX " & tn(0) & ".").Replace("CREATE UNIQUE INDEX ", "CREATE UNIQUE INDEX " & tn(0) & ".")) : Next
+                If Rows("PRAGMA " & tn(0) & ".foreign_key_check(" & Q(tn(1)) & ")").Count > 0 Then Throw New Exception("The ALTER TABLE statement conflicted with a FOREIGN KEY constraint of table '" & tn(1) & "'.")
                 Run("RELEASE rebuild")
             Catch
                 Run("ROLLBACK TO rebuild") : Run("RELEASE rebuild")
                 Throw
+            Finally
+                If fk Then Run("PRAGMA foreign_keys=ON")
             End Try
         End If
         Ident(tn(0), tn(1))
@@ -993,6 +1001,7 @@ Class Session
                 If String.Equals(x.T, Name, StringComparison.OrdinalIgnoreCase) Then a(k) = New Tok("i"c, "main") Else a(k) = New Tok("q"c, x.T)
                 k += 2 : Continue While
             End If
+            If x.K = "v"c AndAlso Not x.T.StartsWith("@@") AndAlso Not Vars.ContainsKey(x.T) Then Throw New Exception("Must declare the scalar variable """ & x.T & """.")
             If x.K = "v"c AndAlso x.T.StartsWith("@@") Then
                 Select Case x.T
                     Case "@@identity" : a(k) = New Tok("v"c, "@__identity")

@@ -11,27 +11,6 @@ Public Class ListScreenTests
 
     Private Const Fame As String = "ListScreenTest"
 
-    ' Runs Act on the first shown form of type T (matching Which) once it is open; the test is then
-    ' inside that form's ShowDialog. A form that Act leaves open is closed so the test goes on.
-    Private Shared Sub When_Open(Of T As Form)(ByVal Act As Action(Of T), Optional ByVal Which As Func(Of T, Boolean) = Nothing)
-        Dim Tm As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler Tm.Tick, Sub()
-                                Dim F As T = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible AndAlso (Which Is Nothing OrElse Which(x)))
-                                If F Is Nothing Then Exit Sub
-                                Tm.Stop()
-                                Tm.Dispose()
-                                Act(F)
-                                If F.Visible Then F.Close()
-                            End Sub
-        Tm.Start()
-    End Sub
-
-    ' Answers Yes on the next message box (under Mono it is a form named MessageBoxForm).
-    Private Shared Sub Answer_Yes()
-        When_Open(Of Form)(Sub(M) M.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Yes").PerformClick(),
-                           Function(M) M.GetType.Name = "MessageBoxForm")
-    End Sub
-
     <Fact>
     Public Sub Doctors_List_New_Edit_Select_Delete()
         Dim Data = MdlsPoblic.ESH_Data
@@ -79,8 +58,7 @@ Public Class ListScreenTests
             Assert.Equal(Code, Mdls_Amval.MDL_Form_SMA(f, Z_SH.Noe_SMA.T_Doctor, True, False, Filter))
 
             ' Delete: after Yes the row leaves the table and the list.
-            Answer_Yes()
-            f.cmdDelete_Click(f.cmdDelete, EventArgs.Empty)
+            Harness.Boxes("Yes", Sub() f.cmdDelete_Click(f.cmdDelete, EventArgs.Empty))
             Assert.True(String.IsNullOrEmpty(Data.Find_Data(f, "Select Code_Dr From T_Doctor Where Code_Dr = " & Code)))
             Assert.Equal(0, f.MSH.RowCount)
         End Using

@@ -11,59 +11,23 @@ Imports AltaVia
 Public Class StartTests
 
     Private Shared Splash As frm_Splash
-    Private Shared ReadOnly Seen As New List(Of String)
+    Private Shared Seen As New List(Of String)
 
-    ' Runs Act while a timer answers every message box with the button Answer ("Yes", "No", "OK")
-    ' and keeps the box's texts in Seen (under Mono a box is a form named MessageBoxForm).
+    ' Runs Act answering every message box with the button Answer; their texts go to Seen.
     Private Shared Sub With_Boxes(ByVal Answer As String, ByVal Act As Action)
-        Seen.Clear()
-        Dim Tm As New System.Windows.Forms.Timer With {.Interval = 100}
-        AddHandler Tm.Tick, Sub()
-                                For Each M As Form In Application.OpenForms.OfType(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToArray
-                                    Seen.Add(M.Text & vbLf & String.Join(vbLf, M.GetType.GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Where(Function(f) f.FieldType Is GetType(String)).Select(Function(f) CStr(f.GetValue(M)))))
-                                    Dim B As Button = M.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.Text.Replace("&", "") = Answer)
-                                    If B IsNot Nothing Then B.PerformClick() Else M.Close()
-                                Next
-                            End Sub
-        Tm.Start()
-        Try
-            Act()
-            Application.DoEvents()
-        Finally
-            Tm.Dispose()
-        End Try
+        Seen = Harness.Boxes(Answer, Act)
     End Sub
-
-    Private Shared Function Find(ByVal Sql As String) As String
-        Return MdlsPoblic.ESH_Data.Find_Data(AltaVia.My.MyProject.Forms.frm_ST_Load, Sql)
-    End Function
 
     Private Shared Function Log_Count(ByVal Noe As ESH.Public.User.ZS_User_Log) As Integer
         Return Val(Find("Select Count(*) From User_Opr Where Noe_SU = " & CInt(Noe) & " AND Code_User = " & MdlsPoblic.ESH_User.z_User.Code_User))
     End Function
 
-    ' frm_Splash.Load_Main steps 0-4 and 6-8; its constructor wires the log and message handlers.
-    ' The splash's fade-in timer is stopped, so its own chain (which ends the program at the lock)
-    ' never runs here.
+    ' The splash of the start-up that the Database fixture ran (frm_Splash.Load_Main steps 0-4 and 6-8);
+    ' its fade-in timer is stopped, so its own chain (which ends the program at the lock) never runs here.
     Private Shared Sub Start()
         If Splash IsNot Nothing Then Exit Sub
         Splash = New frm_Splash
         Splash.Timer1.Enabled = False
-        Dim Data = MdlsPoblic.ESH_Data
-        With_Boxes("No", Sub()
-                             Assert.True(Data.Dir_Server)
-                             Assert.True(Mdls_Amval.Mdl_Setting_File_Load())
-                             If Data.Con Is Nothing OrElse Data.Con.State <> ConnectionState.Open Then Assert.True(Data.Database_Open(Data.db_Name, Data.db_Name, "\"))
-                             Mdls_Update.Mdl_Setting_Update_Master()
-                             Assert.True(Mdls_Amval.Mdl_Setting_Data_load())
-                             MdlsDate.MDL_Date_Sync()
-                             MdlsPoblic.ESH_Back = New ESH.Data.BackUP(Data.Con, Data.IS_Server)
-                             Dim S As New ESH.Tools.Set_New(Data, MdlsPoblic.ESH_Public, MdlsPoblic.ESH_Error, MdlsPoblic.ESH_User)
-                             MdlsBackUP.MDL_Back_UP_Setting()
-                             Mdls_Amval.MDL_Short_Load()
-                             Mdls_SMS.MDL_SMS_Replace()
-                         End Sub)
-        Assert.Empty(Seen)
     End Sub
 
     ' Presses the splash's log-in button with the typed user name and password.

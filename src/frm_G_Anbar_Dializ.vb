@@ -40,7 +40,7 @@ Public Class frm_G_Anbar_Dializ
         If CHB_Nurse.Checked Then SQL &= " AND Code_SL_Nurse in " & Z_SL_Nurse.ID
         ' For one item the report is its stock card: a row coded 0 carries what came in and went
         ' out before the first date, so the balance starts from the stock on hand.
-        If CHB_Kala.Checked And CHB_Date.Checked Then
+        If CHB_Kala.Checked AndAlso CHB_Date.Checked Then
             SQL &= " Union All SELECT 0,'" & Date1 & "',Null," & Kala & ",0,'',0,'مانده از قبل',isnull(Sum(" & xIn & "),0),isnull(Sum(" & xOut & "),0),0"
             SQL &= xFrom & "D.Code_Kala = " & Kala & " AND Date_Havale < '" & Date1 & "'"
         End If

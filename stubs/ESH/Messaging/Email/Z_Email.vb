@@ -187,6 +187,7 @@ Namespace ESH.Email
 
         Public Sub _New(data As ESH.Data.DataBase, err As ESH.Error.ESH_Error, pub As ESH.Public.Poblic, user As ESH.Public.User, xDate As ESH.Public.PersianDate, pass As String)
             zData = data : zError = err : zPublic = pub : zUser = user : Pass_Key = pass
+            Dir_Of("Mail", "Inbox") : Dir_Of("Mail", "Outbox")
         End Sub
 
         Friend Shared Function Pub() As ESH.Public.Poblic

@@ -153,7 +153,7 @@ Namespace ESH.SMS
         End Sub
 
         ''' <summary>Hands one message to the gateway and records it in SMS_Send; raises SMS_Send_Event.</summary>
-        Friend Function Send(f As Form, code As Long, mobile As String, text As String, copy As String) As Boolean
+        Friend Function Send(code As Long, mobile As String, text As String, copy As String) As Boolean
             Dim msg = "پیامک به شماره " & mobile & vbCrLf & text
             Try
                 Exec("Insert into SMS_Send (Code_User,Date_Send,Mobile,Code_SMS,Matn_Send,SMS_Copy,Status_Send) values (@p0,@p1,@p2,@p3,@p4,@p5,0)",
@@ -169,7 +169,7 @@ Namespace ESH.SMS
         End Function
 
         Friend Shared Sub Put_Gateway(id As Object, mobile As String, text As String)
-            File.WriteAllText(Path.Combine(Dir_Of(Gateway, "Outbox"), id & ".txt"), mobile & vbCrLf & text, Encoding.UTF8)
+            File.WriteAllText(Path.Combine(Dir_Of(Gateway, "Outbox"), id & ".txt"), mobile & vbCrLf & text, New UTF8Encoding(False))
             Exec("Update SMS_Send Set Status_Send = 1 Where ID_Send = @p0", id)
         End Sub
 

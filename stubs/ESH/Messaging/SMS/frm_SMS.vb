@@ -67,7 +67,7 @@ Namespace ESH.SMS
                 Catch ex As Exception
                     Err(ex, Me) : Exit Sub
                 End Try
-                ok = z.Send(Me, c, m.Trim, t, copy) And ok
+                ok = z.Send(c, m.Trim, t, copy) And ok
             Next
             If ok Then Close()
         End Sub

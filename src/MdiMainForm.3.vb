@@ -84,6 +84,8 @@ Partial Public Class MdiMainForm
             Zt.Enabled = True
             AddHandler Zt.Tick, AddressOf SMS_Time
         End If
+        ' The logged-in user's pending work items pop up.
+        MDL_Event_Load(Me)
 
     End Sub
 

@@ -156,6 +156,8 @@ Partial Public Class MdiMainForm
         Select Case sender.name
 
       
+            Case Mt_CRM_SMS_Setting.Name
+                MDL_Form_Load(Me, New frm_SMS_Sarfasl(Z_SMS1), True, True)
             Case Mt_SMS_Modem_Setting.Name, "TS_Modem"
                 MDL_Form_Load(Me, New frm_SMS_Setting, True, True)
 
@@ -212,6 +214,7 @@ Partial Public Class MdiMainForm
         xCode = MDL_Form_SMA(Me, Z_SH.Noe_SMA.SMS_Panel, True, False, Nothing)
     End Sub
     Private Sub Mt_SMS_Send_All_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mt_SMS_Send_All.Click
+        MDL_Form_Load(Me, New frm_SMS_All(Z_SMS1), True, True)
     End Sub
 
 #End Region

@@ -47,6 +47,7 @@ Module Mdls_SMS
         Code_SMS = ESH_Data.Find_Dual_Data(MdiMainForm, "Select * From dbo.FindSmsNumber(" & Code_SMS & ",'" & Replace(Mobile, "'", "''") & "')", xOnvan, rName)
         ' A zero result means nothing was found, so the caller's original code is put back.
         If Code_SMS = 0 Then Code_SMS = rCode_SMS
+        xName = rName
         Return rName
 
     End Function

@@ -79,6 +79,7 @@ Namespace ESH.SMS
 
         ' ---- small form builders: fields on top, buttons at the bottom, a grid in the middle ----
         Friend Sub Init(f As Form, caption As String, w As Integer, h As Integer)
+            f.Name = f.GetType.Name ' the program's permission check (MDL_Form_Load) goes by the form's name
             f.Text = caption
             f.Font = New Font("Tahoma", 9)
             f.RightToLeft = RightToLeft.Yes

@@ -131,6 +131,7 @@ Namespace ESH.Email
 
         Public Sub New()
             Init(Me, "تنظيمات ايميل كاربران", 460, 220)
+            Name = "frm_ST_User_Email" ' its permission entry in the program's screen list
             Fld(Me, "کاربر", cmbUser)
             txtEmail = Fld(Me, "آدرس ایمیل") : txtPass = Fld(Me, "کلمه عبور") : txtName = Fld(Me, "نام نمایشی")
             txtPass.UseSystemPasswordChar = True

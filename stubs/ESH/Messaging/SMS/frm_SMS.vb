@@ -1,6 +1,6 @@
 ' Stand-in for the windows of the maker's SMS library (ESH.SMS): send, gateway settings (internet panel and
 ' GSM modem, both pointing at the local gateway folder of Z_SMS.vb), outbox, delivery status, in/out boxes
-' and the sent-messages report. Built in code.
+' the sent-messages report and group sending to the phone book (V_Tel). Built in code.
 Imports System.Globalization
 Imports System.IO
 
@@ -185,6 +185,7 @@ Namespace ESH.SMS
 
         Public Sub New(z As Z_SMS)
             Init(Me, "بررسي وضيعت پيامها", 640, 400)
+            Name = "frm_SMS_Send_List" ' the SMS boxes share the outbox's permission entry
             g = Grid(Me)
             Btn(Me, "بررسی", Sub() Check())
             Btn(Me, "خروج", Sub() Close())
@@ -214,6 +215,7 @@ Namespace ESH.SMS
         Public Sub New(z As Z_SMS, isRecive As Boolean, mobile As Object)
             Me.z = z : Me.isRecive = isRecive : Me.mobile = mobile
             Init(Me, If(isRecive, "صندوق پیامهای دریافتی", "پیامهای ارسالی"), 680, 420)
+            Name = "frm_SMS_Send_List" ' the SMS boxes share the outbox's permission entry
             g = Grid(Me)
             Btn(Me, "پاسخ", Sub() If Sel(g) IsNot Nothing Then z.One_Send(Me, Nothing, Val(Sel(g, 3)), Sel(g, 2), Nothing, 0, 0, 0))
             Btn(Me, "مخاطب", Sub() If Sel(g) IsNot Nothing Then z.Contact(New ZE_SMS With {.ID = Sel(g), .Mobile = Sel(g, 2), .Code_SMS = Val(Sel(g, 3)), .Name = Sel(g, 4).ToString, .Matn = Sel(g, 5).ToString, .Is_Recive = isRecive}))
@@ -279,6 +281,78 @@ Namespace ESH.SMS
                 Return False
             End Try
         End Function
+    End Class
+
+    ''' <summary>Group SMS to the phone book (view V_Tel: contacts, patients, donors, doctors): one text to the
+    ''' numbers of the chosen group, all of them (frm_SMS_All) or the ticked ones (frm_SMS_Sarfasl).</summary>
+    Public Class frm_SMS_Group
+        Inherits Form
+        Private ReadOnly z As Z_SMS, tick As Boolean
+        Private ReadOnly cmbGroup As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
+        Private ReadOnly txtMatn As TextBox
+        Private ReadOnly g As DataGridView
+        Private t As DataTable
+
+        Protected Sub New(z As Z_SMS, caption As String, tick As Boolean)
+            Me.z = z : Me.tick = tick
+            Init(Me, caption, 640, 480)
+            g = Grid(Me)
+            g.ReadOnly = Not tick
+            Fld(Me, "گروه", cmbGroup)
+            txtMatn = Fld(Me, "متن پیام", New TextBox With {.Multiline = True, .Height = 80, .ScrollBars = ScrollBars.Vertical})
+            Btn(Me, "ارسال", AddressOf cmdSend_Click)
+            Btn(Me, "خروج", Sub() Close())
+            AddHandler Load, Sub()
+                                 Try
+                                     cmbGroup.Items.Add("همه")
+                                     For Each r As DataRow In Table("Select Distinct Onvan From V_Tel").Rows
+                                         cmbGroup.Items.Add(r(0).ToString)
+                                     Next
+                                     AddHandler cmbGroup.SelectedIndexChanged, Sub() L_Data()
+                                     cmbGroup.SelectedIndex = 0
+                                 Catch ex As Exception
+                                     Err(ex, Me)
+                                 End Try
+                             End Sub
+        End Sub
+
+        Private Sub L_Data()
+            Try
+                t = Table("Select Code_CRM as [کد],Onvan as [گروه],Name_CRM as [نام],Mobile as [شماره همراه] From V_Tel Where Mobile <> '' And (@p0 = 'همه' Or Onvan = @p0) Order By Name_CRM", cmbGroup.Text)
+                t.Columns.Add("انتخاب", GetType(Boolean))
+                g.DataSource = t
+                g.Columns("انتخاب").Visible = tick
+                For Each c As DataGridViewColumn In g.Columns
+                    c.ReadOnly = c.Name <> "انتخاب"
+                Next
+            Catch ex As Exception
+                Err(ex, Me)
+            End Try
+        End Sub
+
+        Private Sub cmdSend_Click(sender As Object, e As EventArgs)
+            g.EndEdit()
+            Dim rows = t.Rows.Cast(Of DataRow).Where(Function(r) Not tick OrElse r("انتخاب").Equals(True)).ToList
+            If txtMatn.Text.Trim = "" Then MsgBox("متن پیام را وارد کنید", MsgBoxStyle.Exclamation, Text) : Exit Sub
+            If rows.Count = 0 Then MsgBox("شماره ای برای ارسال انتخاب نشده است", MsgBoxStyle.Exclamation, Text) : Exit Sub
+            Dim n = rows.Where(Function(r) z.Send(r(0), r(3).ToString, txtMatn.Text, CStr(Code_User()))).Count
+            MsgBox(n & " پیامک از " & rows.Count & " ارسال شد", MsgBoxStyle.Information, Text)
+            If n = rows.Count Then Close()
+        End Sub
+    End Class
+
+    Public Class frm_SMS_All
+        Inherits frm_SMS_Group
+        Public Sub New(z As Z_SMS)
+            MyBase.New(z, "ارسال گروهي پيامك", False)
+        End Sub
+    End Class
+
+    Public Class frm_SMS_Sarfasl
+        Inherits frm_SMS_Group
+        Public Sub New(z As Z_SMS)
+            MyBase.New(z, "ارسال پيامك گروهي به مخاطبين", True)
+        End Sub
     End Class
 
 End Namespace

@@ -182,7 +182,7 @@ Err_Renamed:
     End Function
 
     Private Sub Z_S_Hesab_Z_Change(ByVal sender As Object) Handles Z_Bimar.Z_Change
-        Dim Date_Renamed As String = Nothing, Mande As Double = Val(ESH_Data.Find_Data(Me, "Select Name_Father,dbo.Get_Jame_Daro(Code_M,'" & Me.Z_Bimar.Name_Table & "') From " & Me.Z_Bimar.Name_Table & " Where " & Me.Z_Bimar.Name_Code & " = " & Val(Me.Z_Bimar.ID)))
+        Dim Date_Renamed As String = Nothing, Mande As Double = Val(ESH_Data.Find_Data(Me, "Select dbo.Get_Jame_Daro(" & Me.Z_Bimar.Name_Code & ",'" & Me.Z_Bimar.Name_Table & "') From " & Me.Z_Bimar.Name_Table & " Where " & Me.Z_Bimar.Name_Code & " = " & Val(Me.Z_Bimar.ID)))
         Dim Price As Double
         ' This is the newest voucher by Date_DV for the selected person.
         Me.xTXTCode.Text = ESH_Data.Find_Dual_Data(Me, "Select Top 1 Code_DV,Date_DV,Price From N_Daro Where " & Me.Z_Bimar.Name_Code & " =" & Val(Me.Z_Bimar.ID) & " Order By Date_DV Desc", Date_Renamed, Price, Nothing, Nothing, Nothing)

@@ -144,7 +144,7 @@ L0:
     Private Sub Z_S_Hesab_Z_Change(ByVal sender As System.Object) Handles Z_Bimar.Z_Change
         Dim Date_NK As String = Nothing, Price As Double
         Dim T_Bimar As Double
-        xtxtAdd.Text = ESH_Data.Find_Dual_Data(Me, "Select Name_Father,dbo.Get_Jame_Komak(Code_M,'" + Z_Bimar.Name_Table + "') From " + Z_Bimar.Name_Table + " Where " + Z_Bimar.Name_Code + " = " & Val(Z_Bimar.ID), T_Bimar)
+        xtxtAdd.Text = ESH_Data.Find_Dual_Data(Me, "Select Name_Father,dbo.Get_Jame_Komak(" + Z_Bimar.Name_Code + ",'" + Z_Bimar.Name_Table + "') From " + Z_Bimar.Name_Table + " Where " + Z_Bimar.Name_Code + " = " & Val(Z_Bimar.ID), T_Bimar)
         ' Top 1 by Date_NK descending gives the most recent payment for this person.
         xTXTCode.Text = ESH_Data.Find_Dual_Data(Me, "Select Top 1 Code_NK,Date_NK,Price From N_Komak Where " + Z_Bimar.Name_Code + " =" & Val(Z_Bimar.ID) & " Order By Date_NK Desc", Date_NK, Price)
         xTxtDate.Text = Date_NK

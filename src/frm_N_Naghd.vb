@@ -221,7 +221,7 @@ L0:
         Dim S_Date, S_Date2 As String
         Dim S_Price, S_Price2, S_Mande As Double
         ' The second column, the balance, comes back through S_Mande.
-        xtxtAdd.Text = ESH_Data.Find_Dual_Data(Me, "Select Name_Father,dbo.Get_Jame_Naghd(Code_M,'" & Z_Bimar.Name_Table & "') From " & Z_Bimar.Name_Table & " Where " & Z_Bimar.Name_Code & " = " & Val(Z_Bimar.ID), S_Mande, )
+        xtxtAdd.Text = ESH_Data.Find_Dual_Data(Me, "Select Name_Father,dbo.Get_Jame_Naghd(" & Z_Bimar.Name_Code & ",'" & Z_Bimar.Name_Table & "') From " & Z_Bimar.Name_Table & " Where " & Z_Bimar.Name_Code & " = " & Val(Z_Bimar.ID), S_Mande, )
 
 
         xTXTCode.Text = ESH_Data.Find_Dual_Data(Me, "Select Top 1 Code_NP,Date_NP,Price From N_Naghd Where IS_Pardakht = 1 AND " & Z_Bimar.Name_Code & " =" & Val(Z_Bimar.ID) & " Order By Date_NP Desc", S_Date, S_Price)

@@ -119,9 +119,10 @@ Namespace GdPicture
 
         Friend Shared Sub Save_Jpeg(ByVal Img As Image, ByVal FilePath As String, ByVal Quality As Integer)
             Dim Codec = ImageCodecInfo.GetImageEncoders().First(Function(c) c.FormatID = ImageFormat.Jpeg.Guid)
-            Using Params As New EncoderParameters(1)
+            ' Through a managed stream, so the path is the one the program's own file reads resolve (Mono maps \ there, GDI+ does not).
+            Using Params As New EncoderParameters(1), S As New IO.FileStream(FilePath, IO.FileMode.Create)
                 Params.Param(0) = New EncoderParameter(Encoder.Quality, CLng(Quality))
-                Img.Save(FilePath, Codec, Params)
+                Img.Save(S, Codec, Params)
             End Using
         End Sub
 

@@ -23,15 +23,34 @@ Public Class CashTests
                                              End Sub))
         End If
         Dim Main As New MdiMainForm
+        AddHandler Main.Disposed, Sub()
+                                      For Each F In Left
+                                          F.Dispose()
+                                      Next
+                                      Left.Clear()
+                                  End Sub
         Main.Show()
         Application.DoEvents()
         Return Main
     End Function
 
+    ' The program's dialogs a test met: the program closes but does not dispose some of them (the
+    ' garbage collector would, and Mono's finalizers of forms can crash the runner at its exit), so
+    ' they are disposed with the test's main window.
+    Private Shared ReadOnly Left As New List(Of Form)
+
+    ' Harness.When_Open, keeping the form for disposal.
+    Friend Shared Sub On_Open(Of T As Form)(ByVal Fill As Action(Of T))
+        Harness.When_Open(Of T)(Sub(x)
+                                    Left.Add(x)
+                                    Fill(x)
+                                End Sub)
+    End Sub
+
     ' Clicks Item (a menu item or shortcut); in the list it opens, New (Code 0) or Edit of the row
     ' Code opens T, where Fill acts.
     Friend Shared Sub Open(Of T As Form)(ByVal Item As Object, ByVal Code As Long, ByVal Fill As Action(Of T))
-        Harness.When_Open(Of frm_MSH)(Sub(m)
+        On_Open(Of frm_MSH)(Sub(m)
                                           Harness.When_Open(Of T)(Fill)
                                           If Code = 0 Then m.cmdNew_Click(m.cmdNew, EventArgs.Empty) : Exit Sub
                                           For i As Integer = 0 To m.MSH.RowCount - 1

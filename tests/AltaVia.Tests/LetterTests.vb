@@ -55,10 +55,10 @@ Public Class LetterTests
     ' In the copies list the letter's رونوشت button opens, a copy to each of Copies: a number is a
     ' correspondent, "U" & number a member of staff.
     Private Shared Sub Copies(ByVal Btn As Button, ByVal ParamArray Copies() As String)
-        Harness.When_Open(Of frm_AN_Copy)(Sub(c)
+        CashTests.On_Open(Of frm_AN_Copy)(Sub(c)
                                               For Each Who In Copies
                                                   Dim W As String = Who
-                                                  Harness.When_Open(Of frm_AN_Copy_Dtl)(Sub(d)
+                                                  CashTests.On_Open(Of frm_AN_Copy_Dtl)(Sub(d)
                                                                                             d.Z_Users.ID = W.TrimStart("U"c)
                                                                                             d.txtAdd.Text = "Copy " & W
                                                                                             CashTests.Save(d)
@@ -85,7 +85,7 @@ Public Class LetterTests
             Dim Pdf = Temp_File("Invite.pdf", "%PDF-1.4 invitation")
             Dim Code As Long, Shown As New List(Of String)
             Dim Seen = Harness.Boxes("OK", Sub()
-                                               Harness.When_Open(Of frm_AN_Recive)(Sub(f)
+                                               CashTests.On_Open(Of frm_AN_Recive)(Sub(f)
                                                                                        Code = Val(f.txtCode.Text)
                                                                                        Shown.Add(f.txtDabir.Text)
                                                                                        f.Z_Noe_Send.ID = 1511
@@ -123,6 +123,157 @@ Public Class LetterTests
             Assert.Equal("2", Harness.Find("Select Count(*) From Atachment.dbo.E_Atach Where ID_Soft = 20 AND Table_Name = 'AN_Recive' AND ID_Data = " & Code))
             ' The receiving user's work item, and the staff copy's.
             Assert.Equal("30,31", Harness.Find("Select LTrim(Min(Noe_Event)) + ',' + LTrim(Max(Noe_Event)) From E_Event Where Code_User = 1 AND Code_ANR = " & Code))
+        End Using
+    End Sub
+
+    ' The outgoing letter's required fields but the requesting user (Z_User_1) and the subject text.
+    Private Shared Sub Fill_Send(ByVal f As frm_AN_Send)
+        f.Z_Contact.ID = "1521"
+        f.Z_Noe_Send.ID = 1512
+        f.Z_User_2.ID = "1"
+        f.Z_Mozo.ID = 1503
+    End Sub
+
+    ' The Word pane of the outgoing letter (its text box).
+    Private Shared Function Word(ByVal f As frm_AN_Send) As RichTextBox
+        Return f.Z_Office1.Controls.OfType(Of RichTextBox).First
+    End Function
+
+    <Fact>
+    Public Sub Job22_Outgoing_Letters_With_Their_Word_Text()
+        Using M = Menu()
+            Dim Codes As New List(Of Long), Shown As New List(Of String)
+            Dim Seen = Harness.Boxes("OK", Sub()
+                                               For Each Body In {"Dear sir, the patient needs help.", "Second letter"}
+                                                   CashTests.On_Open(Of frm_AN_Send)(Sub(f)
+                                                                                         Codes.Add(Val(f.txtCode.Text))
+                                                                                         Fill_Send(f)
+                                                                                         f.txtMatn.Text = "Subject " & Codes.Count
+                                                                                         f.cmdDaftar.PerformClick()
+                                                                                         Shown.Add(f.txtDabir.Text)
+                                                                                         Word(f).Text = Body
+                                                                                         If Codes.Count = 1 Then CashTests.Save(f)
+                                                                                         f.Z_User_1.ID = "1"
+                                                                                         CashTests.Save(f)
+                                                                                     End Sub)
+                                                   M.Mt_AN_Send.PerformClick()
+                                               Next
+                                               CashTests.Open(Of frm_AN_Send)(M.Mt_AN_Send_E, Codes(0), Sub(f) Shown.Add(Word(f).Text & "|" & f.txtMatn.Text & "|" & f.txtDabir.Text & "|" & f.CmdSave.Visible))
+                                           End Sub)
+            Assert.Equal({"لطفا کاربر / درخواست کننده را وارد كنيد"}, CashTests.Texts(Seen))
+            Assert.NotEqual(Shown(0), Shown(1))
+            Assert.Equal("Dear sir, the patient needs help.|Subject 1|" & Shown(0) & "|True", Shown(2))
+            Assert.Equal("1,1", Harness.Find("Select LTrim(Count(*)) + ',' + LTrim(Count(Data)) From AN_Docs Where Code_ANS = " & Codes(1)))
+            ' The requesting and the signing user's work items.
+            Assert.Equal("35,36", Harness.Find("Select LTrim(Min(Noe_Event)) + ',' + LTrim(Max(Noe_Event)) From E_Event Where Code_User = 1 AND Code_ANS = " & Codes(0)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job23_Carbon_Copies_Added_Edited_Removed()
+        Using M = Menu()
+            Dim Code As Long, Shown As New List(Of String)
+            Dim Seen = Harness.Boxes("Yes", Sub()
+                                                CashTests.On_Open(Of frm_AN_Send)(Sub(f)
+                                                                                      Code = Val(f.txtCode.Text)
+                                                                                      Fill_Send(f)
+                                                                                      f.Z_User_1.ID = "1"
+                                                                                      f.txtMatn.Text = "With copies"
+                                                                                      Copies(f.cmd_Ronevesht, "0", "1522", "U1", "1521")
+                                                                                      CashTests.On_Open(Of frm_AN_Copy)(Sub(c)
+                                                                                                                            CashTests.On_Open(Of frm_AN_Copy_Dtl)(Sub(d)
+                                                                                                                                                                      Shown.Add(d.Z_Users.ID & " " & d.txtAdd.Text)
+                                                                                                                                                                      d.txtAdd.Text = "Changed"
+                                                                                                                                                                      CashTests.Save(d)
+                                                                                                                                                                  End Sub)
+                                                                                                                            c.MSH.CurrentRowIndex = 0
+                                                                                                                            c.CmdSEdit_Click(c.CmdSEdit, EventArgs.Empty)
+                                                                                                                            c.MSH.CurrentRowIndex = 2
+                                                                                                                            c.CmdSDelete_Click(c.CmdSDelete, EventArgs.Empty)
+                                                                                                                            Shown.Add(c.MSH.RowCount.ToString)
+                                                                                                                        End Sub)
+                                                                                      f.cmd_Ronevesht.PerformClick()
+                                                                                      Shown.Add(f.cmd_Ronevesht.Text)
+                                                                                      CashTests.Save(f)
+                                                                                  End Sub)
+                                                M.Mt_AN_Send.PerformClick()
+                                            End Sub)
+            Assert.Equal({"لطفا مخاطب را وارد كنيد", "ردیف انتخاب شده حذف شود؟"}, CashTests.Texts(Seen))
+            Assert.Equal({"1522 Copy 1522", "2", "رونوشتها (2)"}, Shown)
+            Assert.Equal("2", Harness.Find("Select Count(*) From AN_Copy Where Code_ANS = " & Code))
+            Assert.Equal("Changed", Harness.Find("Select Matn_ANC From AN_Copy Where Code_TC = 1522 AND Code_ANS = " & Code))
+            ' The staff copy's work item.
+            Assert.Equal("1", Harness.Find("Select Count(*) From E_Event Where Noe_Event = 37 AND Code_User = 1 AND Code_ANS = " & Code))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job24_Attachments_Added_Scanned_Removed_And_Saved_Out()
+        Using M = Menu()
+            Dim Pdf = Temp_File("Report.pdf", "%PDF-1.4 report")
+            Dim Txt = Temp_File("Note.txt", "note")
+            Dim Out As String = Path.Combine(Path.GetTempPath, "j15_Out_" & Guid.NewGuid.ToString("N") & ".pdf")
+            Dim Code As Long, Shown As New List(Of String)
+            Dim Seen = Harness.Boxes("OK", Sub()
+                                               CashTests.On_Open(Of frm_AN_Send)(Sub(f)
+                                                                                     Code = Val(f.txtCode.Text)
+                                                                                     Fill_Send(f)
+                                                                                     f.Z_User_1.ID = "1"
+                                                                                     f.txtMatn.Text = "With attachments"
+                                                                                     Attach(f.Z_Atach1, Pdf)
+                                                                                     Attach(f.Z_Atach1, Txt, True)
+                                                                                     Scan(f.Z_Atach1)
+                                                                                     Dim L = f.Z_Atach1.Controls.OfType(Of ListView).First
+                                                                                     L.FocusedItem = L.Items(1)
+                                                                                     Atach_Button(f.Z_Atach1, 3)
+                                                                                     Shown.Add(Atach_Names(f.Z_Atach1))
+                                                                                     CashTests.Save(f)
+                                                                                 End Sub)
+                                               M.Mt_AN_Send.PerformClick()
+                                               ' Reopened: a double click on the file saves it where the user says.
+                                               CashTests.Open(Of frm_AN_Send)(M.Mt_AN_Send_E, Code, Sub(f)
+                                                                                                      Shown.Add(Atach_Names(f.Z_Atach1))
+                                                                                                      Dim L = f.Z_Atach1.Controls.OfType(Of ListView).First
+                                                                                                      L.FocusedItem = L.Items(f.Z_Atach1.File_Atachs.FindIndex(Function(a) a.FileName = "j15_Report.pdf"))
+                                                                                                      File_Dialog(Out)
+                                                                                                      GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(L, {EventArgs.Empty})
+                                                                                                  End Sub)
+                                           End Sub)
+            Assert.Equal({"ذخیره با موفقیت انجام شد" & vbNewLine & Out}, CashTests.Texts(Seen))
+            Assert.Matches("^j15_Report.pdf:0,SCN\d+.JPG:1$", Shown(0))
+            Assert.Equal(Shown(0), String.Join(",", Shown(1).Split(","c).OrderBy(Function(x) Not x.StartsWith("j15"))))
+            Assert.Equal("%PDF-1.4 report", File.ReadAllText(Out))
+            Assert.Equal("0,1", Harness.Find("Select LTrim(Min(NoeFile)) + ',' + LTrim(Max(NoeFile)) From Atachment.dbo.E_Atach Where ID_Soft = 20 AND Table_Name = 'AN_Send' AND ID_Data = " & Code))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job25_Correspondents_From_Their_Shortcut()
+        Using M = Menu()
+            Dim Shortcut As Control = M.Panel1.Controls("Short_" & CInt(Z_SH.Noe_SMA.AN_Contact))
+            Dim Codes As New List(Of Long), Shown As String = ""
+            Dim Seen = Harness.Boxes("OK", Sub()
+                                               For Each Name In {"Red Crescent", "Kidney Society"}
+                                                   CashTests.Open(Of frm_AN_Contact)(Shortcut, 0, Sub(f)
+                                                                                                   Codes.Add(Val(f.txtCode.Text))
+                                                                                                   f.Z_Sl_Takhasos.ID = 1351
+                                                                                                   f.txtEmail.Text = "info@x.ir"
+                                                                                                   If Codes.Count = 1 Then CashTests.Save(f)
+                                                                                                   f.txtFame.Text = Name
+                                                                                                   f.txtTel.Text = "0211234567"
+                                                                                                   CashTests.Save(f)
+                                                                                               End Sub)
+                                               Next
+                                               CashTests.Open(Of frm_AN_Contact)(Shortcut, Codes(1), Sub(f)
+                                                                                                      Shown = f.txtFame.Text & " " & f.Z_Sl_Takhasos.ID & " " & f.txtEmail.Text & " " & f.txtTel.Text
+                                                                                                      f.txtRais.Text = "Dr Amini"
+                                                                                                      CashTests.Save(f)
+                                                                                                  End Sub)
+                                           End Sub)
+            Assert.Equal({"لطفا نام سازمان را وارد كنيد"}, CashTests.Texts(Seen))
+            Assert.Equal("Kidney Society 1351 info@x.ir 0211234567", Shown)
+            Assert.Equal("Red Crescent", Harness.Find("Select dbo.Get_Name_Contact(" & Codes(0) & ")"))
+            Assert.Equal("Dr Amini", Harness.Find("Select Rais From T_Contact Where Code_TC = " & Codes(1)))
         End Using
     End Sub
 

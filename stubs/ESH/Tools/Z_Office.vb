@@ -63,6 +63,8 @@ Namespace ESH.Tools
         Public Sub Load_From_Byte(ByVal Data As Object)
             Dim Text = Encoding.UTF8.GetString(CType(Data, Byte()))
             If Text.StartsWith("{\rtf") Then Editor.Rtf = Text Else Editor.Text = Text
+            ' Mono's RTF writer ends the document with one paragraph mark more than its text has; drop it again.
+            If Text.StartsWith("{\rtf") AndAlso Editor.Text.EndsWith(vbLf) Then Editor.Select(Editor.TextLength - 1, 1) : Editor.SelectedText = ""
             _xOffice.Loaded = True
         End Sub
     End Class

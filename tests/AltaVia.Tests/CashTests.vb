@@ -47,18 +47,32 @@ Public Class CashTests
                                 End Sub)
     End Sub
 
+    ' Makes the row Code the list's current row.
+    Private Shared Sub Pick(ByVal m As frm_MSH, ByVal Code As Long)
+        For i As Integer = 0 To m.MSH.RowCount - 1
+            m.MSH.CurrentRowIndex = i
+            If Val(m.MSH.CurrentDataRow(0)) = Code Then Exit For
+        Next
+    End Sub
+
     ' Clicks Item (a menu item or shortcut); in the list it opens, New (Code 0) or Edit of the row
     ' Code opens T, where Fill acts.
     Friend Shared Sub Open(Of T As Form)(ByVal Item As Object, ByVal Code As Long, ByVal Fill As Action(Of T))
         On_Open(Of frm_MSH)(Sub(m)
-                                          Harness.When_Open(Of T)(Fill)
-                                          If Code = 0 Then m.cmdNew_Click(m.cmdNew, EventArgs.Empty) : Exit Sub
-                                          For i As Integer = 0 To m.MSH.RowCount - 1
-                                              m.MSH.CurrentRowIndex = i
-                                              If Val(m.MSH.CurrentDataRow(0)) = Code Then Exit For
-                                          Next
-                                          m.cmdEdit_Click(m.cmdEdit, EventArgs.Empty)
-                                      End Sub)
+                                Harness.When_Open(Of T)(Fill)
+                                If Code = 0 Then m.cmdNew_Click(m.cmdNew, EventArgs.Empty) : Exit Sub
+                                Pick(m, Code)
+                                m.cmdEdit_Click(m.cmdEdit, EventArgs.Empty)
+                            End Sub)
+        Item.PerformClick()
+    End Sub
+
+    ' Clicks Item and, in the list it opens, حذف on the row Code (the caller's Harness.Boxes answers).
+    Friend Shared Sub Delete(ByVal Item As Object, ByVal Code As Long)
+        On_Open(Of frm_MSH)(Sub(m)
+                                Pick(m, Code)
+                                m.cmdDelete_Click(m.cmdDelete, EventArgs.Empty)
+                            End Sub)
         Item.PerformClick()
     End Sub
 

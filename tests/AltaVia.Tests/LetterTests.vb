@@ -80,49 +80,58 @@ Public Class LetterTests
     End Function
 
     <Fact>
-    Public Sub Job21_Incoming_Letter_Saved_In_One_Transaction_And_Reopened()
+    Public Sub Job21_Incoming_Letters_Saved_In_One_Transaction_Reopened_And_Deleted()
         Using M = Menu()
             Dim Pdf = Temp_File("Invite.pdf", "%PDF-1.4 invitation")
-            Dim Code As Long, Shown As New List(Of String)
-            Dim Seen = Harness.Boxes("OK", Sub()
-                                               CashTests.On_Open(Of frm_AN_Recive)(Sub(f)
-                                                                                       Code = Val(f.txtCode.Text)
-                                                                                       Shown.Add(f.txtDabir.Text)
-                                                                                       f.Z_Noe_Send.ID = 1511
-                                                                                       f.Z_Mohal.ID = 1521
-                                                                                       f.Z_Mozo.ID = 1501
-                                                                                       f.Z_User.ID = "1"
-                                                                                       f.txtKeyMatn.Text = "Request"
-                                                                                       f.txtMatn.Text = "Please help"
-                                                                                       CashTests.Save(f)
-                                                                                       f.Z_Contact.ID = "1521"
-                                                                                       Copies(f.cmd_Ronevesht, "1522", "U1")
-                                                                                       Shown.Add(f.cmd_Ronevesht.Text)
-                                                                                       Attach(f.Z_Atach1, Pdf)
-                                                                                       Scan(f.Z_Atach1)
-                                                                                       CashTests.Save(f)
-                                                                                   End Sub)
-                                               M.Mt_AN_Recive.PerformClick()
-                                               ' Edit from the list: it opens with its copies and attachments; a step that
-                                               ' fails (the work table of copies is gone) undoes the whole save.
-                                               CashTests.Open(Of frm_AN_Recive)(M.Mt_AN_Recive_E, Code, Sub(f)
-                                                                                                            Shown.Add(f.txtKeyMatn.Text & " " & f.cmd_Ronevesht.Text & " " & Atach_Names(f.Z_Atach1) & " " & f.CmdSave.Visible)
-                                                                                                            f.txtKeyMatn.Text = "Changed"
-                                                                                                            MdlsPoblic.ESH_Data.Sql_Command(f, "Drop Table " & CStr(GetType(frm_AN_Recive).GetField("TMP_Ronevesht", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                                                                                                            CashTests.Save(f)
-                                                                                                        End Sub)
-                                           End Sub)
-            Assert.Equal("لطفا فرستنده را وارد كنيد", CashTests.Texts(Seen)(0))
-            Assert.Equal(2, Seen.Count)
-            Assert.Equal(Harness.Find("Select Code_Dabir From AN_Recive Where Code_ANR = " & Code), Shown(0))
+            Dim Codes As New List(Of Long), Shown As New List(Of String)
+            Dim Letter As Func(Of Long, String) = Function(c) Harness.Find("Select KeyMatn + ' ' + LTrim((Select Count(*) From AN_Copy Where Code_ANR = " & c & ")) + ' ' + " &
+                "LTrim((Select Count(*) From Atachment.dbo.E_Atach Where ID_Soft = 20 AND Table_Name = 'AN_Recive' AND ID_Data = " & c & ")) + ' ' + " &
+                "LTrim((Select Count(*) From E_Event Where Code_User = 1 AND Noe_Event In (30,31) AND Code_ANR = " & c & ")) From AN_Recive Where Code_ANR = " & c)
+            Dim Seen = Harness.Boxes("Yes", Sub()
+                                                For Each Subject In {"Request", "Thanks"}
+                                                    CashTests.On_Open(Of frm_AN_Recive)(Sub(f)
+                                                                                            Codes.Add(Val(f.txtCode.Text))
+                                                                                            Shown.Add(f.txtDabir.Text)
+                                                                                            f.Z_Noe_Send.ID = 1511
+                                                                                            f.Z_Mohal.ID = 1521
+                                                                                            f.Z_Mozo.ID = 1501
+                                                                                            f.Z_User.ID = "1"
+                                                                                            f.txtKeyMatn.Text = Subject
+                                                                                            If Subject = "Request" Then
+                                                                                                CashTests.Save(f)
+                                                                                                Copies(f.cmd_Ronevesht, "1522", "U1")
+                                                                                                Shown.Add(f.cmd_Ronevesht.Text)
+                                                                                                Attach(f.Z_Atach1, Pdf)
+                                                                                                Scan(f.Z_Atach1)
+                                                                                            End If
+                                                                                            f.Z_Contact.ID = "1521"
+                                                                                            CashTests.Save(f)
+                                                                                        End Sub)
+                                                    M.Mt_AN_Recive.PerformClick()
+                                                Next
+                                                ' Edit from the list: it opens with its copies and attachments; a step that
+                                                ' fails (the work table of copies is gone) undoes the whole save.
+                                                CashTests.Open(Of frm_AN_Recive)(M.Mt_AN_Recive_E, Codes(0), Sub(f)
+                                                                                                                 Shown.Add(f.txtKeyMatn.Text & " " & f.cmd_Ronevesht.Text & " " & Atach_Names(f.Z_Atach1) & " " & f.CmdSave.Visible)
+                                                                                                                 f.txtKeyMatn.Text = "Changed"
+                                                                                                                 MdlsPoblic.ESH_Data.Sql_Command(f, "Drop Table " & CStr(GetType(frm_AN_Recive).GetField("TMP_Ronevesht", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                                                                                                                 CashTests.Save(f)
+                                                                                                             End Sub)
+                                                ' The copies, two attachments and the two work items (receiver, staff copy).
+                                                Shown.Add(Letter(Codes(0)))
+                                                CashTests.Delete(M.Mt_AN_Recive_E, Codes(0))
+                                            End Sub)
+            Dim T = CashTests.Texts(Seen)
+            Assert.Equal({"لطفا فرستنده را وارد كنيد", "آیا مایل به حذف ردیف " & Codes(0) & " هستید؟"}, {T(0), T(2)})
+            Assert.Equal(Harness.Find("Select Code_Dabir From AN_Recive Where Code_ANR = " & Codes(1)), Shown(2))
             Assert.Matches("^\d\d/\d+$", Shown(0))
+            Assert.NotEqual(Shown(0), Shown(2))
             Assert.Equal("رونوشتها (2)", Shown(1))
-            Assert.Matches("^Request رونوشتها \(2\) (j15_Invite.pdf:0,SCN\d+.JPG:1|SCN\d+.JPG:1,j15_Invite.pdf:0) True$", Shown(2))
-            Assert.Equal("Request", Harness.Find("Select KeyMatn From AN_Recive Where Code_ANR = " & Code))
-            Assert.Equal("1522,1", Harness.Find("Select LTrim(Sum(IsNull(Code_TC,0))) + ',' + LTrim(Sum(IsNull(Code_User,0))) From AN_Copy Where Code_ANR = " & Code))
-            Assert.Equal("2", Harness.Find("Select Count(*) From Atachment.dbo.E_Atach Where ID_Soft = 20 AND Table_Name = 'AN_Recive' AND ID_Data = " & Code))
-            ' The receiving user's work item, and the staff copy's.
-            Assert.Equal("30,31", Harness.Find("Select LTrim(Min(Noe_Event)) + ',' + LTrim(Max(Noe_Event)) From E_Event Where Code_User = 1 AND Code_ANR = " & Code))
+            Assert.Matches("^Request رونوشتها \(2\) (j15_Invite.pdf:0,SCN\d+.JPG:1|SCN\d+.JPG:1,j15_Invite.pdf:0) True$", Shown(3))
+            Assert.Equal("Request 2 2 2", Shown(4))
+            Assert.Null(Letter(Codes(0)))
+            Assert.Equal("Thanks 0 0 1", Letter(Codes(1)))
+            Assert.Equal("0 0 0", Harness.Find("Select LTrim((Select Count(*) From AN_Copy Where Code_ANR = " & Codes(0) & ")) + ' ' + LTrim((Select Count(*) From Atachment.dbo.E_Atach Where ID_Soft = 20 AND Table_Name = 'AN_Recive' AND ID_Data = " & Codes(0) & ")) + ' ' + LTrim(Count(*)) From E_Event Where Code_ANR = " & Codes(0)))
         End Using
     End Sub
 
@@ -140,10 +149,10 @@ Public Class LetterTests
     End Function
 
     <Fact>
-    Public Sub Job22_Outgoing_Letters_With_Their_Word_Text()
+    Public Sub Job22_Outgoing_Letters_With_Their_Word_Text_Reopened_And_Deleted()
         Using M = Menu()
             Dim Codes As New List(Of Long), Shown As New List(Of String)
-            Dim Seen = Harness.Boxes("OK", Sub()
+            Dim Seen = Harness.Boxes("Yes", Sub()
                                                For Each Body In {"Dear sir, the patient needs help.", "Second letter"}
                                                    CashTests.On_Open(Of frm_AN_Send)(Sub(f)
                                                                                          Codes.Add(Val(f.txtCode.Text))
@@ -159,11 +168,16 @@ Public Class LetterTests
                                                    M.Mt_AN_Send.PerformClick()
                                                Next
                                                CashTests.Open(Of frm_AN_Send)(M.Mt_AN_Send_E, Codes(0), Sub(f) Shown.Add(Word(f).Text & "|" & f.txtMatn.Text & "|" & f.txtDabir.Text & "|" & f.CmdSave.Visible))
+                                               Shown.Add(Harness.Find("Select Count(*) From AN_Docs Where Code_ANS = " & Codes(1)))
+                                               CashTests.Delete(M.Mt_AN_Send_E, Codes(1))
                                            End Sub)
-            Assert.Equal({"لطفا کاربر / درخواست کننده را وارد كنيد"}, CashTests.Texts(Seen))
+            Assert.Equal({"لطفا کاربر / درخواست کننده را وارد كنيد", "آیا مایل به حذف ردیف " & Codes(1) & " هستید؟"}, CashTests.Texts(Seen))
             Assert.NotEqual(Shown(0), Shown(1))
             Assert.Equal("Dear sir, the patient needs help.|Subject 1|" & Shown(0) & "|True", Shown(2))
-            Assert.Equal("1,1", Harness.Find("Select LTrim(Count(*)) + ',' + LTrim(Count(Data)) From AN_Docs Where Code_ANS = " & Codes(1)))
+            ' The second letter's Word text was stored, and went with it when it was deleted.
+            Assert.Equal("1", Shown(3))
+            Assert.Equal("0 0", Harness.Find("Select LTrim(Count(*)) + ' ' + LTrim((Select Count(*) From AN_Send Where Code_ANS = " & Codes(1) & ")) From AN_Docs Where Code_ANS = " & Codes(1)))
+            Assert.Equal("1", Harness.Find("Select Count(Data) From AN_Docs Where Code_ANS = " & Codes(0)))
             ' The requesting and the signing user's work items.
             Assert.Equal("35,36", Harness.Find("Select LTrim(Min(Noe_Event)) + ',' + LTrim(Max(Noe_Event)) From E_Event Where Code_User = 1 AND Code_ANS = " & Codes(0)))
         End Using

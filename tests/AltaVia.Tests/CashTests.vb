@@ -231,7 +231,7 @@ Public Class CashTests
                                                        Open(Of frm_M_Naghd)(Item, 0, Sub(f)
                                                                                          Codes.Add(Val(f.txtCode.Text))
                                                                                          f.Z_Bimar.ID = "1516"
-                                                                                         Shown.Add(f.xtxtAdd.Text & " " & f.xTxtMande.z_Price & " " & f.xtxtPrice.z_Price)
+                                                                                         Shown.Add(f.xtxtAdd.Text & " " & f.xTxtMande.z_Price & If(Price = 0, "", " " & f.xtxtPrice.z_Price))
                                                                                          If Price = 0 Then Exit Sub
                                                                                          f.Z_Sl_Komak.ID = 1431
                                                                                          f.Z_Price_Vahed.z_Price = Price
@@ -246,7 +246,7 @@ Public Class CashTests
                                                End Sub)
                 Dim Father As String = If(Item Is M.Mt_A_Madad_B, "Hasan", "Reza")
                 Assert.Equal({"لطفا مددکار را وارد كنيد"}, Texts(Seen))
-                Assert.Equal({Father & " 0 0", Father & " 250000 250000", Father & " 400000 250000", "True 1442 150000"}, Shown.Take(2).Concat({Shown(2).Substring(0, Shown(2).LastIndexOf(" ")) & " 250000", Shown(3)}))
+                Assert.Equal({Father & " 0 0", Father & " 250000 250000", Father & " 400000", "True 1442 150000"}, Shown)
                 Dim Col As String = If(Item Is M.Mt_A_Madad_B, "Code_M", "Code_EH")
                 Assert.Equal("1", Harness.Find("Select Count(*) From M_Naghd Where " & Col & " = 1516 AND Code_SL_Khayer Is Null"))
             Next

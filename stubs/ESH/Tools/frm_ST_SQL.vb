@@ -13,6 +13,7 @@ Namespace ESH.Tools
         Private WithEvents Cmd_Run As New Button
 
         Public Sub New(ByVal Code_User As Long)
+            Name = "frm_ST_SQL"
             Text = "SQL  (" & Code_User & ")"
             Size = New Size(800, 560)
             Sql_Box.Multiline = True

@@ -24,6 +24,7 @@ Public Class AdminTests
         Dim F As MdiMainForm = Main()
         Dim Code As String = ""
         Try
+            Assert.True(F.Z_SMS1.Visible)
             Harness.When_Open(Of frm_MSH)(Sub(L)
                                               Harness.When_Open(Of frm_ST_User)(Sub(u)
                                                                                     Code = u.TextBox1.Text

@@ -1,0 +1,71 @@
+Imports System.Linq
+Imports AltaVia
+
+' Jobs 26-29, the menu آزمایشات و مشاوره ها: each screen opened as its menu item (or shortcut) opens it,
+' Mdls_Amval.MDL_Form_SMA → frm_MSH → New/Edit → the kind's form, filled and saved, then the table read.
+<Collection("Database")>
+Public Class ClinicalTests
+
+    Friend Shared ReadOnly Owner As Form = AltaVia.My.MyProject.Forms.frm_ST_Load
+
+    ' Doctor 1701, patients 1701-1702, donor 1701, dialysis patient 1701, lab tests 1701 (number,
+    ' 15-45 mg/dL) and 1702 (negative/positive, normal negative).
+    Friend Shared Sub People()
+        If Harness.Find("Select Count(*) From T_Doctor Where Code_Dr = 1701") <> "0" Then Exit Sub
+        Assert.True(MdlsPoblic.ESH_Data.Sql_Command(Owner, "Insert Into T_Doctor (Code_Dr,Name_Dr,Fame_Dr,BGN) Values (1701,'Sara','Labi',1);" &
+            "Insert Into T_Bimaran (Code_M,Name_M,Fame_M,BGN) Values (1701,'Ali','One',1);Insert Into T_Bimaran (Code_M,Name_M,Fame_M,BGN) Values (1702,'Reza','Two',1);" &
+            "Insert Into T_Ehda (Code_EH,Name_EH,Fame_EH) Values (1701,'Mina','Donor');Insert Into T_Bimar_M (Code_TM,Name_M,Fame_M,BGN) Values (1701,'Hadi','Dializ',1);" &
+            "Insert Into C_Azmayesh_Noe (Code_CAN,Name_CAN,Noe_CAN,Code_SL_Vahed,Min_Can,Max_Can,Normal_Can,BGN) Values (1701,'Urea',2,1751,15,45,'',1);" &
+            "Insert Into C_Azmayesh_Noe (Code_CAN,Name_CAN,Noe_CAN,Code_SL_Vahed,Min_Can,Max_Can,Normal_Can,BGN) Values (1702,'HBsAg',0,1751,0,0,'',1)"))
+    End Sub
+
+    ' Acts on the list once MDL_Form_SMA (or a shortcut) has opened it: New (Code 0) or Edit of the
+    ' row Code opens the kind's form T, where Fill acts.
+    Friend Shared Sub Arm(Of T As Form)(ByVal Code As Long, ByVal Fill As Action(Of T))
+        Harness.When_Open(Of frm_MSH)(Sub(m)
+                                          Harness.When_Open(Of T)(Fill)
+                                          If Code = 0 Then m.cmdNew_Click(m.cmdNew, EventArgs.Empty) : Exit Sub
+                                          For i As Integer = 0 To m.MSH.RowCount - 1
+                                              m.MSH.CurrentRowIndex = i
+                                              If Val(m.MSH.CurrentDataRow(0)) = Code Then Exit For
+                                          Next
+                                          m.cmdEdit_Click(m.cmdEdit, EventArgs.Empty)
+                                      End Sub)
+    End Sub
+
+    ' The messages of the boxes Harness.Boxes saw, without their titles.
+    Friend Shared Function Texts(ByVal Seen As List(Of String)) As String()
+        Return Seen.Select(Function(s) s.Substring(s.IndexOf(vbLf) + 1)).ToArray
+    End Function
+
+    Private Shared Sub Menu(ByVal Noe As Z_SH.Noe_SMA)
+        Mdls_Amval.MDL_Form_SMA(Owner, Noe, False, False, Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub Lab_Test_Types_From_The_Shortcut()
+        Dim Codes As New List(Of Long)
+        Dim Seen = Harness.Boxes("OK", Sub()
+                                           ' A number test with its range (refused first without a unit), then a
+                                           ' negative/positive one whose normal result is Positive.
+                                           For Each Noe As Integer In {2, 0}
+                                               Arm(Of frm_C_Azmayesh_Noe)(0, Sub(f)
+                                                                                Codes.Add(Val(f.txtCode.Text))
+                                                                                f.txtName.Text = "Test" & Noe
+                                                                                f.Z_C_Noe.SelectedIndex = Noe
+                                                                                f.txtMin.Text = "1.5"
+                                                                                f.txtMax.Text = "3"
+                                                                                f.Z_C_Neghative.SelectedIndex = 1
+                                                                                If Noe = 2 Then f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                                f.Z_SL_Vahed.ID = 1751
+                                                                                f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                            End Sub)
+                                               MdlsGraphic.Mdl_Short_Open(Owner, Z_SH.Noe_SMA.C_Azmayesh_Noe)
+                                           Next
+                                       End Sub)
+        Assert.Equal({"لطفا واحد اندازه گیری را وارد كنيد"}, Texts(Seen))
+        Assert.Equal("2 1.5 - 3", Harness.Find("Select LTrim(Noe_CAN) + ' ' + dbo.Get_Normal_Range(Code_CAN) From C_Azmayesh_Noe Where Code_CAN = " & Codes(0)))
+        Assert.Equal("0 1", Harness.Find("Select LTrim(Noe_CAN) + ' ' + LTrim(Min_Can) From C_Azmayesh_Noe Where Code_CAN = " & Codes(1)))
+    End Sub
+
+End Class

@@ -13,8 +13,8 @@ Public Class ClinicalTests
     Friend Shared Sub People()
         If Harness.Find("Select Count(*) From T_Doctor Where Code_Dr = 1701") <> "0" Then Exit Sub
         Assert.True(MdlsPoblic.ESH_Data.Sql_Command(Owner, "Insert Into T_Doctor (Code_Dr,Name_Dr,Fame_Dr,BGN) Values (1701,'Sara','Labi',1);" &
-            "Insert Into T_Bimaran (Code_M,Name_M,Fame_M,BGN) Values (1701,'Ali','One',1);Insert Into T_Bimaran (Code_M,Name_M,Fame_M,BGN) Values (1702,'Reza','Two',1);" &
-            "Insert Into T_Ehda (Code_EH,Name_EH,Fame_EH) Values (1701,'Mina','Donor');Insert Into T_Bimar_M (Code_TM,Name_M,Fame_M,BGN) Values (1701,'Hadi','Dializ',1);" &
+            "Insert Into T_Bimaran (Code_M,Name_M,Fame_M,BGN,IS_Sadat) Values (1701,'Ali','One',1,0);Insert Into T_Bimaran (Code_M,Name_M,Fame_M,BGN,IS_Sadat) Values (1702,'Reza','Two',1,0);" &
+            "Insert Into T_Ehda (Code_EH,Name_EH,Fame_EH) Values (1701,'Mina','Donor');Insert Into T_Bimar_M (Code_TM,Name_M,Fame_M,BGN,Code_SL_Vaziat) Values (1701,'Hadi','Dializ',1,1301);" &
             "Insert Into C_Azmayesh_Noe (Code_CAN,Name_CAN,Noe_CAN,Code_SL_Vahed,Min_Can,Max_Can,Normal_Can,BGN) Values (1701,'Urea',2,1751,15,45,'',1);" &
             "Insert Into C_Azmayesh_Noe (Code_CAN,Name_CAN,Noe_CAN,Code_SL_Vahed,Min_Can,Max_Can,Normal_Can,BGN) Values (1702,'HBsAg',0,1751,0,0,'',1)"))
     End Sub
@@ -66,6 +66,52 @@ Public Class ClinicalTests
         Assert.Equal({"لطفا واحد اندازه گیری را وارد كنيد"}, Texts(Seen))
         Assert.Equal("2 1.5 - 3", Harness.Find("Select LTrim(Noe_CAN) + ' ' + dbo.Get_Normal_Range(Code_CAN) From C_Azmayesh_Noe Where Code_CAN = " & Codes(0)))
         Assert.Equal("0 1", Harness.Find("Select LTrim(Noe_CAN) + ' ' + LTrim(Min_Can) From C_Azmayesh_Noe Where Code_CAN = " & Codes(1)))
+    End Sub
+
+    <Fact>
+    Public Sub Lab_Results_Of_Patients_Donors_And_Dialysis_Patients()
+        Dim Kinds = {Z_SH.Noe_SMA.C_Azmayesh_Bimar, Z_SH.Noe_SMA.C_Azmayesh_Ehda, Z_SH.Noe_SMA.C_Azmayesh_Dializ}
+        Dim Codes As New List(Of Long)
+        Dim Shown As New List(Of String)
+        Dim Seen = Harness.Boxes("OK", Sub()
+                                           People()
+                                           For Each Noe In Kinds
+                                               Arm(Of frm_C_Azmayesh)(0, Sub(f)
+                                                                             Codes.Add(Val(f.txtCode.Text))
+                                                                             f.Z_Doctor.ID = "1701"
+                                                                             ' Urea 60 (its range is 15-45) and HBsAg Positive (normal Negative).
+                                                                             Harness.When_Open(Of frm_C_Azmayesh_Dtl)(Sub(d)
+                                                                                                                         d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
+                                                                                                                         d.Z_Azmayesh_Noe.ID = "1701"
+                                                                                                                         Assert.False(d.Z_C_Neghative.Visible)
+                                                                                                                         d.txtMin.Text = "60"
+                                                                                                                         d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
+                                                                                                                         d.Z_Azmayesh_Noe.ID = "1702"
+                                                                                                                         Assert.True(d.Z_C_Neghative.Visible)
+                                                                                                                         d.Z_C_Neghative.SelectedIndex = 1
+                                                                                                                         d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
+                                                                                                                     End Sub)
+                                                                             f.CmdSNew_Click(f.CmdSNew, EventArgs.Empty)
+                                                                             For Each R As DataGridViewRow In f.MSH.Rows
+                                                                                 Shown.Add(R.Cells("آزمایش").Value & " " & R.Cells("نتیجه").Value & " " & R.Cells("محدوده نرمال").Value)
+                                                                             Next
+                                                                             f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                             f.Z_Bimar.ID = "1701"
+                                                                             f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                         End Sub)
+                                               Menu(Noe)
+                                           Next
+                                           ' Edit: the saved results come back into the form.
+                                           Arm(Of frm_C_Azmayesh)(Codes(0), Sub(f) Shown.Add(f.Z_Bimar.Text & " " & f.MSH.RowCount))
+                                           Menu(Kinds(0))
+                                       End Sub)
+        Assert.Equal({"لطفا آزمایش را وارد كنيد", "لطفا بیمار را وارد كنيد", "لطفا آزمایش را وارد كنيد", "لطفا اهداءکننده را وارد كنيد", "لطفا آزمایش را وارد كنيد", "لطفا بیمار را وارد كنيد"}, Texts(Seen))
+        Assert.Equal({"Urea 60 15 - 45", "HBsAg 1 "}, Shown.Take(2))
+        Assert.Equal("Ali One 2", Shown.Last)
+        For i As Integer = 0 To 2
+            Assert.Equal("1701", Harness.Find("Select ISNULL(Code_M,0) + ISNULL(Code_EH,0) + ISNULL(Code_TM,0) From C_Azmayesh Where Code_CA = " & Codes(i)))
+            Assert.Equal("1,60", Harness.Find("Select Min(Value) + ',' + Max(Value) From C_Azmayesh_Dtl Where Code_CA = " & Codes(i)))
+        Next
     End Sub
 
 End Class

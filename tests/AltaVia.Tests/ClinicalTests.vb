@@ -114,4 +114,56 @@ Public Class ClinicalTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub Medical_Documents_Need_A_Picture_And_Expire()
+        Dim Codes As New List(Of Long)
+        Dim Seen = Harness.Boxes("OK", Sub()
+                                           People()
+                                           For Each Noe In {Z_SH.Noe_SMA.C_Madarek_Bimar, Z_SH.Noe_SMA.C_Madarek_Ehda}
+                                               Arm(Of frm_C_Madrak)(0, Sub(f)
+                                                                           Codes.Add(Val(f.txtCode.Text))
+                                                                           f.Z_Bimar.ID = "1701"
+                                                                           f.Z_Doctor.ID = "1701"
+                                                                           f.Z_Sl_Noe.ID = 1703
+                                                                           f.Z_SL_Mohal.ID = 1711
+                                                                           f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                           f.Z_Pic1.Image = New Drawing.Bitmap(8, 8)
+                                                                           f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                       End Sub)
+                                               Menu(Noe)
+                                           Next
+                                       End Sub)
+        Assert.Equal({"لطفا تصویر را وارد کنید", "لطفا تصویر را وارد کنید"}, Texts(Seen))
+        Assert.Equal("1701", Harness.Find("Select Code_M From C_Madarek Where Code_EH IS NULL AND Code_MD = " & Codes(0)))
+        Assert.Equal("1701", Harness.Find("Select Code_EH From C_Madarek Where Code_M IS NULL AND Code_MD = " & Codes(1)))
+        For Each Code In Codes
+            Assert.Equal("1", Harness.Find("Select Count(*) From C_Madarek Where Date_EXP > Date_MD AND Code_MD = " & Code))
+            Assert.Equal("1", Harness.Find("Select Count(*) From Atachment.dbo.E_Atach Where Table_Name = 'C_Madarek' AND ID_Data = " & Code))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Consultations_Of_Patients_And_Donors()
+        Dim Codes As New List(Of Long)
+        Dim Seen = Harness.Boxes("OK", Sub()
+                                           People()
+                                           For Each Noe In {Z_SH.Noe_SMA.C_Moshavere_Bimar, Z_SH.Noe_SMA.C_Moshavere_Ehda}
+                                               Arm(Of frm_C_Moshavere)(0, Sub(f)
+                                                                              Codes.Add(Val(f.txtCode.Text))
+                                                                              f.Z_Bimar.ID = "1701"
+                                                                              f.Z_Doctor.ID = "1701"
+                                                                              f.Z_Sl_Natije.ID = 1631
+                                                                              f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                              f.Z_SL_Noe.ID = 1623
+                                                                              f.txtMatn.Text = "Noe " & Noe
+                                                                              f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                          End Sub)
+                                               Menu(Noe)
+                                           Next
+                                       End Sub)
+        Assert.Equal({"لطفا نوع مشاوره را وارد كنيد", "لطفا نوع مشاوره را وارد كنيد"}, Texts(Seen))
+        Assert.Equal("1701", Harness.Find("Select Code_M From C_Moshavere Where Code_EH IS NULL AND Code_SL_Noe_MV = 1623 AND Code_MV = " & Codes(0)))
+        Assert.Equal("1701", Harness.Find("Select Code_EH From C_Moshavere Where Code_M IS NULL AND Code_SL_Natije_MV = 1631 AND Code_MV = " & Codes(1)))
+    End Sub
+
 End Class

@@ -1,0 +1,58 @@
+Imports System.Linq
+Imports AltaVia
+
+' Jobs 30-34, the menu پیوند: permits, transplants and rejections through their lists (MDL_Form_SMA →
+' frm_MSH → New), the offer of a donor to a hospital and the proposed list of candidates.
+<Collection("Database")>
+Public Class TransplantTests
+
+    Private Shared ReadOnly Owner As Form = ClinicalTests.Owner
+
+    ' Besides ClinicalTests.People: hospital 1801, the deceased 1801 (O+), donor 1801 (A+) and three
+    ' dialysis patients with deposits: 1801 A+ 1,000,000 in 1400, 1802 AB- 3,000,000 in 1402 (the higher
+    ' score, months × millions), 1803 B+ 5,000,000 in 1401 (no match for an A donor).
+    Private Shared Sub Donors()
+        ClinicalTests.People()
+        If Harness.Find("Select Count(*) From T_Hosbital Where Code_HB = 1801") <> "0" Then Exit Sub
+        Dim S As String = "Insert Into T_Hosbital (Code_HB,Name_HB,BGN) Values (1801,'Imam',1);" &
+            "Insert Into T_Jasad (Code_J,Name_J,Fame_J,GR_Blode,GR_Erhash) Values (1801,'Jasad','One','O','+');" &
+            "Insert Into T_Ehda (Code_EH,Name_EH,Fame_EH,GR_Blode,GR_Erhash) Values (1801,'Nima','Ehda','A','+');"
+        For Each P In {"1801,'A','+','1400/01/01',1000000", "1802,'AB','-','1402/01/01',3000000", "1803,'B','+','1401/01/01',5000000"}
+            Dim V() As String = P.Split(","c)
+            S &= "Insert Into T_Bimaran (Code_M,Name_M,Fame_M,BGN,IS_Sadat,GR_Blode,GR_Erhash,Date_M) Values (" & V(0) & ",'P" & V(0) & "','Fame',1,0," & V(1) & "," & V(2) & "," & V(3) & ");" &
+                 "Insert Into N_Naghd (Code_NP,Date_NP,Price,Code_M,IS_Pardakht,BGN) Values (" & V(0) & "," & V(3) & "," & V(4) & "," & V(0) & ",0,1);"
+        Next
+        Assert.True(MdlsPoblic.ESH_Data.Sql_Command(Owner, S))
+    End Sub
+
+    Private Shared Sub Menu(ByVal Noe As Z_SH.Noe_SMA)
+        Mdls_Amval.MDL_Form_SMA(Owner, Noe, False, False, Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub Transplant_Permits_For_Living_And_Brain_Dead_Donors()
+        Dim Codes As New List(Of Long)
+        Dim Seen = Harness.Boxes("OK", Sub()
+                                           Donors()
+                                           For Each Living In {True, False}
+                                               ClinicalTests.Arm(Of frm_C_Mojavez_P)(0, Sub(f)
+                                                                                            Codes.Add(Val(f.txtCode.Text))
+                                                                                            f.Z_Bimar.ID = If(Living, "1801", "1802")
+                                                                                            f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                                            f.Z_Doctor.ID = "1701"
+                                                                                            f.RadioButton1.Checked = Living
+                                                                                            f.RadioButton2.Checked = Not Living
+                                                                                            f.CHB_Ehda.Checked = Living
+                                                                                            f.Z_Ehda.ID = "1801"
+                                                                                            f.Z_C_Foriat.SelectedIndex = 9
+                                                                                            f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                                        End Sub)
+                                               Menu(Z_SH.Noe_SMA.C_Mojavez_P)
+                                           Next
+                                       End Sub)
+        Assert.Equal({"لطفا پزشک را وارد كنيد", "لطفا پزشک را وارد كنيد"}, ClinicalTests.Texts(Seen))
+        Assert.Equal("1801 1 1801 10", Harness.Find("Select LTrim(Code_M) + ' ' + LTrim(Noe_MP) + ' ' + LTrim(Code_EH) + ' ' + LTrim(Olaveiat_MP) From C_Mojavez Where Code_MP = " & Codes(0)))
+        Assert.Equal("1802 3 10", Harness.Find("Select LTrim(Code_M) + ' ' + LTrim(Noe_MP) + ' ' + LTrim(Olaveiat_MP) From C_Mojavez Where Code_EH IS NULL AND Code_MP = " & Codes(1)))
+    End Sub
+
+End Class

@@ -28,9 +28,9 @@ Namespace ESH.[Public]
             RaiseEvent User_Log_Event(Noe, CStr(Null_Load(Matn)))
         End Sub
 
-        ''' <summary>DBNull and Nothing become ""; any other value is returned as it is.</summary>
+        ''' <summary>DBNull and Nothing become Nothing (so "" as text, 0 as a number: frm_C_Peyvand compares it with 0); any other value is returned as it is.</summary>
         Public Function Null_Load(ByVal Value As Object) As Object
-            If Value Is Nothing OrElse IsDBNull(Value) Then Return ""
+            If Value Is Nothing OrElse IsDBNull(Value) Then Return Nothing
             Return Value
         End Function
 

@@ -55,4 +55,59 @@ Public Class TransplantTests
         Assert.Equal("1802 3 10", Harness.Find("Select LTrim(Code_M) + ' ' + LTrim(Noe_MP) + ' ' + LTrim(Olaveiat_MP) From C_Mojavez Where Code_EH IS NULL AND Code_MP = " & Codes(1)))
     End Sub
 
+    <Fact>
+    Public Sub Transplant_Records_With_Their_Drug_List()
+        Dim Codes As New List(Of Long)
+        Dim Seen = Harness.Boxes("OK", Sub()
+                                           Donors()
+                                           For Each Living In {True, False}
+                                               ClinicalTests.Arm(Of frm_C_Peyvand)(0, Sub(f)
+                                                                                          Codes.Add(Val(f.txtCode.Text))
+                                                                                          f.Z_Bimar.ID = If(Living, "1701", "1702")
+                                                                                          f.Z_Doctor.ID = "1701"
+                                                                                          f.Z_Sl_Peyvand.ID = 1601
+                                                                                          f.RadioButton1.Checked = Living
+                                                                                          f.RadioButton2.Checked = Not Living
+                                                                                          f.Z_Ehda.ID = "1701"
+                                                                                          f.Z_Jasad.ID = "1801"
+                                                                                          f.Z_List_Daro.ID = "1271,1274"
+                                                                                          f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                                          f.Z_Hosbital.ID = "1801"
+                                                                                          f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                                      End Sub)
+                                               Menu(Z_SH.Noe_SMA.C_Peyvand)
+                                           Next
+                                           ' Edit: the donor kind and the drugs come back.
+                                           ClinicalTests.Arm(Of frm_C_Peyvand)(Codes(1), Sub(f) Assert.Equal("True 1801 1271,1274", f.RadioButton2.Checked & " " & f.Z_Jasad.ID & " " & f.Z_List_Daro.ID))
+                                           Menu(Z_SH.Noe_SMA.C_Peyvand)
+                                       End Sub)
+        Assert.Equal({"لطفا بیمارستان را وارد كنيد", "لطفا بیمارستان را وارد كنيد"}, ClinicalTests.Texts(Seen))
+        Assert.Equal("1701 1701 1801 1271,1274", Harness.Find("Select LTrim(Code_M) + ' ' + LTrim(Code_EH) + ' ' + LTrim(Code_HB) + ' ' + Code_List_Daro From C_Peyvand Where Code_J IS NULL AND Code_MP IS NULL AND Code_PV = " & Codes(0)))
+        Assert.Equal("1702 1801", Harness.Find("Select LTrim(Code_M) + ' ' + LTrim(Code_J) From C_Peyvand Where Code_EH IS NULL AND Code_PV = " & Codes(1)))
+    End Sub
+
+    <Fact>
+    Public Sub Rejections_With_And_Without_Relisting()
+        Dim Codes As New List(Of Long)
+        Dim Seen = Harness.Boxes("OK", Sub()
+                                           Donors()
+                                           For Each Relist In {True, False}
+                                               ClinicalTests.Arm(Of frm_C_Reject)(0, Sub(f)
+                                                                                         Codes.Add(Val(f.txtCode.Text))
+                                                                                         f.Z_Bimar.ID = If(Relist, "1702", "1701")
+                                                                                         f.Z_Doctor.ID = "1701"
+                                                                                         f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                                         f.Z_SL_Noe.ID = 1781
+                                                                                         f.CHB_Bimar.Checked = Relist
+                                                                                         f.Z_C_Olaviat.SelectedIndex = 4
+                                                                                         f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                                     End Sub)
+                                               Menu(Z_SH.Noe_SMA.C_Reject)
+                                           Next
+                                       End Sub)
+        Assert.Equal({"لطفا علت رد پیوند را وارد كنيد", "لطفا علت رد پیوند را وارد كنيد"}, ClinicalTests.Texts(Seen))
+        Assert.Equal("1702 1 5", Harness.Find("Select LTrim(Code_M) + ' ' + LTrim(IS_RJ) + ' ' + LTrim(Olaviat_RJ) From C_Reject Where Code_SL_Noe_RJ = 1781 AND Code_RJ = " & Codes(0)))
+        Assert.Equal("1701 0", Harness.Find("Select LTrim(Code_M) + ' ' + LTrim(IS_RJ) From C_Reject Where Olaviat_RJ IS NULL AND Code_RJ = " & Codes(1)))
+    End Sub
+
 End Class

@@ -25,6 +25,11 @@ Public Class TransplantTests
         Assert.True(MdlsPoblic.ESH_Data.Sql_Command(Owner, S))
     End Sub
 
+    ' The patients (of this class, 1801-1803) a candidates' grid shows, in its order.
+    Private Shared Function Candidates(ByVal G As ESH.Tools.ESHDataGridView) As String
+        Return String.Join(" ", G.Rows.Select(Function(r) CStr(r.Cells("کد بیمار").Value)).Where(Function(c) c Like "180#"))
+    End Function
+
     Private Shared Sub Menu(ByVal Noe As Z_SH.Noe_SMA)
         Mdls_Amval.MDL_Form_SMA(Owner, Noe, False, False, Nothing)
     End Sub
@@ -108,6 +113,74 @@ Public Class TransplantTests
         Assert.Equal({"لطفا علت رد پیوند را وارد كنيد", "لطفا علت رد پیوند را وارد كنيد"}, ClinicalTests.Texts(Seen))
         Assert.Equal("1702 1 5", Harness.Find("Select LTrim(Code_M) + ' ' + LTrim(IS_RJ) + ' ' + LTrim(Olaviat_RJ) From C_Reject Where Code_SL_Noe_RJ = 1781 AND Code_RJ = " & Codes(0)))
         Assert.Equal("1701 0", Harness.Find("Select LTrim(Code_M) + ' ' + LTrim(IS_RJ) From C_Reject Where Olaviat_RJ IS NULL AND Code_RJ = " & Codes(1)))
+    End Sub
+
+    <Fact>
+    Public Sub Offer_Lists_Matching_Paying_Patients_Up_To_N()
+        Dim Codes As New List(Of Long)
+        Dim Lists As New List(Of String)
+        Dim Seen = Harness.Boxes("OK", Sub()
+                                           Donors()
+                                           ' Top 1, the first candidate offered; then top 10, the second.
+                                           For Row As Integer = 0 To 1
+                                               ClinicalTests.Arm(Of frm_C_Offer)(0, Sub(f)
+                                                                                        Codes.Add(Val(f.txtCode.Text))
+                                                                                        f.txtSN.Text = If(Row = 0, "1", "10")
+                                                                                        f.Z_Ehda.ID = "1801"
+                                                                                        Lists.Add(Candidates(f.MSH1))
+                                                                                        f.MSH1.CurrentRowIndex = Row
+                                                                                        f.cmd_ADD.PerformClick()
+                                                                                        f.Z_SL_Labratovar.ID = 1802
+                                                                                        f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                                        f.Z_Hosbital.ID = "1801"
+                                                                                        f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                                                                                    End Sub)
+                                               Menu(Z_SH.Noe_SMA.C_Offer)
+                                           Next
+                                       End Sub)
+        Assert.Equal({"لطفا بیمارستان را وارد كنيد", "لطفا بیمارستان را وارد كنيد"}, ClinicalTests.Texts(Seen))
+        ' A+ donor: A+ and AB- patients match, by their last deposit first; B+ does not.
+        Assert.Equal({"1801", "1801 1802"}, Lists)
+        Assert.Equal("1801 1801 1801", Harness.Find("Select LTrim(Code_EH) + ' ' + LTrim(Code_M) + ' ' + LTrim(Code_HB) From C_Offer Where Code_SL_List = 1802 AND Code_Offer = " & Codes(0)))
+        Assert.Equal("1802", Harness.Find("Select Code_M From C_Offer Where Code_Offer = " & Codes(1)))
+    End Sub
+
+    <Fact>
+    Public Sub Proposed_List_Ranks_By_Score_And_Drops_Its_Table()
+        Dim Shown As New List(Of String)
+        Dim Work As String = "Select Count(*) From sys.tables Where name Like 'frm_C_List_JasadT_%'"
+        Dim Seen = Harness.Boxes("OK", Sub()
+                                           Donors()
+                                           Harness.When_Open(Of frm_C_List_Jasad)(Sub(f)
+                                                                                     f.Z_Ehda.ID = "1801"
+                                                                                     f.Cmd_Refresh.PerformClick()
+                                                                                     Shown.Add(Candidates(f.MSH1))
+                                                                                     f.cmd_ADD.PerformClick()
+                                                                                     Shown.Add(Candidates(f.MSH2))
+                                                                                     f.cmd_ADDALL.PerformClick()
+                                                                                     Shown.Add(Candidates(f.MSH2))
+                                                                                     f.MSH2.CurrentRowIndex = 0
+                                                                                     f.cmd_Del.PerformClick()
+                                                                                     Shown.Add(Candidates(f.MSH2))
+                                                                                     f.cmd_DellALL.PerformClick()
+                                                                                     Shown.Add(f.MSH2.RowCount & " " & Harness.Find(Work))
+                                                                                     ' "+": the patients' list, only those who match, picks one.
+                                                                                     Harness.When_Open(Of frm_MSH)(Sub(m)
+                                                                                                                      Dim L = m.MSH.Rows.Select(Function(r) CStr(r.Cells(0).Value)).ToList
+                                                                                                                      Shown.Add(String.Join(" ", L.Where(Function(c) c Like "180#")))
+                                                                                                                      m.MSH.CurrentRowIndex = L.IndexOf("1801")
+                                                                                                                      m.cmdSelect_Click(m.cmdSelect, EventArgs.Empty)
+                                                                                                                  End Sub)
+                                                                                     f.CmdSNew_Click(f.CmdSNew, EventArgs.Empty)
+                                                                                     Shown.Add(Candidates(f.MSH2))
+                                                                                     f.CmdExit.PerformClick()
+                                                                                 End Sub)
+                                           subMain.MDL_Form_Load(Owner, New frm_C_List_Jasad(0), True, True)
+                                       End Sub)
+        Assert.Empty(Seen)
+        ' Score: months since each deposit × its millions; the B+ patient does not match.
+        Assert.Equal({"1802 1801", "1802", "1802 1801", "1801", "0 1", "1801 1802", "1801"}, Shown)
+        Assert.Equal("0", Harness.Find(Work))
     End Sub
 
 End Class

@@ -84,6 +84,7 @@ Public Class ClinicalTests
                                                                                                                          d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
                                                                                                                          d.Z_Azmayesh_Noe.ID = "1701"
                                                                                                                          Assert.False(d.Z_C_Neghative.Visible)
+                                                                                                                         Assert.Equal("mg/dL 15 - 45", d.lblVahed.Text & " " & d.lblNormal.Text)
                                                                                                                          d.txtMin.Text = "60"
                                                                                                                          d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
                                                                                                                          d.Z_Azmayesh_Noe.ID = "1702"

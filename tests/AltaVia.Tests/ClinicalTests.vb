@@ -38,9 +38,12 @@ Public Class ClinicalTests
         Return Seen.Select(Function(s) s.Substring(s.IndexOf(vbLf) + 1)).ToArray
     End Function
 
-    Private Shared Sub Menu(ByVal Noe As Z_SH.Noe_SMA)
-        Mdls_Amval.MDL_Form_SMA(Owner, Noe, False, False, Nothing)
-    End Sub
+    ' The main window (opened once, behind the lock): its menu items and shortcuts open the screens.
+    Private Shared Main_Form As MdiMainForm
+    Friend Shared Function Main() As MdiMainForm
+        If Main_Form Is Nothing Then Main_Form = New MdiMainForm : Main_Form.Show() : Application.DoEvents()
+        Return Main_Form
+    End Function
 
     <Fact>
     Public Sub Lab_Test_Types_From_The_Shortcut()
@@ -60,7 +63,7 @@ Public Class ClinicalTests
                                                                                 f.Z_SL_Vahed.ID = 1751
                                                                                 f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
                                                                             End Sub)
-                                               MdlsGraphic.Mdl_Short_Open(Owner, Z_SH.Noe_SMA.C_Azmayesh_Noe)
+                                               CType(Main.Panel1.Controls("Short_" & CInt(Z_SH.Noe_SMA.C_Azmayesh_Noe)), Button).PerformClick()
                                            Next
                                        End Sub)
         Assert.Equal({"لطفا واحد اندازه گیری را وارد كنيد"}, Texts(Seen))
@@ -70,12 +73,12 @@ Public Class ClinicalTests
 
     <Fact>
     Public Sub Lab_Results_Of_Patients_Donors_And_Dialysis_Patients()
-        Dim Kinds = {Z_SH.Noe_SMA.C_Azmayesh_Bimar, Z_SH.Noe_SMA.C_Azmayesh_Ehda, Z_SH.Noe_SMA.C_Azmayesh_Dializ}
         Dim Codes As New List(Of Long)
         Dim Shown As New List(Of String)
         Dim Seen = Harness.Boxes("OK", Sub()
                                            People()
-                                           For Each Noe In Kinds
+                                           Dim Items = {Main.Mt_C_Azmayesh_Bimar, Main.Mt_C_Azmayesh_Ehda, Main.Mt_C_Azmayesh_Dializ}
+                                           For Each Item In Items
                                                Arm(Of frm_C_Azmayesh)(0, Sub(f)
                                                                              Codes.Add(Val(f.txtCode.Text))
                                                                              f.Z_Doctor.ID = "1701"
@@ -100,11 +103,11 @@ Public Class ClinicalTests
                                                                              f.Z_Bimar.ID = "1701"
                                                                              f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
                                                                          End Sub)
-                                               Menu(Noe)
+                                               Item.PerformClick()
                                            Next
                                            ' Edit: the saved results come back into the form.
                                            Arm(Of frm_C_Azmayesh)(Codes(0), Sub(f) Shown.Add(f.Z_Bimar.Text & " " & f.MSH.RowCount))
-                                           Menu(Kinds(0))
+                                           Items(0).PerformClick()
                                        End Sub)
         Assert.Equal({"لطفا آزمایش را وارد كنيد", "لطفا بیمار را وارد كنيد", "لطفا آزمایش را وارد كنيد", "لطفا اهداءکننده را وارد كنيد", "لطفا آزمایش را وارد كنيد", "لطفا بیمار را وارد كنيد"}, Texts(Seen))
         Assert.Equal({"Urea 60 15 - 45", "HBsAg 1 "}, Shown.Take(2))
@@ -120,7 +123,7 @@ Public Class ClinicalTests
         Dim Codes As New List(Of Long)
         Dim Seen = Harness.Boxes("OK", Sub()
                                            People()
-                                           For Each Noe In {Z_SH.Noe_SMA.C_Madarek_Bimar, Z_SH.Noe_SMA.C_Madarek_Ehda}
+                                           For Each Item In {Main.Mt_C_Madarek_M, Main.Mt_C_Madarek_EH}
                                                Arm(Of frm_C_Madrak)(0, Sub(f)
                                                                            Codes.Add(Val(f.txtCode.Text))
                                                                            f.Z_Bimar.ID = "1701"
@@ -131,7 +134,7 @@ Public Class ClinicalTests
                                                                            f.Z_Pic1.Image = New Drawing.Bitmap(8, 8)
                                                                            f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
                                                                        End Sub)
-                                               Menu(Noe)
+                                               Item.PerformClick()
                                            Next
                                        End Sub)
         Assert.Equal({"لطفا تصویر را وارد کنید", "لطفا تصویر را وارد کنید"}, Texts(Seen))
@@ -148,7 +151,7 @@ Public Class ClinicalTests
         Dim Codes As New List(Of Long)
         Dim Seen = Harness.Boxes("OK", Sub()
                                            People()
-                                           For Each Noe In {Z_SH.Noe_SMA.C_Moshavere_Bimar, Z_SH.Noe_SMA.C_Moshavere_Ehda}
+                                           For Each Item In {Main.Mt_C_Moshaver_M, Main.Mt_C_Moshaver_Eh}
                                                Arm(Of frm_C_Moshavere)(0, Sub(f)
                                                                               Codes.Add(Val(f.txtCode.Text))
                                                                               f.Z_Bimar.ID = "1701"
@@ -156,10 +159,10 @@ Public Class ClinicalTests
                                                                               f.Z_Sl_Natije.ID = 1631
                                                                               f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
                                                                               f.Z_SL_Noe.ID = 1623
-                                                                              f.txtMatn.Text = "Noe " & Noe
+                                                                              f.txtMatn.Text = Item.Name
                                                                               f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
                                                                           End Sub)
-                                               Menu(Noe)
+                                               Item.PerformClick()
                                            Next
                                        End Sub)
         Assert.Equal({"لطفا نوع مشاوره را وارد كنيد", "لطفا نوع مشاوره را وارد كنيد"}, Texts(Seen))

@@ -30,10 +30,6 @@ Public Class TransplantTests
         Return String.Join(" ", G.Rows.Select(Function(r) CStr(r.Cells("کد بیمار").Value)).Where(Function(c) c Like "180#"))
     End Function
 
-    Private Shared Sub Menu(ByVal Noe As Z_SH.Noe_SMA)
-        Mdls_Amval.MDL_Form_SMA(Owner, Noe, False, False, Nothing)
-    End Sub
-
     <Fact>
     Public Sub Transplant_Permits_For_Living_And_Brain_Dead_Donors()
         Dim Codes As New List(Of Long)
@@ -52,7 +48,7 @@ Public Class TransplantTests
                                                                                             f.Z_C_Foriat.SelectedIndex = 9
                                                                                             f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
                                                                                         End Sub)
-                                               Menu(Z_SH.Noe_SMA.C_Mojavez_P)
+                                               ClinicalTests.Main.Mt_P_Mojavez.PerformClick()
                                            Next
                                        End Sub)
         Assert.Equal({"لطفا پزشک را وارد كنيد", "لطفا پزشک را وارد كنيد"}, ClinicalTests.Texts(Seen))
@@ -80,11 +76,11 @@ Public Class TransplantTests
                                                                                           f.Z_Hosbital.ID = "1801"
                                                                                           f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
                                                                                       End Sub)
-                                               Menu(Z_SH.Noe_SMA.C_Peyvand)
+                                               ClinicalTests.Main.Mt_P_Peyvand.PerformClick()
                                            Next
                                            ' Edit: the donor kind and the drugs come back.
                                            ClinicalTests.Arm(Of frm_C_Peyvand)(Codes(1), Sub(f) Assert.Equal("True 1801 1271,1274", f.RadioButton2.Checked & " " & f.Z_Jasad.ID & " " & f.Z_List_Daro.ID))
-                                           Menu(Z_SH.Noe_SMA.C_Peyvand)
+                                           ClinicalTests.Main.Mt_P_Peyvand.PerformClick()
                                        End Sub)
         Assert.Equal({"لطفا بیمارستان را وارد كنيد", "لطفا بیمارستان را وارد كنيد"}, ClinicalTests.Texts(Seen))
         Assert.Equal("1701 1701 1801 1271,1274", Harness.Find("Select LTrim(Code_M) + ' ' + LTrim(Code_EH) + ' ' + LTrim(Code_HB) + ' ' + Code_List_Daro From C_Peyvand Where Code_J IS NULL AND Code_MP IS NULL AND Code_PV = " & Codes(0)))
@@ -107,7 +103,7 @@ Public Class TransplantTests
                                                                                          f.Z_C_Olaviat.SelectedIndex = 4
                                                                                          f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
                                                                                      End Sub)
-                                               Menu(Z_SH.Noe_SMA.C_Reject)
+                                               ClinicalTests.Main.Mt_P_Reject.PerformClick()
                                            Next
                                        End Sub)
         Assert.Equal({"لطفا علت رد پیوند را وارد كنيد", "لطفا علت رد پیوند را وارد كنيد"}, ClinicalTests.Texts(Seen))
@@ -135,7 +131,7 @@ Public Class TransplantTests
                                                                                         f.Z_Hosbital.ID = "1801"
                                                                                         f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
                                                                                     End Sub)
-                                               Menu(Z_SH.Noe_SMA.C_Offer)
+                                               ClinicalTests.Main.Mt_P_List.PerformClick()
                                            Next
                                        End Sub)
         Assert.Equal({"لطفا بیمارستان را وارد كنيد", "لطفا بیمارستان را وارد كنيد"}, ClinicalTests.Texts(Seen))
@@ -175,7 +171,7 @@ Public Class TransplantTests
                                                                                      Shown.Add(Candidates(f.MSH2))
                                                                                      f.CmdExit.PerformClick()
                                                                                  End Sub)
-                                           subMain.MDL_Form_Load(Owner, New frm_C_List_Jasad(0), True, True)
+                                           ClinicalTests.Main.Mt_P_List_Jasad.PerformClick()
                                        End Sub)
         Assert.Empty(Seen)
         ' Score: months since each deposit × its millions; the B+ patient does not match.

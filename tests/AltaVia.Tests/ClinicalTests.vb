@@ -23,14 +23,14 @@ Public Class ClinicalTests
     ' row Code opens the kind's form T, where Fill acts.
     Friend Shared Sub Arm(Of T As Form)(ByVal Code As Long, ByVal Fill As Action(Of T))
         Harness.When_Open(Of frm_MSH)(Sub(m)
-                                          Harness.When_Open(Of T)(Fill)
-                                          If Code = 0 Then m.cmdNew_Click(m.cmdNew, EventArgs.Empty) : Exit Sub
-                                          For i As Integer = 0 To m.MSH.RowCount - 1
-                                              m.MSH.CurrentRowIndex = i
-                                              If Val(m.MSH.CurrentDataRow(0)) = Code Then Exit For
-                                          Next
-                                          m.cmdEdit_Click(m.cmdEdit, EventArgs.Empty)
-                                      End Sub)
+            Harness.When_Open(Of T)(Fill)
+            If Code = 0 Then m.cmdNew_Click(m.cmdNew, EventArgs.Empty) : Exit Sub
+            For i As Integer = 0 To m.MSH.RowCount - 1
+                m.MSH.CurrentRowIndex = i
+                If Val(m.MSH.CurrentDataRow(0)) = Code Then Exit For
+            Next
+            m.cmdEdit_Click(m.cmdEdit, EventArgs.Empty)
+        End Sub)
     End Sub
 
     ' The messages of the boxes Harness.Boxes saw, without their titles.
@@ -49,23 +49,23 @@ Public Class ClinicalTests
     Public Sub Lab_Test_Types_From_The_Shortcut()
         Dim Codes As New List(Of Long)
         Dim Seen = Harness.Boxes("OK", Sub()
-                                           ' A number test with its range (refused first without a unit), then a
-                                           ' negative/positive one whose normal result is Positive.
-                                           For Each Noe As Integer In {2, 0}
-                                               Arm(Of frm_C_Azmayesh_Noe)(0, Sub(f)
-                                                                                Codes.Add(Val(f.txtCode.Text))
-                                                                                f.txtName.Text = "Test" & Noe
-                                                                                f.Z_C_Noe.SelectedIndex = Noe
-                                                                                f.txtMin.Text = "1.5"
-                                                                                f.txtMax.Text = "3"
-                                                                                f.Z_C_Neghative.SelectedIndex = 1
-                                                                                If Noe = 2 Then f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
-                                                                                f.Z_SL_Vahed.ID = 1751
-                                                                                f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
-                                                                            End Sub)
-                                               CType(Main.Panel1.Controls("Short_" & CInt(Z_SH.Noe_SMA.C_Azmayesh_Noe)), Button).PerformClick()
-                                           Next
-                                       End Sub)
+            ' A number test with its range (refused first without a unit), then a
+            ' negative/positive one whose normal result is Positive.
+            For Each Noe As Integer In {2, 0}
+                Arm(Of frm_C_Azmayesh_Noe)(0, Sub(f)
+                    Codes.Add(Val(f.txtCode.Text))
+                    f.txtName.Text = "Test" & Noe
+                    f.Z_C_Noe.SelectedIndex = Noe
+                    f.txtMin.Text = "1.5"
+                    f.txtMax.Text = "3"
+                    f.Z_C_Neghative.SelectedIndex = 1
+                    If Noe = 2 Then f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                    f.Z_SL_Vahed.ID = 1751
+                    f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                End Sub)
+                CType(Main.Panel1.Controls("Short_" & CInt(Z_SH.Noe_SMA.C_Azmayesh_Noe)), Button).PerformClick()
+            Next
+        End Sub)
         Assert.Equal({"لطفا واحد اندازه گیری را وارد كنيد"}, Texts(Seen))
         Assert.Equal("2 1.5 - 3", Harness.Find("Select LTrim(Noe_CAN) + ' ' + dbo.Get_Normal_Range(Code_CAN) From C_Azmayesh_Noe Where Code_CAN = " & Codes(0)))
         Assert.Equal("0 1", Harness.Find("Select LTrim(Noe_CAN) + ' ' + LTrim(Min_Can) From C_Azmayesh_Noe Where Code_CAN = " & Codes(1)))
@@ -76,39 +76,39 @@ Public Class ClinicalTests
         Dim Codes As New List(Of Long)
         Dim Shown As New List(Of String)
         Dim Seen = Harness.Boxes("OK", Sub()
-                                           People()
-                                           Dim Items = {Main.Mt_C_Azmayesh_Bimar, Main.Mt_C_Azmayesh_Ehda, Main.Mt_C_Azmayesh_Dializ}
-                                           For Each Item In Items
-                                               Arm(Of frm_C_Azmayesh)(0, Sub(f)
-                                                                             Codes.Add(Val(f.txtCode.Text))
-                                                                             f.Z_Doctor.ID = "1701"
-                                                                             ' Urea 60 (its range is 15-45) and HBsAg Positive (normal Negative).
-                                                                             Harness.When_Open(Of frm_C_Azmayesh_Dtl)(Sub(d)
-                                                                                                                         d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
-                                                                                                                         d.Z_Azmayesh_Noe.ID = "1701"
-                                                                                                                         Assert.False(d.Z_C_Neghative.Visible)
-                                                                                                                         Assert.Equal("mg/dL 15 - 45", d.lblVahed.Text & " " & d.lblNormal.Text)
-                                                                                                                         d.txtMin.Text = "60"
-                                                                                                                         d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
-                                                                                                                         d.Z_Azmayesh_Noe.ID = "1702"
-                                                                                                                         Assert.True(d.Z_C_Neghative.Visible)
-                                                                                                                         d.Z_C_Neghative.SelectedIndex = 1
-                                                                                                                         d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
-                                                                                                                     End Sub)
-                                                                             f.CmdSNew_Click(f.CmdSNew, EventArgs.Empty)
-                                                                             For Each R As DataGridViewRow In f.MSH.Rows
-                                                                                 Shown.Add(R.Cells("آزمایش").Value & " " & R.Cells("نتیجه").Value & " " & R.Cells("محدوده نرمال").Value)
-                                                                             Next
-                                                                             f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
-                                                                             f.Z_Bimar.ID = "1701"
-                                                                             f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
-                                                                         End Sub)
-                                               Item.PerformClick()
-                                           Next
-                                           ' Edit: the saved results come back into the form.
-                                           Arm(Of frm_C_Azmayesh)(Codes(0), Sub(f) Shown.Add(f.Z_Bimar.Text & " " & f.MSH.RowCount))
-                                           Items(0).PerformClick()
-                                       End Sub)
+            People()
+            Dim Items = {Main.Mt_C_Azmayesh_Bimar, Main.Mt_C_Azmayesh_Ehda, Main.Mt_C_Azmayesh_Dializ}
+            For Each Item In Items
+                Arm(Of frm_C_Azmayesh)(0, Sub(f)
+                    Codes.Add(Val(f.txtCode.Text))
+                    f.Z_Doctor.ID = "1701"
+                    ' Urea 60 (its range is 15-45) and HBsAg Positive (normal Negative).
+                    Harness.When_Open(Of frm_C_Azmayesh_Dtl)(Sub(d)
+                        d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
+                        d.Z_Azmayesh_Noe.ID = "1701"
+                        Assert.False(d.Z_C_Neghative.Visible)
+                        Assert.Equal("mg/dL 15 - 45", d.lblVahed.Text & " " & d.lblNormal.Text)
+                        d.txtMin.Text = "60"
+                        d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
+                        d.Z_Azmayesh_Noe.ID = "1702"
+                        Assert.True(d.Z_C_Neghative.Visible)
+                        d.Z_C_Neghative.SelectedIndex = 1
+                        d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
+                    End Sub)
+                    f.CmdSNew_Click(f.CmdSNew, EventArgs.Empty)
+                    For Each R As DataGridViewRow In f.MSH.Rows
+                        Shown.Add(R.Cells("آزمایش").Value & " " & R.Cells("نتیجه").Value & " " & R.Cells("محدوده نرمال").Value)
+                    Next
+                    f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                    f.Z_Bimar.ID = "1701"
+                    f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                End Sub)
+                Item.PerformClick()
+            Next
+            ' Edit: the saved results come back into the form.
+            Arm(Of frm_C_Azmayesh)(Codes(0), Sub(f) Shown.Add(f.Z_Bimar.Text & " " & f.MSH.RowCount))
+            Items(0).PerformClick()
+        End Sub)
         Assert.Equal({"لطفا آزمایش را وارد كنيد", "لطفا بیمار را وارد كنيد", "لطفا آزمایش را وارد كنيد", "لطفا اهداءکننده را وارد كنيد", "لطفا آزمایش را وارد كنيد", "لطفا بیمار را وارد كنيد"}, Texts(Seen))
         Assert.Equal({"Urea 60 15 - 45", "HBsAg 1 "}, Shown.Take(2))
         Assert.Equal("Ali One 2", Shown.Last)
@@ -122,21 +122,21 @@ Public Class ClinicalTests
     Public Sub Medical_Documents_Need_A_Picture_And_Expire()
         Dim Codes As New List(Of Long)
         Dim Seen = Harness.Boxes("OK", Sub()
-                                           People()
-                                           For Each Item In {Main.Mt_C_Madarek_M, Main.Mt_C_Madarek_EH}
-                                               Arm(Of frm_C_Madrak)(0, Sub(f)
-                                                                           Codes.Add(Val(f.txtCode.Text))
-                                                                           f.Z_Bimar.ID = "1701"
-                                                                           f.Z_Doctor.ID = "1701"
-                                                                           f.Z_Sl_Noe.ID = 1703
-                                                                           f.Z_SL_Mohal.ID = 1711
-                                                                           f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
-                                                                           f.Z_Pic1.Image = New Drawing.Bitmap(8, 8)
-                                                                           f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
-                                                                       End Sub)
-                                               Item.PerformClick()
-                                           Next
-                                       End Sub)
+            People()
+            For Each Item In {Main.Mt_C_Madarek_M, Main.Mt_C_Madarek_EH}
+                Arm(Of frm_C_Madrak)(0, Sub(f)
+                    Codes.Add(Val(f.txtCode.Text))
+                    f.Z_Bimar.ID = "1701"
+                    f.Z_Doctor.ID = "1701"
+                    f.Z_Sl_Noe.ID = 1703
+                    f.Z_SL_Mohal.ID = 1711
+                    f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                    f.Z_Pic1.Image = New Drawing.Bitmap(8, 8)
+                    f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                End Sub)
+                Item.PerformClick()
+            Next
+        End Sub)
         Assert.Equal({"لطفا تصویر را وارد کنید", "لطفا تصویر را وارد کنید"}, Texts(Seen))
         Assert.Equal("1701", Harness.Find("Select Code_M From C_Madarek Where Code_EH IS NULL AND Code_MD = " & Codes(0)))
         Assert.Equal("1701", Harness.Find("Select Code_EH From C_Madarek Where Code_M IS NULL AND Code_MD = " & Codes(1)))
@@ -150,21 +150,21 @@ Public Class ClinicalTests
     Public Sub Consultations_Of_Patients_And_Donors()
         Dim Codes As New List(Of Long)
         Dim Seen = Harness.Boxes("OK", Sub()
-                                           People()
-                                           For Each Item In {Main.Mt_C_Moshaver_M, Main.Mt_C_Moshaver_Eh}
-                                               Arm(Of frm_C_Moshavere)(0, Sub(f)
-                                                                              Codes.Add(Val(f.txtCode.Text))
-                                                                              f.Z_Bimar.ID = "1701"
-                                                                              f.Z_Doctor.ID = "1701"
-                                                                              f.Z_Sl_Natije.ID = 1631
-                                                                              f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
-                                                                              f.Z_SL_Noe.ID = 1623
-                                                                              f.txtMatn.Text = Item.Name
-                                                                              f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
-                                                                          End Sub)
-                                               Item.PerformClick()
-                                           Next
-                                       End Sub)
+            People()
+            For Each Item In {Main.Mt_C_Moshaver_M, Main.Mt_C_Moshaver_Eh}
+                Arm(Of frm_C_Moshavere)(0, Sub(f)
+                    Codes.Add(Val(f.txtCode.Text))
+                    f.Z_Bimar.ID = "1701"
+                    f.Z_Doctor.ID = "1701"
+                    f.Z_Sl_Natije.ID = 1631
+                    f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                    f.Z_SL_Noe.ID = 1623
+                    f.txtMatn.Text = Item.Name
+                    f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
+                End Sub)
+                Item.PerformClick()
+            Next
+        End Sub)
         Assert.Equal({"لطفا نوع مشاوره را وارد كنيد", "لطفا نوع مشاوره را وارد كنيد"}, Texts(Seen))
         Assert.Equal("1701", Harness.Find("Select Code_M From C_Moshavere Where Code_EH IS NULL AND Code_SL_Noe_MV = 1623 AND Code_MV = " & Codes(0)))
         Assert.Equal("1701", Harness.Find("Select Code_EH From C_Moshavere Where Code_M IS NULL AND Code_SL_Natije_MV = 1631 AND Code_MV = " & Codes(1)))

@@ -18,4 +18,14 @@ for i in $(seq 1 100); do grep -q "listening" "$DATA/server.log" && break; sleep
 # The runner sits beside the program, so the program's folder (Setting, Error) is $OUT.
 cp -r ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/. "$OUT/"
 cd "$OUT"
-MONO_IOMAP=all xvfb-run -a mono xunit.console.exe AltaVia.Tests.dll -noappdomain -parallel none "$@"
+rm -f results.xml
+# Mono at times crashes while it tears the forms down after the runner has written its results, so
+# the results file, not the exit code, tells how the run went.
+MONO_IOMAP=all xvfb-run -a mono xunit.console.exe AltaVia.Tests.dll -noappdomain -parallel none -xml results.xml "$@" || true
+python3 - <<'PY'
+import sys, xml.etree.ElementTree as E
+a = E.parse("results.xml").getroot().find("assembly")
+t, f, e = (int(a.get(k) or 0) for k in ("total", "failed", "errors"))
+print(f"{int(a.get('passed') or 0)} passed, {f + e} failed")
+sys.exit(0 if t > 0 and f + e == 0 else 1)
+PY

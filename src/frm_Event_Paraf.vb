@@ -43,6 +43,11 @@ Public Class frm_Event_Paraf
         ' ID_Event as its ID_Event_G. Quotes are doubled so the note stays one SQL literal. If no
         ' row matches, nothing is inserted.
         SQL &= " Select " & Val(Z_Users.ID) & "," & 50 & ",Status_Event,Getdate(),Code_ANS,Code_ANR,Code_Mail,Code_Gharar,Code_Jalase,Code_S_Jalase,Code_SP,ID_RCV,ID_Event,'" & txtMatn.Text.Trim.Replace("'", "''") & "' From E_Event Where ID_Event = " & ID_Event_G
-        Return ESH_Data.Sql_Command(Me, SQL, True, "", Nothing)
+        If Not ESH_Data.Sql_Command(Me, SQL, True, "", Nothing) Then Return False
+        ' The copied status is the original's (already seen); the referral waits (1) for its user's log-in.
+        Using Cmd As New SqlClient.SqlCommand("Update E_Event Set Status_Event = 1 Where ID_Event = (Select Max(ID_Event) From E_Event Where ID_Event_G = @G)", ESH_Data.Con)
+            Cmd.Parameters.Add("@G", SqlDbType.Int).Value = ID_Event_G
+            Return Cmd.ExecuteNonQuery() > 0
+        End Using
     End Function
 End Class

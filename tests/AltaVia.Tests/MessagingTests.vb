@@ -92,7 +92,7 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
-    Public Sub Job53_Job62_Instant_SMS_Reaches_The_Gateway_And_Pops_Up()
+    Public Sub Job53_Instant_SMS_Reaches_The_Gateway_And_Pops_Up()
         Dim F = Main()
         F.Mt_SMS_SendOne.PerformClick()
         Dim S = Open_Form("frm_SMS_Send")
@@ -191,6 +191,174 @@ Public Class MessagingTests
         Assert.Contains(Seen2, Function(m) m.Contains("شماره ای برای ارسال انتخاب نشده است"))
         Assert.Equal("09120000572|958", Find("Select Mobile + '|' + ltrim(Code_SMS) From SMS_Send Where Matn_Send = N'فقط یکی'"))
         Assert.Equal(Before + Doctors + 1, Val(Find("Select Count(*) From SMS_Send")))
+    End Sub
+
+    ' The logged-in admin's mail account (Email_User), or none.
+    Private Shared Sub Account(ByVal Email As String)
+        Run("Delete From Email_User Where Code_User = 1")
+        If Email <> "" Then Run("Insert into Email_User (Code_User,Email,Pass_Email,Name_Email) values (1,'" & Email & "','',N'مدیر')")
+    End Sub
+
+    Private Shared Function Send_Mail(ByVal F As MdiMainForm, ByVal [To] As String, ByVal Subject As String) As List(Of String)
+        F.Mt_Email_Send.PerformClick()
+        Dim S = Open_Form("frm_Email_Send")
+        Box(S, 0).Text = [To]
+        Box(S, 1).Text = Subject
+        Box(S, 3).Text = "متن " & Subject
+        Dim Seen = Press(S, "ارسال")
+        If S.Visible Then S.Close()
+        Return Seen
+    End Function
+
+    <Fact>
+    Public Sub Job58_Mail_Server_And_User_Account_Are_Saved()
+        Dim F = Main()
+        On_Open("frm_Email_Setting", Sub(d)
+                                         Box(d, 0).Text = "127.0.0.1"
+                                         Box(d, 1).Text = "2525"
+                                         Box(d, 3).Text = "1110"
+                                         Press(d, "ذخیره")
+                                     End Sub)
+        F.Mt_Email_Setting.PerformClick()
+        Assert.Equal("127.0.0.1|2525|1110", Find("Select SMTP_Server + '|' + ltrim(SMTP_Port) + '|' + ltrim(POP_Port) From Email_Server"))
+        Dim Seen As New List(Of String)
+        On_Open("frm_ST_User_Email", Sub(d)
+                                         Box(d, 1).Text = "admin58@altavia.local"
+                                         Box(d, 2).Text = "رمز۵۸"
+                                         Seen = Press(d, "ذخیره")
+                                     End Sub)
+        F.Mt_Email_User.PerformClick()
+        Assert.Contains(Seen, Function(m) m.Contains("ذخیره شد"))
+        Assert.Equal("admin58@altavia.local", Find("Select Email From Email_User Where Code_User = 1"))
+        Assert.Equal("رمز۵۸", MdlsPoblic.ESH_Public.Mdl_DecryptStr(Find("Select Pass_Email From Email_User Where Code_User = 1"), Mdls_Andikator.Pass_Atach))
+    End Sub
+
+    <Fact>
+    Public Sub Job59_Mail_Goes_To_The_Server_Is_Kept_As_Sent_And_Pops_Up()
+        Dim F = Main()
+        Account("admin59@altavia.local")
+        Dim Outbox = Path.Combine(Dir, "Mail", "Outbox")
+        Dim Before = Directory.GetFiles(Outbox).Length
+        Assert.Contains(Send_Mail(F, "", "نامه ۵۹"), Function(m) m.Contains("آدرس گیرنده را وارد کنید"))
+        Assert.Empty(Send_Mail(F, "a59@x.ir,b59@y.ir", "نامه ۵۹"))
+        Assert.Equal(Before + 1, Directory.GetFiles(Outbox).Length)
+        Assert.Equal("admin59@altavia.local|a59@x.ir,b59@y.ir|متن نامه ۵۹", Find("Select From_Mail + '|' + To_Mail + '|' + Body_Mail From Email_Recive Where Is_Recive = 0 And Subject_Mail = N'نامه ۵۹'"))
+        Assert.Contains(Popup_Texts, Function(p) p = "ارسال ايميل" & vbLf & "نامه ۵۹" & vbCrLf & "a59@x.ir,b59@y.ir")
+    End Sub
+
+    <Fact>
+    Public Sub Job60_Mails_In_The_Inbox_Are_Fetched_And_Listed()
+        Dim F = Main()
+        Dim Inbox = Path.Combine(Dir, "Mail", "Inbox")
+        Directory.CreateDirectory(Inbox)
+        For Each N In {"1", "2"}
+            File.WriteAllText(Path.Combine(Inbox, "m60_" & N & ".eml"), "From: ""Sender " & N & """ <s" & N & "@x.ir>" & vbCrLf & "To: admin@altavia.local" & vbCrLf &
+                              "Subject: =?utf-8?B?" & Convert.ToBase64String(Encoding.UTF8.GetBytes("رسیده ۶۰ - " & N)) & "?=" & vbCrLf &
+                              "Content-Type: text/plain; charset=utf-8" & vbCrLf & "Content-Transfer-Encoding: base64" & vbCrLf & vbCrLf &
+                              Convert.ToBase64String(Encoding.UTF8.GetBytes("متن " & N)) & vbCrLf)
+        Next
+        F.Mt_Email_Recive.PerformClick()
+        Dim Rc = Open_Form("frm_Email_Recive")
+        Assert.Equal(2, Grid_Rows(Rc))
+        Rc.Close()
+        Assert.Equal("s2@x.ir|Sender 2|متن 2", Find("Select From_Mail + '|' + Name_Mail + '|' + Body_Mail From Email_Recive Where Is_Recive = 1 And Subject_Mail = N'رسیده ۶۰ - 2'"))
+        Assert.Empty(Directory.GetFiles(Inbox, "*.eml"))
+        F.Mt_Email_Reciv_List.PerformClick()
+        Dim L = Open_Form("frm_Email_Recive_List")
+        Dim Subjects = CType(L.Controls("Grid"), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(4).Value.ToString).ToList
+        L.Close()
+        Assert.Contains("رسیده ۶۰ - 1", Subjects)
+        Assert.Contains("رسیده ۶۰ - 2", Subjects)
+    End Sub
+
+    <Fact>
+    Public Sub Job61_Two_Chat_Panels_Talk_Over_Loopback()
+        Dim Got As New List(Of String)
+        Dim Chats As New List(Of ESH.Chat.Z_Chat)
+        Try
+            For Each U In {"1|admin", "2|userb"}
+                Dim User As New ESH.Public.User
+                User.Set_User(Val(U), U.Split("|"c)(1), 1)
+                Dim C As New ESH.Chat.Z_Chat
+                AddHandler C.Recive_Chat, Sub(o, m) Got.Add(U & ":" & m.From_Name & ":" & m.Message)
+                C._New(User, MdlsPoblic.ESH_Public, "127.0.0.1:14517")
+                Chats.Add(C)
+            Next
+            For Each X In {0, 1}
+                Dim P = Chats(X).Controls.OfType(Of Panel).Single
+                P.Controls.OfType(Of TextBox).Single.Text = "سلام " & X
+                P.Controls.OfType(Of Button).Single.PerformClick()
+                Dim T = Now.AddSeconds(5)
+                Do While Got.Count <= X AndAlso Now < T
+                    Application.DoEvents()
+                Loop
+            Next
+            Assert.Equal({"2|userb:admin:سلام 0", "1|admin:userb:سلام 1"}, Got)
+        Finally
+            Chats.ForEach(Sub(c) c.Dispose())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Job62_A_Failed_Send_Pops_Up_The_Error()
+        Dim F = Main()
+        Account("")
+        Assert.Empty(Send_Mail(F, "c62@x.ir", "نامه ۶۲"))
+        Dim E = Application.OpenForms.OfType(Of frm_Event).Last
+        Assert.Equal("ارسال ايميل", E.Label1.Text)
+        Assert.StartsWith("خطا در ارسال" & vbCrLf & "نامه ۶۲" & vbCrLf & "c62@x.ir", E.Label2.Text)
+        Assert.Contains("برای کاربر جاری ایمیل تعریف نشده است", E.Label2.Text)
+        Assert.Equal(Mdls_Event.Color_Fori_1, E.Label1.BackColor)
+        Assert.Equal("0", Find("Select Count(*) From Email_Recive Where Subject_Mail = N'نامه ۶۲'"))
+    End Sub
+
+    ' Logs the user in and opens a main window as the splash does; the work items pop up.
+    Private Function Log_In(ByVal User As String, ByVal Pass As String) As List(Of frm_Event_Show)
+        Assert.True(MdlUser.Mdl_UserCheck(Nothing, User, Pass))
+        Dim M As New MdiMainForm
+        Used.Add(M)
+        M.Show()
+        Application.DoEvents()
+        M.Hide()
+        Return Application.OpenForms.OfType(Of frm_Event_Show).ToList
+    End Function
+
+    <Fact>
+    Public Sub Job63_A_Letter_Pops_Up_For_Its_User_And_Her_Referral_Reaches_Another()
+        Dim F = Main()
+        Run("Delete From User_Setting Where Code_User In (901,902)")
+        For Each U In {"901,'userb'", "902,'userc'"}
+            Run("Insert into User_Setting (Code_User,Name_User,ID_S,LVU,BGN) values (" & U & ",'" & MdlsPoblic.ESH_Public.Mdl_EncryptStr("p63", MdlsLock.Encript_Pass) & "','" & MdlsPoblic.ESH_Public.Mdl_EncryptStr("3", MdlsLock.Encript_Level) & "',1)")
+        Next
+        Run("Delete From AN_Recive Where Code_ANR = 963")
+        Run("Delete From T_Contact Where Code_TC = 963")
+        Run("Insert into T_Contact (Code_TC,Name_TC) values (963,N'بیمارستان ۶۳')")
+        Run("Insert into AN_Recive (Code_ANR,Code_Dabir,Foriat_ANR,Code_TC,Code_User_D,Code_SL_Mozo,KeyMatn) values (963,'963',2,963,901,1503,N'درخواست بررسی')")
+        Try
+            Assert.True(Mdls_Event.Event_Save(F, Event_Class.Event_Type.AN_Recive, 963))
+            Dim Shown = Log_In("userb", "p63")
+            Dim B = Shown.Single(Function(s) s.lblCode.Text = "963")
+            Assert.Equal("نامه رسیده", B.lblTitr.Text)
+            Assert.Contains("از طرف بیمارستان ۶۳", B.lblSubject.Text)
+            Assert.Contains("موضوع: اداری", B.lblSubject.Text)
+            Assert.Equal("2", Find("Select Status_Event From E_Event Where Code_ANR = 963 And Code_User = 901"))
+            Dim Seen As New List(Of String)
+            Harness.When_Open(Of frm_Event_Paraf)(Sub(p)
+                                                      Seen = Harness.Boxes("OK", Sub() p.CmdSave_Click(p.CmdSave, EventArgs.Empty))
+                                                      p.Z_Users.ID = "902"
+                                                      p.txtMatn.Text = "لطفا پیگیری شود"
+                                                      p.CmdSave_Click(p.CmdSave, EventArgs.Empty)
+                                                  End Sub)
+            B.cmdErja.PerformClick()
+            Assert.Contains(Seen, Function(m) m.Contains("لطفا ارجاع به كاربر را وارد كنيد"))
+            Assert.True(B.IsDisposed)
+            Dim C = Log_In("userc", "p63").Single(Function(s) s.lblTitr.Text = "ارجاع")
+            Assert.Contains("لطفا پیگیری شود", C.lblSubject.Text)
+            Assert.Contains("ارجاع از : userb", C.lblSubject.Text)
+            Assert.Equal("963", C.lblCode.Text)
+        Finally
+            Assert.True(MdlUser.Mdl_UserCheck(Nothing, "admin", "1234"))
+        End Try
     End Sub
 
 End Class

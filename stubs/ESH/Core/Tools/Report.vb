@@ -55,7 +55,7 @@ Namespace ESH.Tools
         End Sub
 
         ''' <summary>Shows the print preview of the report Rpt_Name (the DataSet's tables under the header).</summary>
-        Public Function Reprot_Load(ByVal MeForm As Form, ByVal Ds As DataSet, ByVal Rpt_Name As String, _
+        Public Function Reprot_Load(ByVal MeForm As System.Windows.Forms.Form, ByVal Ds As DataSet, ByVal Rpt_Name As String, _
                                     ByVal Report_Caption As String, ByVal Print_Filter_String As String) As Object
             Dim Logo As Image = Nothing
             Dim Head As List(Of String) = Header(Ds.Tables(Head_Table), Logo)
@@ -105,7 +105,7 @@ Namespace ESH.Tools
 
         ' The preview: the document's pages drawn on A4 pictures one under the other, with a print button
         ' for the installed printer (Mono's own preview needs one even to show the pages).
-        Private Shared Sub Preview(ByVal MeForm As Form, ByVal Doc As PrintDocument, ByVal Caption As String)
+        Private Shared Sub Preview(ByVal MeForm As System.Windows.Forms.Form, ByVal Doc As PrintDocument, ByVal Caption As String)
             Dim Frm As New System.Windows.Forms.Form With {.Text = Caption, .Size = New Size(880, 700), .StartPosition = FormStartPosition.CenterParent}
             Dim Pnl As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.Gray}
             Dim Bounds As New Rectangle(0, 0, 827, 1169)

@@ -137,15 +137,17 @@ Namespace ESH.Email
             txtPass.UseSystemPasswordChar = True
             Btn(Me, "ذخیره", AddressOf cmdSave_Click)
             Btn(Me, "خروج", Sub() Close())
-            Try
-                cmbUser.DisplayMember = "Name_User" : cmbUser.ValueMember = "Code_User"
-                cmbUser.DataSource = Table("Select Code_User,Name_User From User_Setting Where BGN = 1")
-                cmbUser.SelectedValue = Code_User()
-                L_Data()
-            Catch ex As Exception
-                Err(ex, Me)
-            End Try
-            AddHandler cmbUser.SelectedIndexChanged, Sub() L_Data()
+            AddHandler Load, Sub()
+                                 Try
+                                     cmbUser.DisplayMember = "Name_User" : cmbUser.ValueMember = "Code_User"
+                                     cmbUser.DataSource = Table("Select Code_User,Name_User From User_Setting Where BGN = 1")
+                                     cmbUser.SelectedValue = CInt(Code_User())
+                                     L_Data()
+                                 Catch ex As Exception
+                                     Err(ex, Me)
+                                 End Try
+                                 AddHandler cmbUser.SelectedIndexChanged, Sub() L_Data()
+                             End Sub
         End Sub
 
         Private Sub L_Data()

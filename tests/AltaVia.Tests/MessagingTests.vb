@@ -138,6 +138,9 @@ Public Class MessagingTests
         Assert.Equal("پزشک سعید پیامکی|955|سلام از پزشک", Find("Select Name_Rcv + '|' + ltrim(Code_SMS) + '|' + Matn_Rcv From SMS_Recive Where Mobile = '09120000551'"))
         Assert.Equal("|0|سلام از ناشناس", Find("Select Name_Rcv + '|' + ltrim(Code_SMS) + '|' + Matn_Rcv From SMS_Recive Where Mobile = '09120000552'"))
         Assert.True(File.Exists(Path.Combine(Gateway("Inbox"), "Read", "a55.txt")))
+        Dim Item = Log_In("admin", "1234").Single(Function(s) s.lblTitr.Text = "پیامک دریافتی" AndAlso s.lblSubject.Text.Contains("09120000551"))
+        Assert.Contains("از طرف سعید پیامکی", Item.lblSubject.Text)
+        Assert.Contains("سلام از پزشک", Item.lblSubject.Text)
         Dim Names As New List(Of String)
         On_Open("frm_SMS_Send_List", Sub(d) Names = CType(d.Controls("Grid"), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(4).Value.ToString).ToList, "صندوق پیامهای دریافتی")
         F.Mt_SMS_Recive_List.PerformClick()
@@ -263,6 +266,7 @@ Public Class MessagingTests
         Rc.Close()
         Assert.Equal("s2@x.ir|Sender 2|متن 2", Find("Select From_Mail + '|' + Name_Mail + '|' + Body_Mail From Email_Recive Where Is_Recive = 1 And Subject_Mail = N'رسیده ۶۰ - 2'"))
         Assert.Empty(Directory.GetFiles(Inbox, "*.eml"))
+        Assert.Equal("2", Find("Select Count(*) From E_Event E Inner Join Email_Recive M On E.Code_Mail = M.Code_Mail Where Noe_Event = 20 And Status_Event = 1 And E.Code_User = 1 And Subject_Mail Like N'رسیده ۶۰%'"))
         F.Mt_Email_Reciv_List.PerformClick()
         Dim L = Open_Form("frm_Email_Recive_List")
         Dim Subjects = CType(L.Controls("Grid"), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(x) x.Cells(4).Value.ToString).ToList
@@ -318,7 +322,10 @@ Public Class MessagingTests
         Dim M As New MdiMainForm
         Used.Add(M)
         M.Show()
-        Application.DoEvents()
+        Dim T = Now.AddSeconds(If(M.Z_SMS1.Visible, 1.5, 0))   ' its one-shot timer connects the SMS panel
+        Do
+            Application.DoEvents()
+        Loop While Now < T
         M.Hide()
         Return Application.OpenForms.OfType(Of frm_Event_Show).ToList
     End Function

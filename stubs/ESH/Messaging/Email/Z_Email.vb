@@ -2,7 +2,8 @@
 ' ESH.Email.EmailClass.ZE_Mail) and the mail server. Sending goes through System.Net.Mail.SmtpClient with the
 ' server of table Email_Server and the user's account of Email_User; as no mail server exists here, the
 ' client delivers into the pickup folder <exe dir>\Mail\Outbox (one .eml per mail). Receiving reads the .eml
-' files put in <exe dir>\Mail\Inbox into Email_Recive (then moves them to Mail\Inbox\Read).
+' files put in <exe dir>\Mail\Inbox into Email_Recive with a work item (E_Event) for each addressed user
+' (then moves them to Mail\Inbox\Read).
 Imports System.IO
 Imports System.Net.Mail
 Imports System.Text
@@ -244,6 +245,7 @@ Namespace ESH.Email
                 Dim copy = String.Join(",", users.Rows.Cast(Of DataRow).Where(Function(r) r(1).ToString <> "" AndAlso m.To.IndexOf(r(1).ToString, StringComparison.OrdinalIgnoreCase) >= 0).Select(Function(r) r(0).ToString))
                 Exec("Insert into Email_Recive (Code_User,Is_Recive,Date_Mail,From_Mail,Name_Mail,To_Mail,Subject_Mail,Body_Mail,Mail_Copy,Data_Mail) values (@p0,1,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8)",
                      Code_User(), m.Date, m.From, m.From_Name, m.To, m.Subject, m.Body, If(copy = "", CStr(Code_User()), copy), data)
+                Work_Items(20, "Code_Mail", Scalar("Select Max(Code_Mail) From Email_Recive"), If(copy = "", CStr(Code_User()), copy), m.Subject)
                 Dim dest = Path.Combine(Dir_Of(inbox, "Read"), Path.GetFileName(fn))
                 If File.Exists(dest) Then File.Delete(dest)
                 File.Move(fn, dest)

@@ -3,7 +3,8 @@
 ' SMS_I_Setting.URL_I, else the modem port of Setting\SMS_Modem.ini, else <exe dir>\Gateway.
 ' Sending writes <gateway>\Outbox\<ID_Send>.txt ("mobile" CRLF "text") and a row in SMS_Send; a file that
 ' has left the Outbox counts as delivered. Receiving reads every file of <gateway>\Inbox (same layout),
-' stores it in SMS_Recive (named through Find_SMS_Name) and moves it to <gateway>\Inbox\Read.
+' stores it in SMS_Recive (named through Find_SMS_Name) with a work item (E_Event) for the user and moves it
+' to <gateway>\Inbox\Read.
 Imports System.IO
 Imports System.Text
 
@@ -132,6 +133,11 @@ Namespace ESH.SMS
             End Try
         End Sub
 
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then tm.Dispose() ' a closed panel stops fetching
+            MyBase.Dispose(disposing)
+        End Sub
+
         Private Sub tm_Tick(sender As Object, e As EventArgs) Handles tm.Tick
             Recive_Internet(True)
         End Sub
@@ -185,6 +191,7 @@ Namespace ESH.SMS
                     Dim name = Name_Of(mobile, code)
                     Exec("Insert into SMS_Recive (Code_User,Date_Rcv,Mobile,Code_SMS,Name_Rcv,Matn_Rcv,SMS_Copy) values (@p0,@p1,@p2,@p3,@p4,@p5,@p6)",
                          Code_User(), File.GetLastWriteTime(fn), mobile, code, name, If(l.Length > 1, l(1), ""), CStr(Code_User()))
+                    Work_Items(10, "ID_RCV", Scalar("Select Max(ID_RCV) From SMS_Recive"), CStr(Code_User()), If(l.Length > 1, l(1), ""))
                     Dim dest = Path.Combine(Dir_Of(inbox, "Read"), Path.GetFileName(fn))
                     If File.Exists(dest) Then File.Delete(dest)
                     File.Move(fn, dest)

@@ -141,6 +141,10 @@ Public Class MessagingTests
         Dim Item = Log_In("admin", "1234").Single(Function(s) s.lblTitr.Text = "پیامک دریافتی" AndAlso s.lblSubject.Text.Contains("09120000551"))
         Assert.Contains("از طرف سعید پیامکی", Item.lblSubject.Text)
         Assert.Contains("سلام از پزشک", Item.lblSubject.Text)
+        Item.cmdContact.PerformClick()   ' the reply window, addressed to the sender
+        Dim Reply = Open_Form("frm_SMS_Send")
+        Assert.Equal("09120000551", Box(Reply, 0).Text)
+        Reply.Close()
         Dim Names As New List(Of String)
         On_Open("frm_SMS_Send_List", Sub(d) Names = CType(d.Controls("Grid"), DataGridView).Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(4).Value.ToString).ToList, "صندوق پیامهای دریافتی")
         F.Mt_SMS_Recive_List.PerformClick()
@@ -363,6 +367,10 @@ Public Class MessagingTests
             Assert.Contains("لطفا پیگیری شود", C.lblSubject.Text)
             Assert.Contains("ارجاع از : userb", C.lblSubject.Text)
             Assert.Equal("963", C.lblCode.Text)
+            C.cmdParafs.PerformClick()
+            Assert.Contains(Application.OpenForms.OfType(Of frm_Event_Show), Function(p) p IsNot C AndAlso p.lblTitr.Text = "نامه رسیده")
+            C.cmdBGN.PerformClick()
+            Assert.Equal("10", Find("Select Status_Event From E_Event Where Noe_Event = 50 And Code_User = 902"))
         Finally
             Assert.True(MdlUser.Mdl_UserCheck(Nothing, "admin", "1234"))
         End Try

@@ -133,6 +133,9 @@ Partial Public Class frm_G_Bimar
                     MDL_Form_Load(Me, New frm_G_Naghd(" " & w), True)
                 Case cmdReport_Daro.Name
                     MDL_Form_Load(Me, New frm_G_Daro(" " & w), True)
+                Case CmdReport_Daryaft.Name, CmdReport_Ghabz.Name
+                    ' The patients' trust receipts (دريافت وجه) or payments (قبوض) in their list screen.
+                    MDL_Form_SMA(Me, If(sender Is CmdReport_Daryaft, Z_SH.Noe_SMA.N_Naghd_D_Bimar, Z_SH.Noe_SMA.N_Naghd_P_Bimar), False, False, " AND Code_M in (Select Code_M From T_Bimaran Where Code_M > 0 " & w & ")")
             End Select
 
 

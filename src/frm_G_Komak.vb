@@ -44,7 +44,7 @@ Public Class frm_G_Komak
         End Select
 
     End Sub
-    Public Sub CmdReport_Click(sender As Object, e As EventArgs) Handles CmdReport.Click, Cmd_Chart.Click, cmdSMS.Click
+    Public Sub CmdReport_Click(sender As Object, e As EventArgs) Handles CmdReport.Click, Cmd_Chart.Click, cmdSMS.Click, cmdEmail.Click
 
         ' TableName goes straight after "Where ... > 0", so it must be empty or start with " AND
         ' ". Nothing works the same as empty here.
@@ -108,8 +108,8 @@ Public Class frm_G_Komak
             If ESH_Data.Sql_Command(Me, " Del_Filde " & MyTmp, True, "", Nothing) = False Then
                 Exit Sub
             End If
-        ElseIf sender.name = cmdSMS.Name Then
-
+        ElseIf sender.name = cmdSMS.Name Or sender.name = cmdEmail.Name Then
+            frm_G_Peyvand.Mail_SMS(Me, sender Is cmdSMS, MainTMP)
         End If
 
         If ESH_Data.Sql_Command(Me, " Del_Filde " & MainTMP, True, "", Nothing) = False Then

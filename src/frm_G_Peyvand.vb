@@ -59,7 +59,7 @@ Public Class frm_G_Peyvand
                 COM_Mahr.Enabled = sender.Checked
         End Select
     End Sub
-    Sub CmdReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdReport.Click, cmdSMS.Click, Cmd_Chart.Click
+    Sub CmdReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdReport.Click, cmdSMS.Click, Cmd_Chart.Click, cmdEmail.Click
         Dim Tmp_Code As String
         ' Every filter fragment starts with " AND", so TableName must be empty, Nothing or an "
         ' AND ..." fragment. It is placed straight after the fixed WHERE clause.
@@ -144,9 +144,27 @@ Public Class frm_G_Peyvand
                 ' The chart view reads from Tmp_Code, so it is dropped first and Tmp_Code is
                 ' dropped last.
                 If ESH_Data.Sql_Command(Me, " Del_Filde " & Tmp_Code1, True, "", Nothing) = False Then Exit Sub
-            Case cmdSMS.Name
+            Case cmdSMS.Name, cmdEmail.Name
+                Mail_SMS(Me, sender Is cmdSMS, Tmp_Code)
         End Select
         If ESH_Data.Sql_Command(Me, " Del_Filde " & Tmp_Code, True, "", Nothing) = False Then
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The report's SMS and Email buttons: the main window's SMS panel addressed to the listed
+    ''' patients' mobiles, or its e-mail panel with the report's rows attached as a CSV file.
+    ''' </summary>
+    Friend Shared Sub Mail_SMS(ByVal MeForm As System.Windows.Forms.Form, ByVal SMS As Boolean, ByVal View As String)
+        Dim T As New DataTable
+        If SMS Then
+            If Not ESH_Data.Open_Data(MeForm, T, "Select Distinct Mobile From T_Bimaran Where Mobile <> '' AND Code_M in (Select Code_M From " & View & ")", True) Then Exit Sub
+            MdiMainForm.Z_SMS1.One_Send(MeForm, MDL_SMS_Set_List(0), 0, String.Join(",", T.Rows.Cast(Of DataRow).Select(Function(R) R(0))), Nothing, 0, 0, 0)
+        Else
+            If Not ESH_Data.Open_Data(MeForm, T, "Select * From " & View, True) Then Exit Sub
+            Dim F As String = IO.Path.Combine(IO.Path.GetTempPath, MeForm.Text & ".csv")
+            frm_MSH.Save_CSV(T, F)
+            MdiMainForm.Z_Email1.Send_One(MeForm, Nothing, MeForm.Text, Nothing, New String() {F})
         End If
     End Sub
 End Class

@@ -76,9 +76,9 @@ Public Class frm_D_Nobat_M
         Dim SQL_Str As String = Nothing
         Dim Me_Date As Date = ESH_Date.Mdl_Date_To_Miladi(Z_Date1.Text, "00:00:00")
         Dim Me_Date2 As Date = ESH_Date.Mdl_Date_To_Miladi(Z_Date2.Text, "00:00:00")
-        ' Moves to the chosen weekday within the start date's Sunday-based week. For example, a
-        ' Wednesday (3) start and Monday (1) target gives RR = 2, landing two days earlier.
-        Dim RR As Integer = Me_Date.DayOfWeek - _DayOfWeek
+        ' Moves to the first chosen weekday on or after the start date (never before it). For
+        ' example, a Saturday (6) start and Tuesday (2) target gives RR = -3, three days later.
+        Dim RR As Integer = -((_DayOfWeek - Me_Date.DayOfWeek + 7) Mod 7)
         Dim Me_Date_New As Date = Me_Date.AddDays(-RR)
         ' Counts whole weeks, so there are kk + 1 dates. A 60-day range gives 60 \ 7 = 8, which
         ' means 9 weekly appointments.

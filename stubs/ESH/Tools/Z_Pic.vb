@@ -79,9 +79,9 @@ Namespace ESH.Tools
             End Set
         End Property
 
-        ''' <summary>A copy of the picture in the file, so the file is not kept open.</summary>
+        ''' <summary>A copy of the picture in the file, so the file is not kept open (read through a stream, so a Windows-style path works as the program's files do).</summary>
         Friend Shared Function Load_File(ByVal Path As String) As Image
-            Using Img = Drawing.Image.FromFile(Path)
+            Using S As New IO.MemoryStream(IO.File.ReadAllBytes(Path)), Img = Drawing.Image.FromStream(S)
                 Return New Bitmap(Img)
             End Using
         End Function

@@ -38,13 +38,13 @@ Namespace ESH.Tools
             End Set
         End Property
 
-        ''' <summary>The amount (a Double; a NULL read from the database sets 0).</summary>
+        ''' <summary>The amount (a Double; a NULL read from the database, or the empty text Null_Load gives for it, sets 0).</summary>
         Public Property z_Price As Object
             Get
                 Return Val(Digits(Box.Text))
             End Get
             Set(ByVal v As Object)
-                Dim d As Double = If(v Is Nothing OrElse IsDBNull(v), 0, Math.Round(CDbl(v)))
+                Dim d As Double = If(v Is Nothing OrElse IsDBNull(v) OrElse CStr(v) = "", 0, Math.Round(CDbl(v)))
                 Box.Text = d.ToString("0", CultureInfo.InvariantCulture)
             End Set
         End Property

@@ -37,6 +37,8 @@ Partial Public Class frm_D_Dializ
         End If
         If Val(TableCode) > 0 Then
             L_data()
+            ' L_data's RadioButton3.Select() checks the free-price choice only when the shown form focuses it.
+            If Z_Price_A.z_Price > 0 Then RadioButton3.Checked = True
             Dim Cmd As New SqlCommand("INSERT INTO " & Name_TMP_Data & " (Code_Kala,Value,Matn_Ka) Select Code_Kala,Value,Matn_Ka From D_Kala_Dtl Where Code_Dializ = @Code", ESH_Data.Con)
             Cmd.Parameters.Add("@Code", SqlDbType.Int).Value = Val(TableCode)
             ESH_Data._Save_Command(Me, Cmd)

@@ -21,7 +21,7 @@ Public Class DialysisTests
         If Seeded Then Exit Sub
         Run("Insert Into T_Doctor (Code_Dr,Name_Dr,Fame_Dr) Values (901,'Ali','Nefro');" &
             "Insert Into T_Bimar_M (Code_TM,Name_M,Fame_M,Code_SL_Vaziat,BGN) Values (901,'Reza','Amini',1301,1),(902,'Sara','Karimi',1301,1);" &
-            "Insert Into D_Kala (Code_Kala,Name_Kala,Code_SL_Vahed,Num_Kala,Price_Kala,Matn_Kala) Values (1,'Set',1923,1,1000,''),(5,'Serum',1921,2,500,'')")
+            "Insert Into D_Kala (Code_Kala,Name_Kala,Code_SL_Vahed,Num_Kala,Price_Kala,Matn_Kala) Values (1,'Set',1923,1,1000,''),(5,'Serum',1921,2,500,''),(12,'Gaz',1922,3,200,'')")
         Seeded = True
     End Sub
 
@@ -61,9 +61,22 @@ Public Class DialysisTests
     End Sub
 
     <Fact>
-    Public Sub Job35_Dialysis_Session_With_Supplies_Nurses_And_Scan_Is_Saved_Reopened_And_Printed()
+    Public Sub Job35_Dialysis_Sessions_With_Supplies_Nurses_And_Scan_Are_Saved_Reopened_And_Printed()
         Seed()
-        Dim Code As Long, Rows As New List(Of Integer), Back As String = ""
+        Dim Code, Code2 As Long, Rows As New List(Of Integer), Back As String = ""
+        ' The fields a session cannot be saved without (the insurance or free price aside).
+        Dim Fill = Sub(d As frm_D_Dializ, Bimar As String)
+                       d.Z_Doctor.ID = "901"
+                       d.Z_SL_Nurse.ID = 1901
+                       d.Z_SL_Nurse_S.ID = 1903
+                       d.Z_Bimar.ID = Bimar
+                       d.txt_CCC.Text = "12"
+                       d.Z_Shift.SelectedIndex = 1
+                       d.txtTakht.Text = "3"
+                       d.Z_SL_Ragh.ID = 1911
+                       d.Z_SL_Safi.ID = 1972
+                       d.Z_SL_Mahlol.ID = 1982
+                   End Sub
         Dim Seen = Boxes(Sub() From_Menu(Function(m) m.Mt_D_Dializ,
             Sub(L)
                 Harness.When_Open(Of frm_D_Dializ)(
@@ -72,22 +85,13 @@ Public Class DialysisTests
                         ' The first default set fills the supplies (items 1 and 5 with their default amounts, …).
                         Rows.Add(d.MSH.RowCount)
                         d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
-                        d.Z_Doctor.ID = "901"
-                        d.Z_SL_Nurse.ID = 1901
+                        Fill(d, "901")
                         d.Z_Select_List1.chkList.SetItemChecked(1, True)
                         d.Z_Select_List1.chkList.SetItemChecked(2, True)
-                        d.Z_SL_Nurse_S.ID = 1903
-                        d.Z_Bimar.ID = "901"
                         d.RadioButton3.Checked = True
                         d.Z_Price_A.z_Price = 250000
-                        d.txt_CCC.Text = "12"
-                        d.Z_Shift.SelectedIndex = 1
-                        d.txtTakht.Text = "3"
-                        d.Z_SL_Ragh.ID = 1911
                         d.txtBlood_I.Text = "12/8"
                         d.txtVazn_I.Text = "72.5"
-                        d.Z_SL_Safi.ID = 1972
-                        d.Z_SL_Mahlol.ID = 1982
                         d.txtMatn.Text = "جلسه اول"
                         ' Supplies: a new line (item 5 × 4), the first line (item 1) edited to 3, the second (item 5) deleted.
                         Harness.When_Open(Of frm_D_Kala_Dtl)(Sub(k)
@@ -126,8 +130,22 @@ Public Class DialysisTests
                                                        d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
                                                    End Sub)
                 L.cmdEdit_Click(L.cmdEdit, EventArgs.Empty)
+
+                ' A second session, by insurance, with the second default set in place of the first.
+                Harness.When_Open(Of frm_D_Dializ)(Sub(d)
+                                                       Code2 = Val(d.txtCode.Text)
+                                                       Fill(d, "902")
+                                                       d.Z_SL_Bime.ID = 1091
+                                                       d.Z_SL_Khas.ID = 1961
+                                                       d.txtBime.Text = "55123"
+                                                       d.cmbUser.SelectedIndex = 1
+                                                       d.CmdSave_Click(d.CmdSave, EventArgs.Empty)
+                                                   End Sub)
+                L.cmdNew_Click(L.cmdNew, EventArgs.Empty)
             End Sub))
-        Assert.Equal({"لطفا پزشک مسئول را وارد كنيد", "ردیف انتخاب شده حذف شود؟"}, Seen)
+        Assert.Equal({"لطفا پزشک مسئول را وارد كنيد", "ردیف انتخاب شده حذف شود؟", "لیست خالی و پیش فرض پر شود؟"}, Seen)
+        Assert.Equal("1091 55123", Harness.Find("Select Ltrim(Code_SL_Bime) + ' ' + Code_Bime From D_Dializ Where Code_Dializ = " & Code2))
+        Assert.Equal(Harness.Find("Select Count(*) From V_Dializ_Kala Where Noe = 1"), Harness.Find("Select Count(*) From D_Kala_Dtl Where Code_Dializ = " & Code2))
         Dim Kalas As Integer = Val(Harness.Find("Select Count(*) From V_Dializ_Kala Where Noe = 0"))
         Assert.Equal({Kalas, Kalas}, Rows)
         Assert.Equal("901|1902,1903|250000|72.5|" & Kalas & "|True", Back)

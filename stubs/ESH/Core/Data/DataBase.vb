@@ -84,7 +84,8 @@ Namespace ESH.Data
         End Function
 
         ''' <summary>
-        ''' Fills Target (a DataSet, into the table Table_Name, or a DataTable) with the rows of Sql.
+        ''' Fills Target (a DataSet, into the table Table_Name, "DB" when none is named, as frm_T_Jasad and
+        ''' frm_C_Peyvand read it, or a DataTable) with the rows of Sql.
         ''' X: for a DataTable, True empties it first; with a DataSet callers pass Nothing or an unused adapter.
         ''' </summary>
         Public Function Open_Data(ByVal MeForm As Form, ByVal Target As Object, ByVal Sql As Object, _
@@ -92,7 +93,7 @@ Namespace ESH.Data
             Try
                 Using Da As New SqlDataAdapter(Cmd(CStr(Sql)))
                     If TypeOf Target Is DataSet Then
-                        If Table_Name = "" Then Table_Name = "Table"
+                        If Table_Name = "" Then Table_Name = "DB"
                         Da.Fill(CType(Target, DataSet), Table_Name)
                     Else
                         If TypeOf X Is Boolean AndAlso X Then CType(Target, DataTable).Clear()

@@ -1,0 +1,354 @@
+Imports System.Drawing
+Imports System.Linq
+Imports System.Reflection
+Imports AltaVia
+
+' Jobs 6-15, the registers of the menu تعاریف: each opened the way the program opens it (the main
+' window's menu item → Mdls_Amval.MDL_Form_SMA → frm_MSH → New/Edit → the edit form). A person first
+' presses ذخیره on the empty form (refused with the program's message), then fills every box of every
+' tab and saves; two records each; the first reopens with every box as typed, and a changed code
+' renames its row. Needs the database fixture.
+<Collection("Database")>
+Public Class RegisterTests
+
+    Private Shared ReadOnly Main As New MdiMainForm
+
+    ' The boxes of a form that a person fills, tab pages and group boxes included.
+    Private Shared Function Boxes_Of(ByVal C As Control) As IEnumerable(Of Control)
+        Return C.Controls.Cast(Of Control).SelectMany(Function(x) If(TypeOf x Is UserControl OrElse TypeOf x Is ESH.Tools.Textbox OrElse TypeOf x Is ESH.Tools.ComboBox OrElse TypeOf x Is CheckBox OrElse TypeOf x Is RadioButton, {x}, Boxes_Of(x)))
+    End Function
+
+    ' What each box shows, one "name=value" a line.
+    Private Shared Function Snap(ByVal F As Form) As String
+        Return String.Join(vbLf, Boxes_Of(F).Select(Function(x) x.Name & "=" & CStr(If(TypeOf x Is CheckBox, CObj(x).Checked, If(TypeOf x Is RadioButton, CObj(x).Checked,
+            If(TypeOf x Is Z_Select, CObj(x).Code, If(TypeOf x Is Z_SH OrElse TypeOf x Is ESH.Tools.Z_List OrElse TypeOf x Is ESH.Tools.Z_ACC, CObj(x).ID,
+            If(TypeOf x Is ESH.Tools.Z_Price, CObj(x).z_Price, If(TypeOf x Is ESH.Tools.Z_Pic, CObj(x).Image IsNot Nothing, x.Text)))))))))
+    End Function
+
+    ' Types into every box a person can reach (ticks first, as they enable other boxes): text Seed
+    ' marks, a valid national code, item Seed of each list, a date, a record of each picker.
+    Private Shared Sub Fill(ByVal F As Form, ByVal Seed As Integer)
+        Show_Tabs(F)
+        For Each C As CheckBox In Boxes_Of(F).OfType(Of CheckBox).Concat(Boxes_Of(F).OfType(Of CheckBox)).Where(Function(x) x.Enabled)
+            C.Checked = Seed Mod 2 = 1
+        Next
+        Dim Meli As String = Seed & "23456789"
+        Dim S As Integer = Enumerable.Range(0, 9).Sum(Function(i) Val(Meli(i)) * (10 - i)) Mod 11
+        Meli &= If(S < 2, S, 11 - S)
+        For Each X As Control In Boxes_Of(F).Where(Function(b) b.Enabled AndAlso b.Name <> "txtCode")
+            Select Case True
+                Case TypeOf X Is ESH.Tools.Textbox
+                    Dim T As ESH.Tools.Textbox = X
+                    If T.ReadOnly Then Continue For
+                    Select Case T.IS_Number
+                        Case ESH.Tools.Textbox.Noe_Text.Text : T.Text = "ی" & Seed & X.Name
+                        Case ESH.Tools.Textbox.Noe_Text.Code_Meli : T.Text = Meli
+                        Case ESH.Tools.Textbox.Noe_Text.Persian : T.Text = "علی"
+                        Case Else : T.Text = Seed & "23456789"
+                    End Select
+                    If T.MaxLength > 0 AndAlso T.Text.Length > T.MaxLength Then T.Text = T.Text.Substring(0, T.MaxLength)
+                Case TypeOf X Is ESH.Tools.ComboBox
+                    Dim B As ESH.Tools.ComboBox = X
+                    B.SelectedIndex = Seed Mod B.Items.Count
+                Case TypeOf X Is Z_Select
+                    Dim Z As Z_Select = X
+                    If Z.cmbList.Items.Count > 0 Then Z.cmbList.SelectedIndex = Seed Mod Z.cmbList.Items.Count
+                Case TypeOf X Is Z_Date
+                    X.Text = "1402/0" & Seed & "/1" & Seed
+                Case TypeOf X Is Z_SH
+                    Dim Z As Z_SH = X
+                    Z.ID = Harness.Find("Select Max(" & Z.Name_Code & ") From " & Z.Name_Table)
+                Case TypeOf X Is ESH.Tools.Z_Price
+                    CObj(X).z_Price = Seed * 1000
+                Case TypeOf X Is ESH.Tools.Z_List
+                    CObj(X).ID = Seed & ",3"
+                Case TypeOf X Is ESH.Tools.Z_ACC
+                    CObj(X).ID = "10" & Seed
+                Case TypeOf X Is ESH.Tools.Z_Pic
+                    CObj(X).Image = New Bitmap(4 + Seed, 4)
+            End Select
+        Next
+    End Sub
+
+    ' Each tab page brought up once (its boxes load their lists), the first last.
+    Private Shared Sub Show_Tabs(ByVal F As Form)
+        For Each Tc As TabControl In All(F).OfType(Of TabControl)
+            For i As Integer = Tc.TabCount - 1 To 0 Step -1
+                Tc.SelectedIndex = i
+                Application.DoEvents()
+            Next
+        Next
+    End Sub
+
+    Private Shared Function All(ByVal C As Control) As IEnumerable(Of Control)
+        Return C.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(All(x)))
+    End Function
+
+    Private Shared Function Box(ByVal F As Form, ByVal Name As String) As Control
+        Return All(F).First(Function(x) x.Name = Name)
+    End Function
+
+    ' Presses ذخیره; gives back the messages shown.
+    Private Shared Function Save(ByVal F As Form) As List(Of String)
+        Return Harness.Boxes("OK", Sub() CObj(F).CmdSave_Click(Nothing, EventArgs.Empty))
+    End Function
+
+    ' Act on the form T once Go opens it; a failure in Act closes the form and fails the test after Go.
+    Private Shared Sub Run(Of T As Form)(ByVal Act As Action(Of T), ByVal Go As Action, Optional ByVal Which As Func(Of T, Boolean) = Nothing)
+        Dim Ex As Exception = Nothing, Done As Boolean
+        Harness.When_Open(Of T)(Sub(F)
+                                    Done = True
+                                    Try
+                                        Act(F)
+                                    Catch E As Exception
+                                        Ex = E
+                                    End Try
+                                End Sub, Which)
+        Go()
+        If Ex IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Ex).Throw()
+        Assert.True(Done, GetType(T).Name & " did not open")
+    End Sub
+
+    ' The main window's menu item opens its list; Act runs on it.
+    Private Shared Sub Menu(ByVal Item As ToolStripMenuItem, ByVal Act As Action(Of frm_MSH))
+        Run(Act, Sub() Item.PerformClick())
+    End Sub
+
+    ' New (Code 0) or Edit of the list's row Code opens the edit form T; Act runs on it.
+    Private Shared Sub Open(Of T As Form)(ByVal L As frm_MSH, ByVal Code As Long, ByVal Act As Action(Of T))
+        Run(Act, Sub()
+                     If Code = 0 Then
+                         L.cmdNew_Click(L.cmdNew, EventArgs.Empty)
+                     Else
+                         L.MSH.CurrentRowIndex = Array.FindIndex(L.MSH.Rows, Function(r) Val(r.Cells(0).Value) = Code)
+                         L.cmdEdit_Click(L.cmdEdit, EventArgs.Empty)
+                     End If
+                 End Sub)
+    End Sub
+
+    ' In the list: New, ذخیره on the empty form (refused), Fill (and Extra), ذخیره; gives the code and
+    ' what the boxes showed.
+    Private Shared Function Add(Of T As Form)(ByVal L As frm_MSH, ByVal Seed As Integer, Optional ByVal Extra As Action(Of T) = Nothing) As Tuple(Of Long, String)
+        Dim R As Tuple(Of Long, String) = Nothing
+        Open(Of T)(L, 0, Sub(F)
+                             Assert.Contains(Save(F), Function(m) m.Contains("را وارد كنيد"))
+                             Assert.NotEqual(DialogResult.Yes, F.DialogResult)
+                             Fill(F, Seed)
+                             If Extra IsNot Nothing Then Extra(F)
+                             R = Tuple.Create(CLng(Val(Box(F, "txtCode").Text)), Snap(F))
+                             Assert.Empty(Save(F))
+                             Assert.Equal(DialogResult.Yes, F.DialogResult)
+                         End Sub)
+        Assert.NotNull(R)
+        Return R
+    End Function
+
+    ' Edit of the row A: it shows every box as saved; its code changed to a free one renames the row.
+    Private Shared Function Renamed(Of T As Form)(ByVal L As frm_MSH, ByVal A As Tuple(Of Long, String), ByVal Table As String, ByVal Key As String) As Long
+        Dim Code As Long = Val(Harness.Find("Select Max(" & Key & ") From " & Table)) + 10
+        Dim Seen As String = Nothing
+        Open(Of T)(L, A.Item1, Sub(F)
+                                   Seen = Snap(F)
+                                   Box(F, "txtCode").Text = Code
+                                   Assert.Empty(Save(F))
+                               End Sub)
+        Assert.Equal(A.Item2, Seen)
+        Assert.Equal("0", Harness.Find("Select Count(*) From " & Table & " Where " & Key & " = " & A.Item1))
+        Assert.Equal("1", Harness.Find("Select Count(*) From " & Table & " Where " & Key & " = " & Code))
+        Assert.Contains(L.MSH.Rows, Function(r) Val(r.Cells(0).Value) = Code)
+        Return Code
+    End Function
+
+    ' A record made through its own edit form (for a form that picks one); gives its code.
+    Private Shared Function Made(ByVal F As Form) As Long
+        Using F
+            F.Show()
+            Fill(F, 3)
+            Dim Code As Long = Val(Box(F, "txtCode").Text)
+            Assert.Empty(Save(F))
+            Return Code
+        End Using
+    End Function
+
+    ' Enter pressed in a box, as the keyboard does.
+    Private Shared Sub Enter(ByVal C As Control)
+        C.GetType.GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(C, {New KeyPressEventArgs(ChrW(13))})
+    End Sub
+
+    <Fact>
+    Public Sub Job6_Doctors()
+        Menu(Main.Mt_T_Doctor, Sub(L)
+                                   Dim A = Add(Of frm_T_Doctor)(L, 1)
+                                   Add(Of frm_T_Doctor)(L, 2)
+                                   Renamed(Of frm_T_Doctor)(L, A, "T_Doctor", "Code_Dr")
+                               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Job7_Hospitals()
+        Menu(Main.Mt_T_Hosbital, Sub(L)
+                                     Dim A = Add(Of frm_T_Hosbital)(L, 1)
+                                     Add(Of frm_T_Hosbital)(L, 2)
+                                     Renamed(Of frm_T_Hosbital)(L, A, "T_Hosbital", "Code_HB")
+                                 End Sub)
+    End Sub
+
+    ' Deceased (with date, cause, note) and transferred; the number of family members is a number.
+    ' An empty box on the medical tab brings that tab up with the message.
+    <Fact>
+    Public Sub Job8_Kidney_Patients()
+        Made(New frm_T_Doctor(0))
+        Made(New frm_T_Hosbital(0))
+        Menu(Main.Mt_T_Bimar, Sub(L)
+                                  Dim A = Add(Of frm_T_Bimar)(L, 1, Sub(F)
+                                                                        F.Z_Doctor.ID = "0"
+                                                                        Assert.Contains(Save(F), Function(m) m.Contains("را وارد كنيد"))
+                                                                        Assert.Same(F.TP_Pezeshk, F.TabControl1.SelectedTab)
+                                                                        F.Radio_Fote.Checked = True
+                                                                        Fill(F, 1)
+                                                                        F.txtAele.Text = "4"
+                                                                    End Sub)
+                                  Add(Of frm_T_Bimar)(L, 2, Sub(F)
+                                                                F.Radi_Ente.Checked = True
+                                                                Fill(F, 2)
+                                                                F.txtAele.Text = "5"
+                                                            End Sub)
+                                  Renamed(Of frm_T_Bimar)(L, A, "T_Bimaran", "Code_M")
+                              End Sub)
+    End Sub
+
+    ' With a linked patient and every history box ticked, and without.
+    <Fact>
+    Public Sub Job9_Donors()
+        Made(New frm_T_Doctor(0))
+        Made(New frm_T_Hosbital(0))
+        Made(New frm_T_Bimar(0))
+        Menu(Main.Mt_T_Ehda, Sub(L)
+                                 Dim A = Add(Of frm_T_Ehda)(L, 1)
+                                 Add(Of frm_T_Ehda)(L, 2)
+                                 Renamed(Of frm_T_Ehda)(L, A, "T_Ehda", "Code_EH")
+                             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Job10_Consent_Letters()
+        Made(New frm_T_Doctor(0))
+        Made(New frm_T_Ehda(0))
+        Menu(Main.Mt_T_Rezayat, Sub(L)
+                                    Dim A = Add(Of frm_T_Rezayat)(L, 1)
+                                    Add(Of frm_T_Rezayat)(L, 2)
+                                    Renamed(Of frm_T_Rezayat)(L, A, "C_Rezayat", "Code_ER")
+                                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Job11_Brain_Dead_Donors()
+        Menu(Main.Mt_P_Jasad, Sub(L)
+                                  Dim A = Add(Of frm_T_Jasad)(L, 1)
+                                  Add(Of frm_T_Jasad)(L, 2)
+                                  Renamed(Of frm_T_Jasad)(L, A, "T_Jasad", "Code_J")
+                              End Sub)
+    End Sub
+
+    ' Enter in the national-code box: a wrong code is told, a right one is not.
+    <Fact>
+    Public Sub Job12_Outpatients()
+        Made(New frm_T_Doctor(0))
+        Made(New frm_T_Hosbital(0))
+        Menu(Main.Mt_P_Bimar_M, Sub(L)
+                                    Dim A = Add(Of frm_T_Bimar_M)(L, 1, Sub(F)
+                                                                            ' نوع بیمار: no column of T_Bimar_M holds it.
+                                                                            F.Z_Select1.Code = 0
+                                                                            Dim Right As String = F.txtCodeMeli.Text
+                                                                            F.txtCodeMeli.Text = "1234567890"
+                                                                            Assert.Contains(Harness.Boxes("OK", Sub() Enter(F.txtCodeMeli)), Function(m) m.Contains("كد ملی وارد شده صحيح نيست"))
+                                                                            F.txtCodeMeli.Text = Right
+                                                                            Assert.Empty(Harness.Boxes("OK", Sub() Enter(F.txtCodeMeli)))
+                                                                        End Sub)
+                                    Add(Of frm_T_Bimar_M)(L, 2, Sub(F) F.Z_Select1.Code = 0)
+                                    Renamed(Of frm_T_Bimar_M)(L, A, "T_Bimar_M", "Code_TM")
+                                End Sub)
+    End Sub
+
+    ' In the outpatients' list: the archive item on a row, ذخیره without a reason (refused), with a
+    ' reason and a note; the row leaves the list.
+    <Fact>
+    Public Sub Job13_Archive_With_Reason()
+        Made(New frm_T_Doctor(0))
+        Made(New frm_T_Hosbital(0))
+        Dim Codes = {Made(New frm_T_Bimar_M(0)), Made(New frm_T_Bimar_M(0))}
+        Menu(Main.Mt_P_Bimar_M, Sub(L)
+                                    For Each Code In Codes
+                                        L.MSH.CurrentRowIndex = Array.FindIndex(L.MSH.Rows, Function(r) Val(r.Cells(0).Value) = Code)
+                                        Dim Reason As Long
+                                        Run(Of frm_BGN)(Sub(F)
+                                                                         Assert.Contains(Save(F), Function(m) m.Contains("را وارد كنيد"))
+                                                                         F.Z_SL_Elat.cmbList.SelectedIndex = Code Mod F.Z_SL_Elat.cmbList.Items.Count
+                                                                         Reason = F.Z_SL_Elat.Code
+                                                                         F.txtMatn.Text = "ی" & Code
+                                                                         Assert.Empty(Save(F))
+                                                                     End Sub, Sub() L.cmdBGN_Click(L.cmdBGN, EventArgs.Empty))
+                                        Assert.Equal("2," & Reason & ",ی" & Code, Harness.Find("Select ltrim(BGN) + ',' + ltrim(Code_SL_BGN) + ',' + Matn_BGN From T_Bimar_M Where Code_TM = " & Code))
+                                        Assert.DoesNotContain(L.MSH.Rows, Function(r) Val(r.Cells(0).Value) = Code)
+                                    Next
+                                End Sub)
+    End Sub
+
+    ' From the cash-aid form's کارتکس button: the card of a patient with an aid, drug, cash, sent and
+    ' received letter, lab, transplant, counselling and donor row shows each on its tab and prints the
+    ' drugs, cash and transplant tabs; a patient without rows shows empty tabs and prints nothing.
+    <Fact>
+    Public Sub Job14_Kardex()
+        Made(New frm_T_Doctor(0))
+        Made(New frm_T_Hosbital(0))
+        Dim Q As Long = Made(New frm_T_Bimar(0)), P As Long = Made(New frm_T_Bimar(0)), E As Long = Made(New frm_T_Ehda(0))
+        For Each T In {"N_Komak,Code_NK,Price", "N_Daro,Code_DV,Price", "N_Naghd,Code_NP,IS_Pardakht", "AN_Send,Code_ANS,Code_TC", "AN_Recive,Code_ANR,Code_TC",
+                       "C_Azmayesh,Code_CA,Date_EXP", "C_Peyvand,Code_PV,Code_EH", "C_Moshavere,Code_MV,Date_EXP"}
+            Dim K = T.Split(","c)
+            Assert.True(MdlsPoblic.ESH_Data.Sql_Command(Nothing, "Insert into " & K(0) & " (" & K(1) & ",Code_M," & K(2) & ") Select isnull(Max(" & K(1) & "),0)+1," & P & "," & If(K(2) = "Code_EH", E, 1) & " From " & K(0)))
+        Next
+        Using N As New frm_A_Naghd(Z_SH.Noe_SMA.A_Naghd_Bimar)
+            N.Show()
+            For Each M In {P, Q}
+                N.Z_Bimar.ID = M
+                Run(Of frm_Kartex)(Sub(K)
+                                       Assert.Equal(Harness.Find("Select Name_M From T_Bimaran Where Code_M = " & M), K.txtName.Text)
+                                       Dim Printed As Integer = 0
+                                       For Each Tp As TabPage In K.TabControl1.TabPages
+                                           K.TabControl1.SelectedTab = Tp
+                                           Application.DoEvents()
+                                           Dim G = All(Tp).OfType(Of ESH.Tools.ESHDataGridView).FirstOrDefault
+                                           If G IsNot Nothing Then Assert.Equal(If(M = Q, 0, If(Tp Is K.TP_Andikator, 2, 1)), G.RowCount)
+                                           If Not K.cmdPrint.Visible Then Continue For
+                                           Dim Preview As Action(Of Form) = Sub(R)
+                                                                                Printed += 1
+                                                                                Assert.NotEmpty(All(R).OfType(Of PictureBox))
+                                                                            End Sub
+                                           If M = P Then Run(Preview, Sub() K.cmdPrint.PerformClick(), Function(R) R.Owner Is K)
+                                           If M = Q Then Harness.When_Open(Preview, Function(R) R.Owner Is K) : K.cmdPrint.PerformClick()
+                                       Next
+                                       Assert.Equal(If(M = Q, 0, 3), Printed)
+                                   End Sub, Sub() N.cmdKartex.PerformClick())
+            Next
+        End Using
+    End Sub
+
+    ' Every pick list of the registers offers the SUB_Child values of its category, in order.
+    <Fact>
+    Public Sub Job15_Pick_Lists()
+        For Each F As Form In {New frm_T_Doctor(0), New frm_T_Hosbital(0), New frm_T_Bimar(0), New frm_T_Ehda(0), New frm_T_Rezayat(0),
+                               New frm_T_Jasad(0), New frm_T_Bimar_M(0), New frm_BGN("T_Bimar_M", "Code_TM", 0, "")}
+            Using F
+                F.Show()
+                Show_Tabs(F)
+                For Each Z In Boxes_Of(F).OfType(Of Z_Select)
+                    Dim Dt As New DataTable
+                    Assert.True(MdlsPoblic.ESH_Data.Open_Data(F, Dt, "Select Name_SC From SUB_Child Where Noe_SC = " & Z.Value & " Order By ID_SC"))
+                    Assert.NotEmpty(Z.cmbList.Items)
+                    Assert.Equal(Dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))), Z.cmbList.Items.Cast(Of String))
+                Next
+            End Using
+        Next
+    End Sub
+
+End Class

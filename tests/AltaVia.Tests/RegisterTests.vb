@@ -143,21 +143,26 @@ Public Class RegisterTests
         Return R
     End Function
 
-    ' Edit of the row A: it shows every box as saved; its code changed to a free one renames the row.
-    Private Shared Function Renamed(Of T As Form)(ByVal L As frm_MSH, ByVal A As Tuple(Of Long, String), ByVal Table As String, ByVal Key As String) As Long
-        Dim Code As Long = Val(Harness.Find("Select Max(" & Key & ") From " & Table)) + 10
-        Dim Seen As String = Nothing
-        Open(Of T)(L, A.Item1, Sub(F)
-                                   Seen = Snap(F)
-                                   Box(F, "txtCode").Text = Code
-                                   Assert.Empty(Save(F))
-                               End Sub)
-        Assert.Equal(A.Item2, Seen)
-        Assert.Equal("0", Harness.Find("Select Count(*) From " & Table & " Where " & Key & " = " & A.Item1))
-        Assert.Equal("1", Harness.Find("Select Count(*) From " & Table & " Where " & Key & " = " & Code))
-        Assert.Contains(L.MSH.Rows, Function(r) Val(r.Cells(0).Value) = Code)
-        Return Code
-    End Function
+    ' Through the menu item's list: two records (Extra1/Extra2 run after filling); the first reopens
+    ' showing every box as saved, and its code changed to a free one renames its row.
+    Private Shared Sub Register(Of T As Form)(ByVal Item As ToolStripMenuItem, ByVal Table As String, ByVal Key As String,
+                                              Optional ByVal Extra1 As Action(Of T) = Nothing, Optional ByVal Extra2 As Action(Of T) = Nothing)
+        Menu(Item, Sub(L)
+                       Dim A = Add(L, 1, Extra1)
+                       Add(L, 2, Extra2)
+                       Dim Code As Long = Val(Harness.Find("Select Max(" & Key & ") From " & Table)) + 10
+                       Dim Seen As String = Nothing
+                       Open(Of T)(L, A.Item1, Sub(F)
+                                                  Seen = Snap(F)
+                                                  Box(F, "txtCode").Text = Code
+                                                  Assert.Empty(Save(F))
+                                              End Sub)
+                       Assert.Equal(A.Item2, Seen)
+                       Assert.Equal("0", Harness.Find("Select Count(*) From " & Table & " Where " & Key & " = " & A.Item1))
+                       Assert.Equal("1", Harness.Find("Select Count(*) From " & Table & " Where " & Key & " = " & Code))
+                       Assert.Contains(L.MSH.Rows, Function(r) Val(r.Cells(0).Value) = Code)
+                   End Sub)
+    End Sub
 
     ' A record made through its own edit form (for a form that picks one); gives its code.
     Private Shared Function Made(ByVal F As Form) As Long
@@ -177,20 +182,12 @@ Public Class RegisterTests
 
     <Fact>
     Public Sub Job6_Doctors()
-        Menu(Main.Mt_T_Doctor, Sub(L)
-                                   Dim A = Add(Of frm_T_Doctor)(L, 1)
-                                   Add(Of frm_T_Doctor)(L, 2)
-                                   Renamed(Of frm_T_Doctor)(L, A, "T_Doctor", "Code_Dr")
-                               End Sub)
+        Register(Of frm_T_Doctor)(Main.Mt_T_Doctor, "T_Doctor", "Code_Dr")
     End Sub
 
     <Fact>
     Public Sub Job7_Hospitals()
-        Menu(Main.Mt_T_Hosbital, Sub(L)
-                                     Dim A = Add(Of frm_T_Hosbital)(L, 1)
-                                     Add(Of frm_T_Hosbital)(L, 2)
-                                     Renamed(Of frm_T_Hosbital)(L, A, "T_Hosbital", "Code_HB")
-                                 End Sub)
+        Register(Of frm_T_Hosbital)(Main.Mt_T_Hosbital, "T_Hosbital", "Code_HB")
     End Sub
 
     ' Deceased (with date, cause, note) and transferred; the number of family members is a number.
@@ -199,22 +196,20 @@ Public Class RegisterTests
     Public Sub Job8_Kidney_Patients()
         Made(New frm_T_Doctor(0))
         Made(New frm_T_Hosbital(0))
-        Menu(Main.Mt_T_Bimar, Sub(L)
-                                  Dim A = Add(Of frm_T_Bimar)(L, 1, Sub(F)
-                                                                        F.Z_Doctor.ID = "0"
-                                                                        Assert.Contains(Save(F), Function(m) m.Contains("را وارد كنيد"))
-                                                                        Assert.Same(F.TP_Pezeshk, F.TabControl1.SelectedTab)
-                                                                        F.Radio_Fote.Checked = True
-                                                                        Fill(F, 1)
-                                                                        F.txtAele.Text = "4"
-                                                                    End Sub)
-                                  Add(Of frm_T_Bimar)(L, 2, Sub(F)
-                                                                F.Radi_Ente.Checked = True
-                                                                Fill(F, 2)
-                                                                F.txtAele.Text = "5"
-                                                            End Sub)
-                                  Renamed(Of frm_T_Bimar)(L, A, "T_Bimaran", "Code_M")
-                              End Sub)
+        Register(Of frm_T_Bimar)(Main.Mt_T_Bimar, "T_Bimaran", "Code_M",
+            Sub(F)
+                F.Z_Doctor.ID = "0"
+                Assert.Contains(Save(F), Function(m) m.Contains("را وارد كنيد"))
+                Assert.Same(F.TP_Pezeshk, F.TabControl1.SelectedTab)
+                F.Radio_Fote.Checked = True
+                Fill(F, 1)
+                F.txtAele.Text = "4"
+            End Sub,
+            Sub(F)
+                F.Radi_Ente.Checked = True
+                Fill(F, 2)
+                F.txtAele.Text = "5"
+            End Sub)
     End Sub
 
     ' With a linked patient and every history box ticked, and without.
@@ -223,51 +218,37 @@ Public Class RegisterTests
         Made(New frm_T_Doctor(0))
         Made(New frm_T_Hosbital(0))
         Made(New frm_T_Bimar(0))
-        Menu(Main.Mt_T_Ehda, Sub(L)
-                                 Dim A = Add(Of frm_T_Ehda)(L, 1)
-                                 Add(Of frm_T_Ehda)(L, 2)
-                                 Renamed(Of frm_T_Ehda)(L, A, "T_Ehda", "Code_EH")
-                             End Sub)
+        Register(Of frm_T_Ehda)(Main.Mt_T_Ehda, "T_Ehda", "Code_EH")
     End Sub
 
     <Fact>
     Public Sub Job10_Consent_Letters()
         Made(New frm_T_Doctor(0))
         Made(New frm_T_Ehda(0))
-        Menu(Main.Mt_T_Rezayat, Sub(L)
-                                    Dim A = Add(Of frm_T_Rezayat)(L, 1)
-                                    Add(Of frm_T_Rezayat)(L, 2)
-                                    Renamed(Of frm_T_Rezayat)(L, A, "C_Rezayat", "Code_ER")
-                                End Sub)
+        Register(Of frm_T_Rezayat)(Main.Mt_T_Rezayat, "C_Rezayat", "Code_ER")
     End Sub
 
     <Fact>
     Public Sub Job11_Brain_Dead_Donors()
-        Menu(Main.Mt_P_Jasad, Sub(L)
-                                  Dim A = Add(Of frm_T_Jasad)(L, 1)
-                                  Add(Of frm_T_Jasad)(L, 2)
-                                  Renamed(Of frm_T_Jasad)(L, A, "T_Jasad", "Code_J")
-                              End Sub)
+        Register(Of frm_T_Jasad)(Main.Mt_P_Jasad, "T_Jasad", "Code_J")
     End Sub
 
-    ' Enter in the national-code box: a wrong code is told, a right one is not.
+    ' Enter in the national-code box: a wrong code is told, a right one is not. The patient type box
+    ' (نوع بیمار) is left empty: no column of T_Bimar_M holds it.
     <Fact>
     Public Sub Job12_Outpatients()
         Made(New frm_T_Doctor(0))
         Made(New frm_T_Hosbital(0))
-        Menu(Main.Mt_P_Bimar_M, Sub(L)
-                                    Dim A = Add(Of frm_T_Bimar_M)(L, 1, Sub(F)
-                                                                            ' نوع بیمار: no column of T_Bimar_M holds it.
-                                                                            F.Z_Select1.Code = 0
-                                                                            Dim Right As String = F.txtCodeMeli.Text
-                                                                            F.txtCodeMeli.Text = "1234567890"
-                                                                            Assert.Contains(Harness.Boxes("OK", Sub() Enter(F.txtCodeMeli)), Function(m) m.Contains("كد ملی وارد شده صحيح نيست"))
-                                                                            F.txtCodeMeli.Text = Right
-                                                                            Assert.Empty(Harness.Boxes("OK", Sub() Enter(F.txtCodeMeli)))
-                                                                        End Sub)
-                                    Add(Of frm_T_Bimar_M)(L, 2, Sub(F) F.Z_Select1.Code = 0)
-                                    Renamed(Of frm_T_Bimar_M)(L, A, "T_Bimar_M", "Code_TM")
-                                End Sub)
+        Register(Of frm_T_Bimar_M)(Main.Mt_P_Bimar_M, "T_Bimar_M", "Code_TM",
+            Sub(F)
+                F.Z_Select1.Code = 0
+                Dim Right As String = F.txtCodeMeli.Text
+                F.txtCodeMeli.Text = "1234567890"
+                Assert.Contains(Harness.Boxes("OK", Sub() Enter(F.txtCodeMeli)), Function(m) m.Contains("كد ملی وارد شده صحيح نيست"))
+                F.txtCodeMeli.Text = Right
+                Assert.Empty(Harness.Boxes("OK", Sub() Enter(F.txtCodeMeli)))
+            End Sub,
+            Sub(F) F.Z_Select1.Code = 0)
     End Sub
 
     ' In the outpatients' list: the archive item on a row, ذخیره without a reason (refused), with a
@@ -277,21 +258,23 @@ Public Class RegisterTests
         Made(New frm_T_Doctor(0))
         Made(New frm_T_Hosbital(0))
         Dim Codes = {Made(New frm_T_Bimar_M(0)), Made(New frm_T_Bimar_M(0))}
-        Menu(Main.Mt_P_Bimar_M, Sub(L)
-                                    For Each Code In Codes
-                                        L.MSH.CurrentRowIndex = Array.FindIndex(L.MSH.Rows, Function(r) Val(r.Cells(0).Value) = Code)
-                                        Dim Reason As Long
-                                        Run(Of frm_BGN)(Sub(F)
-                                                                         Assert.Contains(Save(F), Function(m) m.Contains("را وارد كنيد"))
-                                                                         F.Z_SL_Elat.cmbList.SelectedIndex = Code Mod F.Z_SL_Elat.cmbList.Items.Count
-                                                                         Reason = F.Z_SL_Elat.Code
-                                                                         F.txtMatn.Text = "ی" & Code
-                                                                         Assert.Empty(Save(F))
-                                                                     End Sub, Sub() L.cmdBGN_Click(L.cmdBGN, EventArgs.Empty))
-                                        Assert.Equal("2," & Reason & ",ی" & Code, Harness.Find("Select ltrim(BGN) + ',' + ltrim(Code_SL_BGN) + ',' + Matn_BGN From T_Bimar_M Where Code_TM = " & Code))
-                                        Assert.DoesNotContain(L.MSH.Rows, Function(r) Val(r.Cells(0).Value) = Code)
-                                    Next
-                                End Sub)
+        Menu(Main.Mt_P_Bimar_M,
+            Sub(L)
+                For Each Code In Codes
+                    L.MSH.CurrentRowIndex = Array.FindIndex(L.MSH.Rows, Function(r) Val(r.Cells(0).Value) = Code)
+                    Dim Reason As Long
+                    Run(Of frm_BGN)(
+                        Sub(F)
+                            Assert.Contains(Save(F), Function(m) m.Contains("را وارد كنيد"))
+                            F.Z_SL_Elat.cmbList.SelectedIndex = Code Mod F.Z_SL_Elat.cmbList.Items.Count
+                            Reason = F.Z_SL_Elat.Code
+                            F.txtMatn.Text = "ی" & Code
+                            Assert.Empty(Save(F))
+                        End Sub, Sub() L.cmdBGN_Click(L.cmdBGN, EventArgs.Empty))
+                    Assert.Equal("2," & Reason & ",ی" & Code, Harness.Find("Select ltrim(BGN) + ',' + ltrim(Code_SL_BGN) + ',' + Matn_BGN From T_Bimar_M Where Code_TM = " & Code))
+                    Assert.DoesNotContain(L.MSH.Rows, Function(r) Val(r.Cells(0).Value) = Code)
+                Next
+            End Sub)
     End Sub
 
     ' From the cash-aid form's کارتکس button: the card of a patient with an aid, drug, cash, sent and
@@ -311,26 +294,48 @@ Public Class RegisterTests
             N.Show()
             For Each M In {P, Q}
                 N.Z_Bimar.ID = M
-                Run(Of frm_Kartex)(Sub(K)
-                                       Assert.Equal(Harness.Find("Select Name_M From T_Bimaran Where Code_M = " & M), K.txtName.Text)
-                                       Dim Printed As Integer = 0
-                                       For Each Tp As TabPage In K.TabControl1.TabPages
-                                           K.TabControl1.SelectedTab = Tp
-                                           Application.DoEvents()
-                                           Dim G = All(Tp).OfType(Of ESH.Tools.ESHDataGridView).FirstOrDefault
-                                           If G IsNot Nothing Then Assert.Equal(If(M = Q, 0, If(Tp Is K.TP_Andikator, 2, 1)), G.RowCount)
-                                           If Not K.cmdPrint.Visible Then Continue For
-                                           Dim Preview As Action(Of Form) = Sub(R)
-                                                                                Printed += 1
-                                                                                Assert.NotEmpty(All(R).OfType(Of PictureBox))
-                                                                            End Sub
-                                           If M = P Then Run(Preview, Sub() K.cmdPrint.PerformClick(), Function(R) R.Owner Is K)
-                                           If M = Q Then Harness.When_Open(Preview, Function(R) R.Owner Is K) : K.cmdPrint.PerformClick()
-                                       Next
-                                       Assert.Equal(If(M = Q, 0, 3), Printed)
-                                   End Sub, Sub() N.cmdKartex.PerformClick())
+                Run(Of frm_Kartex)(
+                    Sub(K)
+                        Assert.Equal(Harness.Find("Select Name_M From T_Bimaran Where Code_M = " & M), K.txtName.Text)
+                        Dim Printed As Integer = 0
+                        Dim Preview As Action(Of Form) = Sub(R)
+                                                             Printed += 1
+                                                             Assert.NotEmpty(All(R).OfType(Of PictureBox))
+                                                         End Sub
+                        For Each Tp As TabPage In K.TabControl1.TabPages
+                            K.TabControl1.SelectedTab = Tp
+                            Application.DoEvents()
+                            Dim G = All(Tp).OfType(Of ESH.Tools.ESHDataGridView).FirstOrDefault
+                            If G IsNot Nothing Then Assert.Equal(If(M = Q, 0, If(Tp Is K.TP_Andikator, 2, 1)), G.RowCount)
+                            If K.cmdPrint.Visible AndAlso M = P Then Run(Preview, Sub() K.cmdPrint.PerformClick(), Function(R) R.Owner Is K)
+                            If K.cmdPrint.Visible AndAlso M = Q Then Harness.When_Open(Preview, Function(R) R.Owner Is K) : K.cmdPrint.PerformClick()
+                        Next
+                        Assert.Equal(If(M = Q, 0, 3), Printed)
+                    End Sub, Sub() N.cmdKartex.PerformClick())
             Next
         End Using
+    End Sub
+
+    ' A new patient or donor under a taken code, or one whose code is changed to a taken one, is
+    ' refused with the program's message; the rows stay as they were.
+    <Fact>
+    Public Sub Taken_Codes_Are_Refused()
+        Made(New frm_T_Doctor(0))
+        Made(New frm_T_Hosbital(0))
+        For Each T In {"T_Bimaran Where Code_M", "T_Ehda Where Code_EH"}
+            Dim Make As Func(Of Long, Form) = Function(c) If(T.StartsWith("T_Bimaran"), CType(New frm_T_Bimar(c), Form), New frm_T_Ehda(c))
+            Dim A As Long = Made(Make(0)), B As Long = Made(Make(0))
+            For Each Code In {0, B}
+                Using F = Make(Code)
+                    F.Show()
+                    Fill(F, 3)
+                    Box(F, "txtCode").Text = A
+                    Assert.Contains(Save(F), Function(m) m.Contains("اين كد قبلا ثبت شده است"))
+                    Assert.NotEqual(DialogResult.Yes, F.DialogResult)
+                End Using
+            Next
+            Assert.Equal("2", Harness.Find("Select Count(*) From " & T & " In (" & A & "," & B & ")"))
+        Next
     End Sub
 
     ' Every pick list of the registers offers the SUB_Child values of its category, in order.

@@ -84,8 +84,7 @@ Namespace ESH.Data
         End Function
 
         ''' <summary>
-        ''' Fills Target (a DataSet, into the table Table_Name, "DB" when none is named, as frm_T_Jasad and
-        ''' frm_C_Peyvand read it, or a DataTable) with the rows of Sql.
+        ''' Fills Target (a DataSet, into the table Table_Name, "DB" when none is named (frm_C_Peyvand, frm_T_Jasad read it so), or a DataTable) with the rows of Sql.
         ''' X: for a DataTable, True empties it first; with a DataSet callers pass Nothing or an unused adapter.
         ''' </summary>
         Public Function Open_Data(ByVal MeForm As Form, ByVal Target As Object, ByVal Sql As Object, _

@@ -190,8 +190,9 @@ Public Class RegisterTests
         Register(Of frm_T_Hosbital)(Main.Mt_T_Hosbital, "T_Hosbital", "Code_HB")
     End Sub
 
-    ' Deceased (with date, cause, note) and transferred; the number of family members is a number.
-    ' An empty box on the medical tab brings that tab up with the message.
+    ' Deceased (with date, cause, note; the photo scanned through the photo box's scan button) and
+    ' transferred; the number of family members is a number. An empty box on the medical tab brings
+    ' that tab up with the message.
     <Fact>
     Public Sub Job8_Kidney_Patients()
         Made(New frm_T_Doctor(0))
@@ -204,6 +205,13 @@ Public Class RegisterTests
                 F.Radio_Fote.Checked = True
                 Fill(F, 1)
                 F.txtAele.Text = "4"
+                F.Z_Pic1.Image = Nothing
+                Run(Of frm_Scan)(Sub(S)
+                                     S.lstDevices.SelectedIndex = 0
+                                     S.cmdScan.PerformClick()
+                                     S.CmdSave_Click(S.CmdSave, EventArgs.Empty)
+                                 End Sub, Sub() All(F.Z_Pic1).OfType(Of ToolStrip).First.Items(1).PerformClick())
+                Assert.NotNull(F.Z_Pic1.Image)
             End Sub,
             Sub(F)
                 F.Radi_Ente.Checked = True

@@ -79,9 +79,10 @@ Namespace ESH.Tools
             End Set
         End Property
 
-        ''' <summary>A copy of the picture in the file, so the file is not kept open.</summary>
+        ''' <summary>A copy of the picture in the file, so the file is not kept open; read through a managed
+        ''' stream, so a path with \ (frm_Scan's) resolves as the program's own file reads do under Mono.</summary>
         Friend Shared Function Load_File(ByVal Path As String) As Image
-            Using Img = Drawing.Image.FromFile(Path)
+            Using Img = Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Path)))
                 Return New Bitmap(Img)
             End Using
         End Function

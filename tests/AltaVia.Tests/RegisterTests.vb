@@ -304,7 +304,16 @@ Public Class RegisterTests
                 N.Z_Bimar.ID = M
                 Run(Of frm_Kartex)(
                     Sub(K)
-                        Assert.Equal(Harness.Find("Select Name_M From T_Bimaran Where Code_M = " & M), K.txtName.Text)
+                        ' The card's boxes show what the patient's register form shows.
+                        Show_Tabs(K)
+                        Dim Card = Snap(K).Split(vbLf(0)), Reg As String()
+                        Using B As New frm_T_Bimar(M)
+                            B.Show()
+                            Show_Tabs(B)
+                            Reg = Snap(B).Split(vbLf(0))
+                        End Using
+                        Dim Common = Function(X As String(), Y As String()) X.Where(Function(a) Y.Any(Function(b) b.Split("="c)(0) = a.Split("="c)(0))).OrderBy(Function(a) a)
+                        Assert.Equal(Common(Reg, Card), Common(Card, Reg))
                         Dim Printed As Integer = 0
                         Dim Preview As Action(Of Form) = Sub(R)
                                                              Printed += 1

@@ -18,14 +18,31 @@ for i in $(seq 1 100); do grep -q "listening" "$DATA/server.log" && break; sleep
 # The runner sits beside the program, so the program's folder (Setting, Error) is $OUT.
 cp -r ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/. "$OUT/"
 cd "$OUT"
-rm -f results.xml
-# Mono at times crashes while it tears the forms down after the runner has written its results, so
-# the results file, not the exit code, tells how the run went.
-MONO_IOMAP=all xvfb-run -a mono xunit.console.exe AltaVia.Tests.dll -noappdomain -parallel none -xml results.xml "$@" || true
+rm -f results-*.xml
+# Each test class runs in a Mono process of its own (given arguments: one run with them). Mono at
+# times crashes while it tears forms down, after the runner has written its results or before: the
+# results files, not the exit codes, tell how the run went, and a class whose process died without
+# results is run once more.
+run() {
+  for TRY in 1 2; do
+    [ -s "results-$1.xml" ] || MONO_IOMAP=all xvfb-run -a mono xunit.console.exe AltaVia.Tests.dll -noappdomain -parallel none -xml "results-$1.xml" "${@:2}" > "log-$1.txt" 2>&1 || true
+  done
+  grep -v "^\s*at \|^\s*$" "log-$1.txt" | grep -v "^xUnit.net\|Discover\|Starting:\|Finished:" || true
+}
+if [ $# -gt 0 ]; then
+  run args "$@"
+else
+  for C in $(grep -ho "^Public Class [A-Za-z_]*Tests\b" "$ROOT"/tests/AltaVia.Tests/*.vb | awk '{print $3}'); do
+    run "$C" -class "AltaVia.Tests.$C"
+  done
+fi
 python3 - <<'PY'
-import sys, xml.etree.ElementTree as E
-a = E.parse("results.xml").getroot().find("assembly")
-t, f, e = (int(a.get(k) or 0) for k in ("total", "failed", "errors"))
-print(f"{int(a.get('passed') or 0)} passed, {f + e} failed")
-sys.exit(0 if t > 0 and f + e == 0 else 1)
+import glob, xml.etree.ElementTree as E
+t = p = f = 0
+for x in glob.glob("results-*.xml"):
+    a = E.parse(x).getroot().find("assembly")
+    t += int(a.get("total") or 0); p += int(a.get("passed") or 0)
+    f += int(a.get("failed") or 0) + int(a.get("errors") or 0)
+print(f"{p} passed, {f} failed")
+raise SystemExit(0 if t > 0 and f == 0 and p == t else 1)
 PY

@@ -6,7 +6,13 @@ Imports AltaVia
 ' hardware lock (DESIGN.md: the splash's steps before and after the lock, then the first user of
 ' db/AltaVia.sql logs in), and the answers to the message boxes the program shows.
 Public Class Behind_Lock
+    ' The splash as the program makes it (its constructor joins the user log and the message events);
+    ' its fade-in timer is stopped, so its own chain, which ends the program at the lock, never runs.
+    Public Shared Splash As frm_Splash
+
     Public Sub New()
+        Splash = New frm_Splash
+        Splash.Timer1.Enabled = False
         Dim Data = MdlsPoblic.ESH_Data
         Dim Seen = Harness.Boxes("No", Sub()
                                            Assert.True(Data.Dir_Server)

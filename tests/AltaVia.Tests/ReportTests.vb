@@ -267,16 +267,10 @@ Public Class ReportTests
     Public Sub Job50_Print_Preview_And_Chart_Log_The_Report()
         Dim Before As String = Find("Select Count(*) From User_Opr Where Noe_SU = 2")
         Dim Rows As List(Of String) = Nothing, Chart As Boolean
-        ' The splash joins the user log to the library's event; the fixture starts without the splash.
-        AddHandler MdlsPoblic.ESH_Public.User_Log_Event, AddressOf MdlUser.Amval_User_Log
-        Try
-            Patients(Sub(b)
-                         Rows = Listed(Sub() b.CmdReport_Click(b.CmdReport, EventArgs.Empty))
-                         Chart = Charted(Sub() b.CmdReport_Click(b.Cmd_Chart, EventArgs.Empty))
-                     End Sub)
-        Finally
-            RemoveHandler MdlsPoblic.ESH_Public.User_Log_Event, AddressOf MdlUser.Amval_User_Log
-        End Try
+        Patients(Sub(b)
+                     Rows = Listed(Sub() b.CmdReport_Click(b.CmdReport, EventArgs.Empty))
+                     Chart = Charted(Sub() b.CmdReport_Click(b.Cmd_Chart, EventArgs.Empty))
+                 End Sub)
         Done()
         Assert.Equal({"9101", "9102", "9103", "Preview"}, Rows)
         Assert.True(Chart)

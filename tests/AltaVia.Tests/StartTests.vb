@@ -10,7 +10,6 @@ Imports AltaVia
 <Collection("Database")>
 Public Class StartTests
 
-    Private Shared Splash As frm_Splash
     Private Shared Seen As New List(Of String)
 
     ' Runs Act answering every message box with the button Answer; their texts go to Seen.
@@ -22,23 +21,15 @@ Public Class StartTests
         Return Val(Find("Select Count(*) From User_Opr Where Noe_SU = " & CInt(Noe) & " AND Code_User = " & MdlsPoblic.ESH_User.z_User.Code_User))
     End Function
 
-    ' The splash of the start-up that the Database fixture ran (frm_Splash.Load_Main steps 0-4 and 6-8);
-    ' its fade-in timer is stopped, so its own chain (which ends the program at the lock) never runs here.
-    Private Shared Sub Start()
-        If Splash IsNot Nothing Then Exit Sub
-        Splash = New frm_Splash
-        Splash.Timer1.Enabled = False
-    End Sub
 
     ' Presses the splash's log-in button with the typed user name and password.
     Private Shared Sub Log_In(ByVal User As String, ByVal Pass As String)
-        Splash.TextBoxUsername.Text = User
-        Splash.TextBoxPassword.Text = Pass
-        GetType(frm_Splash).GetMethod("cmdOK_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Splash, {Splash.cmdOK, EventArgs.Empty})
+        Behind_Lock.Splash.TextBoxUsername.Text = User
+        Behind_Lock.Splash.TextBoxPassword.Text = Pass
+        GetType(frm_Splash).GetMethod("cmdOK_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Behind_Lock.Splash, {Behind_Lock.Splash.cmdOK, EventArgs.Empty})
     End Sub
 
     Private Shared Function Logged_In_Main() As MdiMainForm
-        Start()
         If MdlsPoblic.ESH_User.z_User.Name_User <> "admin" Then Assert.True(MdlUser.Mdl_UserCheck(Nothing, "admin", "1234"))
         Dim F As New MdiMainForm
         F.Show()
@@ -48,7 +39,6 @@ Public Class StartTests
 
     <Fact>
     Public Sub Job1_Lock_Refuses_And_Behind_It_Admin_Logs_In_To_The_Main_Window()
-        Start()
         Dim Lock As Boolean = True
         With_Boxes("OK", Sub() Lock = MdlsLock.Mdl_LockLoad(AltaVia.My.MyProject.Forms.frm_ST_Load))
         Assert.False(Lock)
@@ -70,7 +60,6 @@ Public Class StartTests
 
     <Fact>
     Public Sub Job2_Upgrade_Brings_The_Schema_To_1399_07_01()
-        Start()
         Assert.Equal("1399/07/01", MdlsPoblic.ESH_Public.Mdl_DecryptStr(Find("Select UPD11 From Setting"), Mdls_Update.Update_Enc))
         ' D_Nobat from txt_PR_Nobat with the later Num_Takht; the list functions of the resources.
         Assert.Equal("0", Find("Select Count(*) From D_Nobat Where Num_Takht Is Null And Num_Takht Is Not Null"))
@@ -83,7 +72,6 @@ Public Class StartTests
 
     <Fact>
     Public Sub Job3_Clock_Agrees_With_The_Server_Without_Asking()
-        Start()
         Dim Sync As Boolean = False
         With_Boxes("No", Sub() Sync = MdlsDate.MDL_Date_Sync())
         Assert.True(Sync)

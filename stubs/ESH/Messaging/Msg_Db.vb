@@ -1,6 +1,6 @@
 ' Stand-in for the shared plumbing of the maker's SMS / e-mail / chat library (ESH.SMS, ESH.Email, ESH.Chat):
-' database access with parameters, the received messages' work items, the folders of the local gateway and mail stand-ins, and the small
-' form-building helpers used by the library's windows.
+' database access with parameters, the received messages' work items, the folders of the local gateway and
+' mail stand-ins, and the small form-building helpers used by the library's windows.
 Imports System.Data.SqlClient
 Imports System.Globalization
 Imports System.IO

@@ -135,15 +135,15 @@ Partial Public Class MdiMainForm
 #Region "SMS"
 
     ''' <summary>
-    ''' SMS send results are written under Zen_Noe_Event.Email. The timestamp joins Hour, Minute and
+    ''' SMS send results are written under Zen_Noe_Event.SMS. The timestamp joins Hour, Minute and
     ''' Second without padding, so 9:05:03 is logged as "9:5:3".
     ''' </summary>
     Private Sub Z_SMS1_SMS_Send_Event(ByVal Message As String, ByVal Is_Error As Boolean, ByVal Str_Error As String) Handles Z_SMS1.SMS_Send_Event
         Select Case Is_Error
             Case False
-                MDL_Event_Viwer(Zen_Noe_Event.Email, 0, Message, MeDate & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second, 1I)
+                MDL_Event_Viwer(Zen_Noe_Event.SMS, 0, Message, MeDate & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second, 1I)
             Case True
-                MDL_Event_Viwer(Zen_Noe_Event.Email, 0, "خطا در ارسال" & vbCrLf & Message & vbCrLf & "----------------------------------------" & vbCrLf & Str_Error, MeDate & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second, 1I)
+                MDL_Event_Viwer(Zen_Noe_Event.SMS, 0, "خطا در ارسال" & vbCrLf & Message & vbCrLf & "----------------------------------------" & vbCrLf & Str_Error, MeDate & " " & Now.Hour & ":" & Now.Minute & ":" & Now.Second, 1I)
 
         End Select
     End Sub

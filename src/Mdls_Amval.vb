@@ -238,13 +238,13 @@ Module Mdls_Amval
 
         i = Z_SH.Noe_SMA.AN_S_Send
         ESH_User.Short_z_Obj(i).zID_Sc = i
-        ESH_User.Short_z_Obj(i).zName = "frm_AN_Recive"
+        ESH_User.Short_z_Obj(i).zName = "frm_AN_Send"
         ESH_User.Short_z_Obj(i).zCaption = "ثبت نامه های صادره"
         ESH_User.Short_z_Obj(i).Visible = True
 
         i = Z_SH.Noe_SMA.AN_S_Recive
         ESH_User.Short_z_Obj(i).zID_Sc = i
-        ESH_User.Short_z_Obj(i).zName = "frm_AN_Send"
+        ESH_User.Short_z_Obj(i).zName = "frm_AN_Recive"
         ESH_User.Short_z_Obj(i).zCaption = "ثبت نامه های دریافتی"
         ESH_User.Short_z_Obj(i).Visible = True
 

@@ -57,10 +57,10 @@ Public Class frm_D_Nobat
             EditMode = True
             txtCode.Text = .Rows(0).Item("Code_Nobat")
             Z_Date1.Text = .Rows(0).Item("Date_Nobat")
-            Z_Time2.L_Data(.Rows(0).Item("Time_Nobat"))
             ' The stored shift is 1-based, so subtracting 1 gives the list index; the four list
             ' items cover shifts 1 to 4.
             Z_Shift.SelectedIndex = .Rows(0).Item("Shift") - 1
+            Z_Time2.L_Data(.Rows(0).Item("Time_Nobat"))
             Z_Bimar_T.ID = .Rows(0).Item("Code_TM")
             txtMatn.Text = .Rows(0).Item("Matn_Nobat")
             txt_Takht.Text = ESH_Public.Null_Load(.Rows(0).Item("NUM_Takht"))
@@ -137,8 +137,8 @@ L0:
 
     Function Check_Nobat(ByVal MeForm As System.Windows.Forms.Form, ByVal Date_Nobat As String, ByVal Shift As Integer, ByVal Num_Takht As Integer) As Boolean
         ' Quotes in the date are doubled before it is put into the query text; shift and bed are
-        ' integers.
-        Dim Name_Bimar As String = ESH_Data.Find_Data(MeForm, "Select dbo.Get_Name_Bimar_T(Code_TM) From D_Nobat Where Date_Nobat ='" & Replace(Date_Nobat, "'", "''") & "' AND Shift=" & Shift & " AND Num_Takht = " & Num_Takht)
+        ' integers. The booking being edited (TableCode) does not clash with itself.
+        Dim Name_Bimar As String = ESH_Data.Find_Data(MeForm, "Select dbo.Get_Name_Bimar_T(Code_TM) From D_Nobat Where Date_Nobat ='" & Replace(Date_Nobat, "'", "''") & "' AND Shift=" & Shift & " AND Num_Takht = " & Num_Takht & " AND Code_Nobat <> " & Val(TableCode))
 
         ' No patient name found means the bed is free on that date and shift; in Visual Basic an
         ' empty string also equals Nothing.

@@ -210,8 +210,10 @@ L0:
 
         End If
         ' On an error the handler below runs and the function returns False by default, so the
-        ' form stays open.
-        Return ESH_Data.Sql_Command(Me, C_sql)
+        ' form stays open. The picture is saved after the row, under the code in txtCode.
+        If Not ESH_Data.Sql_Command(Me, C_sql) Then Return False
+        MDL_SaveImage(Me, Me.Z_Pic1.Image, "N_Naghd", Me.txtCode.Z_Val)
+        Return True
 L0:
         ESH_Error.Error_Box(Err, Me, "S_Data_" & Me.Text)
     End Function

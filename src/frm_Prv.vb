@@ -22,6 +22,7 @@ Public Class frm_Prv
 
         ' Add any initialization after the InitializeComponent() call.
         Me.Noe_Report = CType(Noe_Report, Mdls_Amval.Zen_Noe_Prv)
+        Me.Text = zCaption
         Name_tmp_G_Report = Name_tmp_Report
         MSH.BGN.Visible = False
         MSH.xCon = ESH_Data.Con
@@ -177,7 +178,7 @@ L0:
                     Gro_SGro = "0"
 
                 Case Mdls_Amval.Zen_Noe_Prv.Daro
-                    If Not ESH_Data.Open_Data(Me, Ds0, "Select Code_DV as [شماره],Date_DV as [تاریخ],Code_M as [کد بیمار],dbo.Get_Name_Bimar(Code_M) as [بیمار] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_DrugStore) as [داروخانه],(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Noe) as [سرفصل],Price as [انجمن مبلغ],Price as [مبلغ داروخانه],Price as [مبلغ مددکاری],Matn_DV as [توضیحات] ,Code_User as [کد کاربر],Date_Edit as [آخرین تغییر]  FROM " + Name_tmp_G_Report, Nothing, "حواله دارو") Then Exit Sub
+                    If Not ESH_Data.Open_Data(Me, Ds0, "Select Code_DV as [شماره],Date_DV as [تاریخ],Code_M as [کد بیمار],dbo.Get_Name_Bimar(Code_M) as [بیمار] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_DrugStore) as [داروخانه],(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Noe) as [سرفصل],Price as [انجمن مبلغ],Price_D as [مبلغ داروخانه],Price_M as [مبلغ مددکاری],Matn_DV as [توضیحات] ,Code_User as [کد کاربر],Date_Edit as [آخرین تغییر]  FROM " + Name_tmp_G_Report, Nothing, "حواله دارو") Then Exit Sub
                     str_Sarfasl = "Daro"
                     Mah = "0"
 

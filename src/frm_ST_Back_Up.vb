@@ -50,9 +50,8 @@ Public Class frm_ST_Back_Up
         Back_Dir = CMD.InitialDirectory
         If Back_UP_Sub = True And CMD.InitialDirectory = Back_UP_Dir Then Back_Dir = Back_UP_Dir
 
-        ' The folder is joined to the name with no separator, so Back_UP_Dir must end with a
-        ' backslash.
-        txtDir.Text = Back_Dir & Name_Dore_Back()
+        ' The folder and the name are joined with a separator, whether or not the folder ends with one.
+        txtDir.Text = IO.Path.Combine(Back_Dir, Name_Dore_Back())
     End Sub
     Private Function Name_Dore_Back() As String
         Dim exB As String = ".BAK"
@@ -67,7 +66,7 @@ Public Class frm_ST_Back_Up
         Dim Name = Name_Dore_Back()
         CMD.CreatePrompt = False : CMD.CheckFileExists = False
         CMD.CheckPathExists = True
-        CMD.OverwritePrompt = True : CMD.FileName = Back_UP_Dir & Name
+        CMD.OverwritePrompt = True : CMD.FileName = IO.Path.Combine(Back_UP_Dir, Name)
         CMD.Filter = "Sytetia BackUp File|*.*"
         CMD.Title = "پشتيبانگيري از اطلاعات"
         ' The input language is English (1033) while the file dialog is open and goes back to

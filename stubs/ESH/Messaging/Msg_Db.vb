@@ -1,5 +1,5 @@
 ' Stand-in for the shared plumbing of the maker's SMS / e-mail / chat library (ESH.SMS, ESH.Email, ESH.Chat):
-' database access with parameters, the received messages' work items, the folders of the local gateway and
+' database access with parameters, the messages' work items, the folders of the local gateway and
 ' mail stand-ins, and the small form-building helpers used by the library's windows.
 Imports System.Data.SqlClient
 Imports System.Globalization
@@ -59,8 +59,8 @@ Namespace ESH.SMS
             End Using
         End Function
 
-        ''' <summary>A pending work item (E_Event, Status_Event 1) of a received message for each user of the copy list;
-        ''' keyField names the message's key column (ID_RCV, Code_Mail).</summary>
+        ''' <summary>A pending work item (E_Event, Status_Event 1) of a message received, or sent with a copy list, for each
+        ''' user of the copy list; keyField names the message's key column (ID_RCV, ID_Send, Code_Mail).</summary>
         Friend Sub Work_Items(noe As Integer, keyField As String, id As Object, copy As String, text As String)
             For Each c In copy.Split(","c).Where(Function(x) Val(x) > 0)
                 Exec("Insert into E_Event (Code_User,Noe_Event," & keyField & ",Fori_Event,Status_Event,Date_Event,Matn_Event) values (@p0,@p1,@p2,0,1,@p3,@p4)",

@@ -45,7 +45,7 @@ Namespace ESH.[Error]
 
         ''' <summary>Tells the user that the field Caption is empty and puts the cursor in it.</summary>
         Public Sub EmptyError(ByVal Ctl As Control, ByVal Caption As Object, Optional ByVal S As String = "")
-            MDL_MsgBox("لطفا " & Replace(CStr(If(Caption, "")), ":", "").Trim & " را وارد كنيد" & If(S = "", "", vbNewLine & S), Noe_Msgbox.MSG_W, "")
+            MDL_MsgBox("لطفا " & CStr(If(Caption, "")).Replace(":", "").Trim & " را وارد كنيد" & If(S = "", "", vbNewLine & S), Noe_Msgbox.MSG_W, "")
             If Ctl IsNot Nothing AndAlso Ctl.CanFocus Then Ctl.Focus()
         End Sub
 

@@ -159,21 +159,29 @@ Public Class AdminTests
     Public Sub Job67_Back_Up_Now_Writes_The_File_In_The_Chosen_Folder()
         Dim F As MdiMainForm = Main()
         Dim Dir As String = Temp_Dir()
-        Dim File_Name As String = ""
+        Dim Proposed As String = ""
         Try
+            ' The folder chosen in the backup settings (no trailing separator) holds the proposed file.
+            Harness.When_Open(Of frm_ST_Back_UP_Setting)(Sub(s)
+                                                             s.txt_Dir.Text = Dir
+                                                             s.CmdSave_Click(s.CmdSave, EventArgs.Empty)
+                                                         End Sub)
+            Harness.Boxes("OK", Sub() F.Mt_S_B_Setting.PerformClick())
             Dim Seen = Harness.Boxes("OK", Sub()
                                                Harness.When_Open(Of frm_ST_Back_Up)(Sub(b)
-                                                                                        File_Name = Path.GetFileName(b.txtDir.Text)
-                                                                                        b.txtDir.Text = Path.Combine(Dir, File_Name)
+                                                                                        Proposed = b.txtDir.Text
                                                                                         b.CmdSave_Click(b.CmdSave, EventArgs.Empty)
                                                                                     End Sub)
                                                F.Mt_S_B_BackDore.PerformClick()
                                            End Sub)
-            Assert.StartsWith("AltaVia(", File_Name)
-            Assert.True(File.Exists(Path.Combine(Dir, File_Name & ".BAK")))
+            Assert.Equal(Dir, Path.GetDirectoryName(Proposed))
+            Assert.StartsWith("AltaVia(", Path.GetFileName(Proposed))
+            Assert.True(File.Exists(Proposed & ".BAK"))
             Assert.Contains("پشتيبانگيري با موفقيت انجام شد", Seen.Single)
         Finally
             F.Dispose()
+            MdlsPoblic.ESH_Data.Sql_Command(Nothing, "Update Setting Set Back_Dir = ''")
+            MdlsBackUP.MDL_Back_UP_Setting()
         End Try
     End Sub
 

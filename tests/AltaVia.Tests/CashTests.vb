@@ -173,7 +173,7 @@ Public Class CashTests
                                                                                              CType(f.Controls.Find("RadioButton" & K1, True)(0), RadioButton).Checked = True
                                                                                              Select Case K1
                                                                                                  Case 1 : f.Z_Bimar.ID = "1516" : Save(f)
-                                                                                                 Case 2 : f.Z_Ehda.ID = "1516"
+                                                                                                 Case 2 : f.Z_Doctor.ID = "1516" : Save(f) : f.Z_Ehda.ID = "1516"
                                                                                                  Case 3 : f.txtAzad.Text = "Walker"
                                                                                                  Case 4 : f.Z_Bimar_T.ID = "1516"
                                                                                              End Select
@@ -183,7 +183,7 @@ Public Class CashTests
                                                Next
                                                Open(Of frm_A_Visit)(M.Mt_A_Visit, Codes(2), Sub(f) Shown = f.RadioButton3.Checked & " " & f.txtAzad.Text & " " & f.Z_Price_Vahed.z_Price & " " & f.Z_Doctor.ID)
                                            End Sub)
-            Assert.Equal({"لطفا پزشک را وارد كنيد"}, Texts(Seen))
+            Assert.Equal({"لطفا پزشک را وارد كنيد", "لطفا  را وارد كنيد"}, Texts(Seen))
             Assert.Equal("True Walker 300000 1516", Shown)
             Dim Payer = "Select LTrim(IS_Madad) + ',' + LTrim(IsNull(Code_M,0)) + ',' + LTrim(IsNull(Code_EH,0)) + ',' + IsNull(Azad,'') + ',' + LTrim(IsNull(Code_TM,0)) + ',' + LTrim(Price) From N_Visit Where Code_NV = "
             Assert.Equal({"1,1516,0,,0,100000", "2,0,1516,,0,200000", "3,0,0,Walker,0,300000", "4,0,0,,1516,400000"}, Codes.Select(Function(c) Harness.Find(Payer & c)))
@@ -208,13 +208,14 @@ Public Class CashTests
                                                                                                                       f.Checkbox2.Checked = (Price = 300000)
                                                                                                                       f.Z_SL_Khayer.ID = 1441
                                                                                                                       f.Z_Price_Vahed.z_Price = Price
+                                                                                                                      f.Z_Pic1.Image = New Bitmap(40, 30)
                                                                                                                       Save(f)
                                                                                                                   End Sub)
                                                    Next
-                                                   Open(Of frm_N_Naghd)(Items(1), Codes(1), Sub(f) Shown.Add(f.Checkbox2.Checked & " " & f.Z_SL_Khayer.ID & " " & f.Z_Price_Vahed.z_Price))
+                                                   Open(Of frm_N_Naghd)(Items(1), Codes(1), Sub(f) Shown.Add(f.Checkbox2.Checked & " " & f.Z_SL_Khayer.ID & " " & f.Z_Price_Vahed.z_Price & " " & f.Z_Pic1.Image?.Width))
                                                End Sub)
                 Assert.Equal({"لطفا مبلغ را وارد كنيد"}, Texts(Seen))
-                Assert.Equal({"0 0 0", "1000000 1000000 0", "700000 1000000 300000", "True 1441 300000"}, Shown)
+                Assert.Equal({"0 0 0", "1000000 1000000 0", "700000 1000000 300000", "True 1441 300000 40"}, Shown)
                 Dim Col As String = If(Items(0) Is M.Mt_A_Daryaft_B, "Code_M", "Code_EH")
                 Assert.Equal("0,1", Harness.Find("Select LTrim(Min(IS_Pardakht)) + ',' + LTrim(Max(IS_Pardakht)) From N_Naghd Where " & Col & " = 1516"))
             Next

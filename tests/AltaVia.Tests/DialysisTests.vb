@@ -180,8 +180,21 @@ Public Class DialysisTests
                                              Book(L, "901", "3")
                                              Book(L, "902", "4")
                                              Book(L, "902", "3")
+                                             ' Reza's booking edited twice: it does not clash with itself, and it
+                                             ' opens with its saved time, not the shift's default.
+                                             Dim Code As Long = Val(Harness.Find("Select Code_Nobat From D_Nobat Where Date_Nobat = '1405/02/10' AND Code_TM = 901"))
+                                             For Each First In {True, False}
+                                                 Go_To(L, Code)
+                                                 Harness.When_Open(Of frm_D_Nobat)(Sub(n)
+                                                                                       If First Then n.Z_Time2.Text = "13:40"
+                                                                                       n.txtMatn.Text = n.Z_Time2.Text
+                                                                                       n.CmdSave_Click(n.CmdSave, EventArgs.Empty)
+                                                                                   End Sub)
+                                                 L.cmdEdit_Click(L.cmdEdit, EventArgs.Empty)
+                                             Next
                                          End Sub))
         Assert.Equal({"لطفا شماره تخت را وارد كنيد", "در تاریخ انتخابی بیمار Reza Amini برای این تخت نوبت دارد "}, Seen)
+        Assert.Equal("13:40 13:40", Harness.Find("Select Matn_Nobat + ' ' + Ltrim(DatePart(hour,Time_Nobat)) + ':' + Ltrim(DatePart(minute,Time_Nobat)) From D_Nobat Where Date_Nobat = '1405/02/10' AND Code_TM = 901"))
         Assert.Equal("901:3:13,902:4:13", Harness.Find("Select Min(Ltrim(Code_TM) + ':' + Ltrim(Num_Takht) + ':' + Ltrim(DatePart(hour,Time_Nobat))) + ',' + Max(Ltrim(Code_TM) + ':' + Ltrim(Num_Takht) + ':' + Ltrim(DatePart(hour,Time_Nobat))) From D_Nobat Where Date_Nobat = '1405/02/10' AND Shift = 2"))
     End Sub
 

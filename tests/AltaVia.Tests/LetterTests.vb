@@ -288,6 +288,17 @@ Public Class LetterTests
             Assert.Equal("Kidney Society 1351 info@x.ir 0211234567", Shown)
             Assert.Equal("Red Crescent", Harness.Find("Select dbo.Get_Name_Contact(" & Codes(0) & ")"))
             Assert.Equal("Dr Amini", Harness.Find("Select Rais From T_Contact Where Code_TC = " & Codes(1)))
+
+            ' The two letter shortcuts open the forms their captions name.
+            Dim Opened As New List(Of String)
+            For Each Id In {Z_SH.Noe_SMA.AN_S_Send, Z_SH.Noe_SMA.AN_S_Recive}
+                Dim B As Button = M.Panel1.Controls("Short_" & CInt(Id)), F As Form = Nothing
+                Harness.When_Open(Of Form)(Sub(x) F = x, Function(x) TypeOf x Is frm_AN_Send OrElse TypeOf x Is frm_AN_Recive)
+                Harness.Boxes("No", Sub() B.PerformClick())
+                Opened.Add(B.Text & " " & F.Name)
+                F.Dispose()
+            Next
+            Assert.Equal({"ثبت نامه های صادره frm_AN_Send", "ثبت نامه های دریافتی frm_AN_Recive"}, Opened)
         End Using
     End Sub
 

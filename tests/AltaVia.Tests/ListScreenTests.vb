@@ -3,7 +3,7 @@ Imports AltaVia
 
 ' The list screen frm_MSH's own rules, through the doctors' list (Z_SH.Noe_SMA.T_Doctor):
 ' New and Edit open frm_T_Doctor with code 0 / the current row's code and the list shows the saved
-' row, select mode returns the row's code through MDL_Form_SMA, Delete asks and removes the row.
+' row, the search text limits the rows shown, select mode returns the row's code through MDL_Form_SMA, Delete asks and removes the row.
 ' Needs the database fixture: the SQL Server stand-in running, MdlsPoblic.ESH_Data connected to
 ' AltaVia, a user logged in (ESH_User.z_User), SUB_Child rows of categories 100 and 101.
 <Collection("Database")>
@@ -37,6 +37,13 @@ Public Class ListScreenTests
             Assert.True(Code > 0)
             Assert.Equal("Ali", Data.Find_Data(f, "Select Name_Dr From T_Doctor Where Code_Dr = " & Code))
             Assert.Equal(1, f.MSH.RowCount)
+
+            ' Search: the list shows only the rows holding the text.
+            f.txtFind.Text = "Mina"
+            Assert.Equal(0, f.MSH.RowCount)
+            f.txtFind.Text = "Ali"
+            Assert.Equal(1, f.MSH.RowCount)
+            f.txtFind.Text = ""
 
             ' Edit: the current row opens with its code; the saved change reaches the table.
             f.MSH.CurrentRowIndex = 0

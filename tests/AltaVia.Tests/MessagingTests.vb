@@ -104,8 +104,10 @@ Public Class MessagingTests
         For Each M In {"09120000531", "09120000532"}
             Dim Id = Find("Select Max(ID_Send) From SMS_Send Where Matn_Send = N'پیام فوری ۵۳' And Status_Send = 1 And Mobile = '" & M & "'")
             Assert.Equal(M & vbCrLf & "پیام فوری ۵۳", File.ReadAllText(Path.Combine(Gateway("Outbox"), Id & ".txt"), Encoding.UTF8))
-            Assert.Contains(Popup_Texts, Function(p) p.StartsWith("ارسال ايميل") AndAlso p.Contains(M) AndAlso p.Contains("پیام فوری ۵۳"))
+            Assert.Contains(Popup_Texts, Function(p) p.StartsWith("پیامک") AndAlso p.Contains(M) AndAlso p.Contains("پیام فوری ۵۳"))
         Next
+        ' The sender, ticked in the copy list, has the sent messages among the work items.
+        Assert.Equal(2, Log_In("admin", "1234").Where(Function(w) w.lblTitr.Text = "پیامک ارسالی" AndAlso w.lblSubject.Text.Contains("پیام فوری ۵۳")).Count)
     End Sub
 
     <Fact>

@@ -23,7 +23,7 @@ Public Class ReportTests
                        "Update T_Bimaran Set Code_SL_Meliat=0,Code_SL_City=0,Name_Father='',Tel_Home='',Tel_Jop='',Matn='',Code_SL_Poshesh=0,Code_SL_Jop=0,Code_SL_Tahsilat=0,Code_SL_Maskan=0,Code_SL_Tahol=0,Num_Afrad=0,Code_SL_Bime=0,Code_Bime='',Code_SL_BimeTakmili=0,Code_SL_Jop_P=0,Code_SL_Jop_H=0,Code_SL_Tahsilat_H=0,ADD_Home='',ADD_Jop='',Matn_Madad='',Code_SL_Elat=0,Code_SL_Dializ=0,Date_Start='',Date_Dializ='',Num_Dializ=0,Code_SL_City_Dializ=0,Code_HB=0,Code_Dr=0,Code_SL_Hepatit=0,Code_SL_Jesmi=0,Code_SL_Rejim=0,Code_SL_Other=0,Other_Bimari='',HIV=0,Code_List_Daro='',Code_List_Sabeghe='',Mant_Pezeshk='',Code_SL_Vaziat=0 Where Code_M Between 9101 And 9199",
                        "Insert Into C_Peyvand (Code_PV,Date_PV,NUM_PV,Code_M) Values (9201,'" & Today & "',1,9101),(9202,'" & Today & "',1,9102),(9203,'1390/01/01',1,9103)",
                        "Insert Into N_Komak (Code_NK,Date_NK,Price,Code_M) Values (9301,'" & Today & "',1000,9101),(9302,'" & Today & "',2000,9103),(9303,'1390/01/01',3000,9102)",
-                       "Insert Into N_Daro (Code_DV,Date_DV,Price,Price_D,Price_M,Code_M) Values (9351,'" & Today & "',500,0,0,9102),(9352,'1390/01/01',700,0,0,9101),(9353,'" & Today & "',900,0,0,9103)",
+                       "Insert Into N_Daro (Code_DV,Date_DV,Price,Price_D,Price_M,Code_M) Values (9351,'" & Today & "',500,0,0,9102),(9352,'1390/01/01',700,0,0,9101),(9353,'" & Today & "',900,90,9,9103)",
                        "Insert Into N_Naghd (Code_NP,Date_NP,Price,Code_M,IS_Pardakht) Values (9501,'" & Today & "',100,9101,0),(9502,'" & Today & "',100,9103,0),(9503,'" & Today & "',100,9102,1)",
                        "Insert Into User_Opr (Code_User,DTF,Name_Com,Noe_SU,Time_SU,Code_SU,Matn_SU) Values (1,'" & Today & "','PC',3,getdate(),9401,'T'),(1,'" & Today & "','PC',3,getdate(),9402,'T'),(1,'1390/01/01','PC',3,getdate(),9403,'T')",
                        "Insert Into D_Dializ (Code_Dializ,Date_Dializ,Code_TM,Price,Time_1,Blode_1,Blode_2,PB_1,PB_2,PB_3,PB_4,PB_5,Price_D,Shift,Australian_AG,Code_SL_Safi,Code_SL_Mahlol,Vazn_1,Vazn_2,Dama_1,Dama_2) Values (9601,'" & Today & "',9601,100,'08:00','','','','','','','',0,0,0,1971,1981,0,0,0,0),(9602,'" & Today & "',9602,200,'09:00','','','','','','','',0,0,0,1971,1981,0,0,0,0),(9603,'1390/01/01',9601,300,'10:00','','','','','','','',0,0,0,1971,1981,0,0,0,0)",
@@ -61,20 +61,42 @@ Public Class ReportTests
     End Sub
 
     ' Clicks, and gives column Col of the rows that the opened frm_Prv lists (sorted), then whether its
-    ' print button (چاپ) showed the preview pages; Extra acts on the list before it prints.
+    ' print button (چاپ) showed the preview pages; Extra acts on the list before it prints. The list's
+    ' and the preview's titles and the printed cells are kept in Titles and Cells.
     Private Function Listed(ByVal Click As Action, Optional ByVal Col As Integer = 0, Optional ByVal Extra As Action(Of frm_Prv) = Nothing) As List(Of String)
         Dim L As New List(Of String)
         Open(Of frm_Prv)(Sub(p)
                              L.AddRange(p.MSH.Rows.Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(Col).Value)).OrderBy(Function(x) x))
                              If Extra IsNot Nothing Then Extra(p)
                              Dim Pages As Integer = 0
-                             Open(Of Form)(Sub(v) Pages = v.Controls.OfType(Of FlowLayoutPanel).First.Controls.OfType(Of PictureBox).Count,
+                             Titles = p.Text
+                             Open(Of Form)(Sub(v)
+                                               Pages = v.Controls.OfType(Of FlowLayoutPanel).First.Controls.OfType(Of PictureBox).Count
+                                               Titles &= "|" & v.Text
+                                               Cells = Printed(v)
+                                           End Sub,
                                            Function(v) v.GetType Is GetType(Form) AndAlso v.Controls.OfType(Of Button).Any(Function(c) c.Text = "چاپ"))
                              p.cmdPrint_Click(p.cmdPrint, EventArgs.Empty)
                              L.Add(If(Pages > 0, "Preview", "No preview"))
                          End Sub)
         Click()
         Return L
+    End Function
+
+    Private Titles As String, Cells As List(Of String)
+
+    ' The cells that the preview window v prints: the lines its print document's page handler draws.
+    Private Shared Function Printed(ByVal v As Form) As List(Of String)
+        Dim Key = GetType(Control).GetField("ClickEvent", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Dim Handlers = CType(GetType(ComponentModel.Component).GetProperty("Events", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(v.Controls.OfType(Of Button).First), ComponentModel.EventHandlerList)
+        Dim Doc = Captured(Of Drawing.Printing.PrintDocument)(Handlers(Key).Target)
+        Dim Page = CType(GetType(Drawing.Printing.PrintDocument).GetField("PrintPage", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Doc), [Delegate])
+        Return Captured(Of List(Of Tuple(Of String(), Boolean)))(Page.Target).SelectMany(Function(l) l.Item1).ToList
+    End Function
+
+    ' The variable of type T that a handler's closure captured.
+    Private Shared Function Captured(Of T)(ByVal Closure As Object) As T
+        Return CType(Closure.GetType.GetFields.First(Function(f) f.FieldType Is GetType(T)).GetValue(Closure), T)
     End Function
 
     ' Clicks the main window's menu item, with no message shown.
@@ -201,6 +223,8 @@ Public Class ReportTests
                  End Sub)
         Done()
         Assert.Equal({"9351", "9353", "Preview"}, Rows)
+        Assert.Contains("مبلغ داروخانه: 90", Cells)
+        Assert.Contains("مبلغ مددکاری: 9", Cells)
     End Sub
 
     <Fact>
@@ -261,6 +285,7 @@ Public Class ReportTests
         Menu(Main.Mt_ST_U_Report)
         Done()
         Assert.Equal({"9401", "9402", "Preview"}, Rows)
+        Assert.Equal("گزارش كاربران|گزارش كاربران", Titles)
     End Sub
 
     <Fact>

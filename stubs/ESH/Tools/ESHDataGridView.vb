@@ -23,6 +23,7 @@ Namespace ESH.Tools
         Private ReadOnly Aggregates As New Dictionary(Of Integer, AggregateFunction)
         Private Show_Sum As Boolean
         Private _Toolbar_Expand As Boolean = True
+        Private Base_Filter As String = ""
 
         Public Sub New()
             _Grid.Dock = DockStyle.Fill
@@ -200,9 +201,10 @@ Namespace ESH.Tools
             Show_Sum = Is_Sum
             Sum_Columns = (Sum_Cols & "," & Sum_Cols2 & "," & Sum_Cols3).Split(","c).Where(Function(s) s.Trim <> "").Select(Function(s) CInt(Val(s))).ToList
             Aggregates.Clear()
-            If Filter <> "" Then Dt.DefaultView.RowFilter = Filter
+            Base_Filter = Filter
             If Sort_Col >= 0 AndAlso Sort_Col < Dt.Columns.Count Then Dt.DefaultView.Sort = "[" & Dt.Columns(Sort_Col).ColumnName & "]"
             _Grid.DataSource = Dt
+            Apply_Find()
             For Each i In Sum_Columns.Where(Function(x) x < _Grid.View.Columns.Count)
                 _Grid.View.Columns(i).DefaultCellStyle.Format = "#,0"
                 _Grid.View.Columns(i).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
@@ -270,6 +272,23 @@ Namespace ESH.Tools
                     Return
                 End If
             Next
+        End Sub
+
+        ''' <summary>Shows only the rows that have the find text in one of their values (and pass the Initialize filter).</summary>
+        Private Sub Apply_Find()
+            Dim Dt = TryCast(_Grid.DataSource, DataTable)
+            If Dt Is Nothing Then Return
+            Dim s = Find_Box.Text.Trim, Filter = Base_Filter
+            If s <> "" Then
+                Dim Like_s = "'*" & System.Text.RegularExpressions.Regex.Replace(s.Replace("'", "''"), "[\*%\[\]]", "[$0]") & "*'"
+                Dim Find = String.Join(" OR ", Dt.Columns.Cast(Of DataColumn).Select(Function(c) "Convert([" & c.ColumnName.Replace("]", "\]") & "], 'System.String') LIKE " & Like_s))
+                Filter = If(Filter = "", Find, "(" & Filter & ") AND (" & Find & ")")
+            End If
+            Dt.DefaultView.RowFilter = Filter
+        End Sub
+
+        Private Sub Find_Box_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Find_Box.TextChanged
+            Apply_Find()
         End Sub
 
         Private Sub Find_Box_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Find_Box.KeyDown

@@ -8,6 +8,14 @@ Imports AltaVia
 <Collection("Database")>
 Public Class LetterTests
 
+    ' Scans that earlier runs left in the temp folder (frm_Scan saves there) are removed first: Mono's
+    ' file dialog, opened on that folder, can hang while it stops making their thumbnails.
+    Public Sub New()
+        For Each F In Directory.GetFiles(Path.GetTempPath, "SCN*.JPG")
+            File.Delete(F)
+        Next
+    End Sub
+
     ' A main window (the caller disposes it); once, correspondents 1521 and 1522.
     Private Shared Function Menu() As MdiMainForm
         Dim M = CashTests.Menu()

@@ -23,9 +23,13 @@ rm -f results-*.xml
 # times crashes while it tears forms down, after the runner has written its results or before: the
 # results files, not the exit codes, tell how the run went, and a class whose process died without
 # results is run once more.
+# Each process has a home and a temp folder of its own: Mono's file dialog opens on the folder it last
+# used (kept in ~/.mono/mwf_config), and it can hang while it makes thumbnails of pictures there (scans).
 run() {
   for TRY in 1 2; do
-    [ -s "results-$1.xml" ] || MONO_IOMAP=all xvfb-run -a mono xunit.console.exe AltaVia.Tests.dll -noappdomain -parallel none -xml "results-$1.xml" "${@:2}" > "log-$1.txt" 2>&1 || true
+    H=$(mktemp -d); mkdir -p "$H/.mono" "$H/tmp"
+    echo "<MWFConfig><FileDialog><value name=\"LastFolder\" type=\"string\">$H</value></FileDialog></MWFConfig>" > "$H/.mono/mwf_config"
+    [ -s "results-$1.xml" ] || HOME=$H TMPDIR=$H/tmp MONO_IOMAP=all xvfb-run -a mono xunit.console.exe AltaVia.Tests.dll -noappdomain -parallel none -xml "results-$1.xml" "${@:2}" > "log-$1.txt" 2>&1 || true
   done
   grep -v "^\s*at \|^\s*$" "log-$1.txt" | grep -v "^xUnit.net\|Discover\|Starting:\|Finished:" || true
 }

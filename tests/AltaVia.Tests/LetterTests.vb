@@ -235,7 +235,7 @@ Public Class LetterTests
             Dim Pdf = Temp_File("Report.pdf", "%PDF-1.4 report")
             Dim Txt = Temp_File("Note.txt", "note")
             Dim Out As String = Path.Combine(Path.GetTempPath, "j15_Out_" & Guid.NewGuid.ToString("N") & ".pdf")
-            Dim Code As Long, Shown As New List(Of String)
+            Dim Code As Long, Fits As Boolean, Shown As New List(Of String)
             Dim Seen = Harness.Boxes("OK", Sub()
                                                CashTests.On_Open(Of frm_AN_Send)(Sub(f)
                                                                                      Code = Val(f.txtCode.Text)
@@ -246,6 +246,8 @@ Public Class LetterTests
                                                                                      Attach(f.Z_Atach1, Txt, True)
                                                                                      Scan(f.Z_Atach1)
                                                                                      Dim L = f.Z_Atach1.Controls.OfType(Of ListView).First
+                                                                                     ' The files show in the box's 35 px beside its buttons.
+                                                                                     Fits = f.Z_Atach1.ClientRectangle.Contains(L.Bounds) AndAlso Not L.Bounds.IntersectsWith(f.Z_Atach1.Controls.OfType(Of ToolStrip).First.Bounds) AndAlso L.ClientRectangle.Contains(L.Items(0).Bounds)
                                                                                      L.FocusedItem = L.Items(1)
                                                                                      Atach_Button(f.Z_Atach1, 3)
                                                                                      Shown.Add(Atach_Names(f.Z_Atach1))
@@ -262,6 +264,7 @@ Public Class LetterTests
                                                                                                   End Sub)
                                            End Sub)
             Assert.Equal({"ذخیره با موفقیت انجام شد" & vbNewLine & Out}, CashTests.Texts(Seen))
+            Assert.True(Fits)
             Assert.Matches("^j15_Report.pdf:0,SCN\d+.JPG:1$", Shown(0))
             Assert.Equal(Shown(0), String.Join(",", Shown(1).Split(","c).OrderBy(Function(x) Not x.StartsWith("j15"))))
             Assert.Equal("%PDF-1.4 report", File.ReadAllText(Out))

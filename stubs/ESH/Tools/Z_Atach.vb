@@ -1,7 +1,8 @@
 ' Stand-in for ESH.Tools.Z_Atach, the library's attachment list: files added from disk (any file, a Word
 ' file) or scanned through the program's scan form, listed with their size; double click saves one, the
-' cross removes it. File_Atach.ZipByte packs a file (zip, then AES with the password) for the Atachment
-' database and UnZipByte unpacks it again.
+' cross removes it. The buttons stand at the right and the files flow in rows beside them, so the 35 px
+' high box of the letter forms shows them. File_Atach.ZipByte packs a file (zip, then AES with the
+' password) for the Atachment database and UnZipByte unpacks it again.
 Imports System.IO
 Imports System.IO.Compression
 Imports System.Security.Cryptography
@@ -96,9 +97,10 @@ Namespace ESH.Tools
 
         Public Sub New()
             Lst.Dock = DockStyle.Fill
-            Lst.View = View.List
+            Lst.View = View.SmallIcon
             Lst.MultiSelect = False
-            Tools.Dock = DockStyle.Top
+            Tools.Dock = DockStyle.Right
+            Tools.LayoutStyle = ToolStripLayoutStyle.HorizontalStackWithOverflow
             Tools.GripStyle = ToolStripGripStyle.Hidden
             Tools.Items.AddRange({Cmd_New, Cmd_Word, Cmd_Scan, Cmd_Delete})
             Controls.Add(Lst)

@@ -166,7 +166,7 @@ Namespace ESH.SMS
                      Code_User(), Now, mobile, code, text, copy)
                 Dim id = Scalar("Select Max(ID_Send) From SMS_Send Where Mobile = @p0", mobile)
                 Put_Gateway(id, mobile, text)
-                Work_Items(11, "ID_Send", id, If(copy, ""), text)
+                Work_Items(11, "ID_Send", id, copy, text)
                 RaiseEvent SMS_Send_Event(msg, False, "")
                 Return True
             Catch ex As Exception

@@ -33,7 +33,7 @@ Public Class frm_C_Mojavez_P
         Z_Ehda.Enabled = False
         CHB_Ehda.Enabled = False
         If RadioButton1.Checked Then
-            Z_Ehda.Enabled = True
+            Z_Ehda.Enabled = CHB_Ehda.Checked
             CHB_Ehda.Enabled = True
         End If
 

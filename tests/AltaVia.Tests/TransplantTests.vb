@@ -32,12 +32,16 @@ Public Class TransplantTests
 
     <Fact>
     Public Sub Transplant_Permits_For_Living_And_Brain_Dead_Donors()
-        Dim Codes As New List(Of Long)
+        Dim Codes As New List(Of Long), Picker As New List(Of Boolean)
         Dim Seen = Harness.Boxes("OK", Sub()
             Donors()
             For Each Living In {True, False}
                 ClinicalTests.Arm(Of frm_C_Mojavez_P)(0, Sub(f)
                     Codes.Add(Val(f.txtCode.Text))
+                    ' Back to a living donor with no named donor ticked: the donor picker stays off.
+                    f.RadioButton2.Checked = True
+                    f.RadioButton1.Checked = True
+                    Picker.Add(f.Z_Ehda.Enabled)
                     f.Z_Bimar.ID = If(Living, "1801", "1802")
                     f.CmdSave_Click(f.CmdSave, EventArgs.Empty)
                     f.Z_Doctor.ID = "1701"
@@ -52,6 +56,7 @@ Public Class TransplantTests
             Next
         End Sub)
         Assert.Equal({"لطفا پزشک را وارد كنيد", "لطفا پزشک را وارد كنيد"}, ClinicalTests.Texts(Seen))
+        Assert.Equal({False, False}, Picker)
         Assert.Equal("1801 1 1801 10", Harness.Find("Select LTrim(Code_M) + ' ' + LTrim(Noe_MP) + ' ' + LTrim(Code_EH) + ' ' + LTrim(Olaveiat_MP) From C_Mojavez Where Code_MP = " & Codes(0)))
         Assert.Equal("1802 3 10", Harness.Find("Select LTrim(Code_M) + ' ' + LTrim(Noe_MP) + ' ' + LTrim(Olaveiat_MP) From C_Mojavez Where Code_EH IS NULL AND Code_MP = " & Codes(1)))
     End Sub

@@ -28,11 +28,10 @@ Public Class Z_Atach
         ''' </summary>
         Public Sub Set_File_To_Byte()
             Dim Stream As FileStream = New FileStream(Me.FilePath, FileMode.Open, FileAccess.Read)
-            Dim Reader As BinaryReader = New BinaryReader(Stream)
-            Dim file As Byte() = Reader.ReadBytes(Me.FileSize)
             ' Closing the reader also closes the underlying stream.
-            Reader.Close()
-            Me.FileByte = file
+            Using Reader As BinaryReader = New BinaryReader(Stream)
+                Me.FileByte = Reader.ReadBytes(Me.FileSize)
+            End Using
         End Sub
         ''' <summary>
         ''' Returns True only after the bytes are written; cancelling or a write error returns
@@ -45,14 +44,14 @@ Public Class Z_Atach
             SaveFiledialog1.CheckPathExists = True
             SaveFiledialog1.OverwritePrompt = True
             SaveFiledialog1.FileName = Me.FileName
-            SaveFiledialog1.Filter = My.Computer.FileSystem.GetFileInfo(Me.FileName).Extension & "|*." & My.Computer.FileSystem.GetFileInfo(Me.FileName).Extension
+            SaveFiledialog1.Filter = My.Computer.FileSystem.GetFileInfo(Me.FileName).Extension & "|*" & My.Computer.FileSystem.GetFileInfo(Me.FileName).Extension
             SaveFiledialog1.Title = "ذخیره پیوستها"
             Dim result As DialogResult = SaveFiledialog1.ShowDialog()
             If (result = Windows.Forms.DialogResult.OK) Then
                 Try
-                    Dim SaveStreamFile As FileStream = New FileStream(SaveFiledialog1.FileName, FileMode.Create, FileAccess.Write, FileShare.None)
-                    SaveStreamFile.Write(Me.FileByte, 0, Me.FileByte.Length)
-                    SaveStreamFile.Close()
+                    Using SaveStreamFile As FileStream = New FileStream(SaveFiledialog1.FileName, FileMode.Create, FileAccess.Write, FileShare.None)
+                        SaveStreamFile.Write(Me.FileByte, 0, Me.FileByte.Length)
+                    End Using
                     ESH_Error.MDL_MsgBox("ذخیره با موفقیت انجام شد" & vbNewLine & SaveFiledialog1.FileName)
                     Return True
                 Catch ex As Exception

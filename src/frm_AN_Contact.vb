@@ -33,9 +33,8 @@ Public Class frm_AN_Contact
             txtCode.Text = .Rows(0).Item("Code_TC").ToString
             txtFame.Text = .Rows(0).Item("Name_TC").ToString
             txtRais.Text = .Rows(0).Item("Rais").ToString
-            ' A null type becomes an empty string and CLng throws, so On Error shows the error box
-            ' with the earlier fields already filled.
-            Z_Sl_Takhasos.ID = CLng(.Rows(0).Item("Code_SL_NoeHB").ToString)
+            ' A null type leaves the selector unset, so the remaining fields still load.
+            If Not IsDBNull(.Rows(0).Item("Code_SL_NoeHB")) Then Z_Sl_Takhasos.ID = CLng(.Rows(0).Item("Code_SL_NoeHB").ToString)
             txtEmail.Text = .Rows(0).Item("Email").ToString
             txtSite.Text = .Rows(0).Item("Site").ToString
             txtAdd.Text = .Rows(0).Item("ADD_TC").ToString

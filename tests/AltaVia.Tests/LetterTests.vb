@@ -294,9 +294,12 @@ Public Class LetterTests
                                                                                                       f.txtRais.Text = "Dr Amini"
                                                                                                       CashTests.Save(f)
                                                                                                   End Sub)
+                                               ' One with no type still loads whole.
+                                               MdlsPoblic.ESH_Data.Sql_Command(M, "Update T_Contact Set Code_SL_NoeHB = Null Where Code_TC = " & Codes(1))
+                                               CashTests.Open(Of frm_AN_Contact)(Shortcut, Codes(1), Sub(f) Shown &= " " & f.txtEmail.Text)
                                            End Sub)
             Assert.Equal({"لطفا نام سازمان را وارد كنيد"}, CashTests.Texts(Seen))
-            Assert.Equal("Kidney Society 1351 info@x.ir 0211234567", Shown)
+            Assert.Equal("Kidney Society 1351 info@x.ir 0211234567 info@x.ir", Shown)
             Assert.Equal("Red Crescent", Harness.Find("Select dbo.Get_Name_Contact(" & Codes(0) & ")"))
             Assert.Equal("Dr Amini", Harness.Find("Select Rais From T_Contact Where Code_TC = " & Codes(1)))
 

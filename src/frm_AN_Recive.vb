@@ -3,6 +3,7 @@ Public Class frm_AN_Recive
     Public TableCode As Long
     Public TableName As String
     Dim EditMode As Boolean = False
+    Dim Keep_Date2 As Boolean = False
 
     Private TMP_Ronevesht As String
 
@@ -29,6 +30,7 @@ Public Class frm_AN_Recive
         Z_Atach1.Is_No_Byte = False
 
         Z_Date2.Text = ESH_Date.Mdl_Date_Load(xMail.Date)
+        Keep_Date2 = True
         ' The body is cut to the 1000-character limit of txtMatn.
         txtMatn.Text = Mid(xMail.Body, 1, txtMatn.MaxLength)
         txtKeyMatn.Text = xMail.Subject
@@ -46,7 +48,7 @@ Public Class frm_AN_Recive
         COM_Fori.SelectedIndex = 0
         COM_Security.SelectedIndex = 0
         Z_Date1.Text = MeDate
-        Z_Date2.Text = MeDate
+        If Not Keep_Date2 Then Z_Date2.Text = MeDate
 
         ' Runs after the dates and combos are set, because the register number is computed from
         ' Z_Date2, COM_Security, the contact and the user.
@@ -153,7 +155,8 @@ Public Class frm_AN_Recive
         Call ESH_Public.Mdl_Wait_Remove(Me)
         Exit Sub
 L0:
-
+        CmdSave.Visible = False
+        ESH_Public.Mdl_Wait_Remove(Me)
         ESH_Error.Error_Box(Err, Me, "L_Data_" & Me.Text, True, "")
     End Sub
 

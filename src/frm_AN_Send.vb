@@ -164,11 +164,15 @@ Public Class frm_AN_Send
 
         Dim T_Wordes = New DataTable
 
-        If ESH_Data.Open_Data(Me, T_Wordes, "Select Data,G_ID from AN_Docs Where Code_ANS = " & Val(TableCode), True) = False Then Exit Sub
+        If ESH_Data.Open_Data(Me, T_Wordes, "Select Data,G_ID from AN_Docs Where Code_ANS = " & Val(TableCode), True) = False Then
+            CmdSave.Visible = False
+            ESH_Public.Mdl_Wait_Remove(Me)
+            Exit Sub
+        End If
         If T_Wordes.Rows.Count > 0 Then
-            On Error Resume Next
+            On Error GoTo L0
             ' G_ID holds the read and write passwords joined by CrLf and encrypted, as Save_Word
-            ' writes them. Errors from here on are skipped instead of reaching L0.
+            ' writes them. Errors from here on reach L0.
             Dim KeyS() As String = Split(ESH_Public.Mdl_DecryptStr(T_Wordes.Rows(0).Item("G_ID"), Encrypt_Word), vbCrLf)
 
             Z_Office1.Read_Pass = KeyS(0)
@@ -185,7 +189,8 @@ Public Class frm_AN_Send
         ESH_Public.Mdl_Wait_Remove(Me)
         Exit Sub
 L0:
-
+        CmdSave.Visible = False
+        ESH_Public.Mdl_Wait_Remove(Me)
         ESH_Error.Error_Box(Err, Me, "L_Data_" & Me.Text, True, "")
 
     End Sub

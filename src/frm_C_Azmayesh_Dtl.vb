@@ -44,6 +44,7 @@ Public Class frm_C_Azmayesh_Dtl : Inherits ESH.Tools.Form
         EditMode = True
         Z_Azmayesh_Noe.ID = Val(dt.Rows(0)("Code_CAN").ToString)
         txtMin.Text = ESH_Public.Null_Load(dt.Rows(0)("Value"))
+        Z_C_Neghative.SelectedIndex = If(Val(dt.Rows(0)("Value").ToString) = 1, 1, 0)
 
         txtMatn.Text = dt.Rows(0)("Matn_CAND").ToString
 

@@ -105,13 +105,18 @@ Public Class ClinicalTests
                 End Sub)
                 Item.PerformClick()
             Next
-            ' Edit: the saved results come back into the form.
-            Arm(Of frm_C_Azmayesh)(Codes(0), Sub(f) Shown.Add(f.Z_Bimar.Text & " " & f.MSH.RowCount))
+            ' Edit: the saved results come back into the form, HBsAg's as Positive.
+            Arm(Of frm_C_Azmayesh)(Codes(0), Sub(f)
+                Shown.Add(f.Z_Bimar.Text & " " & f.MSH.RowCount)
+                Harness.When_Open(Of frm_C_Azmayesh_Dtl)(Sub(d) Shown.Add(d.Z_C_Neghative.Text))
+                f.MSH.CurrentRowIndex = f.MSH.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells("آزمایش").Value = "HBsAg").Index
+                f.CmdSEdit_Click(f.CmdSEdit, EventArgs.Empty)
+            End Sub)
             Items(0).PerformClick()
         End Sub)
         Assert.Equal({"لطفا آزمایش را وارد كنيد", "لطفا بیمار را وارد كنيد", "لطفا آزمایش را وارد كنيد", "لطفا اهداءکننده را وارد كنيد", "لطفا آزمایش را وارد كنيد", "لطفا بیمار را وارد كنيد"}, Texts(Seen))
         Assert.Equal({"Urea 60 15 - 45", "HBsAg 1 "}, Shown.Take(2))
-        Assert.Equal("Ali One 2", Shown.Last)
+        Assert.Equal({"Ali One 2", "Posetive"}, Shown.Skip(6))
         For i As Integer = 0 To 2
             Assert.Equal("1701", Harness.Find("Select ISNULL(Code_M,0) + ISNULL(Code_EH,0) + ISNULL(Code_TM,0) From C_Azmayesh Where Code_CA = " & Codes(i)))
             Assert.Equal("1,60", Harness.Find("Select Min(Value) + ',' + Max(Value) From C_Azmayesh_Dtl Where Code_CA = " & Codes(i)))

@@ -127,7 +127,7 @@ L0:     ESH_Error.Error_Box(Err, Me, "L_Data_" & Me.Text)
             ' cmd_ADD_Click reads rows by those names.
             SQL_Find = "Select Top " & CLng(Val(txtSN.Z_Val)) & " Code_M as [کد بیمار],Name_M +' '+ Fame_M as [نام بیمار],Olaviat as [اولویت],Date_M as [تاریخ ثبت نام],GR_Blode+GR_Erhash as [گروه خونی] 
                 ,dbo.Get_Emtiaz(Code_M) as [امتیاز]
-                ,(Select Max(Date_NP) From N_Naghd Where N_Naghd.Code_M=  T_Bimaran.Code_M) as [اولین واریزی],dbo.Get_Jame_Naghd(Code_M,'T_Bimaran') as [جمع واریز] 
+                ,(Select Min(Date_NP) From N_Naghd Where N_Naghd.Code_M=  T_Bimaran.Code_M) as [اولین واریزی],dbo.Get_Jame_Naghd(Code_M,'T_Bimaran') as [جمع واریز] 
                 ,(Select Top 1 (Name_EH + '' + Fame_EH) From T_Ehda Where T_Ehda.Code_M = T_Bimaran.Code_M) as [اهدا کننده]
                 from T_Bimaran 
                 Where dbo.Get_Blode_Match(GR_Erhash + GR_Blode,'" & GR_Blode() & "') = 1 AND dbo.Get_Bimar(Code_M,BGN) in ('دیالیز','رد پیوند') "

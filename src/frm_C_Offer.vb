@@ -47,7 +47,7 @@ Public Class frm_C_Offer
         Dim Blode As String = ESH_Data.Find_Data(Me, "Select GR_Erhash + GR_Blode from T_Ehda Where Code_EH=" & Code_Ehda)
         ' txtSN caps the list. It defaults to 10, and its two-digit limit allows at most 99 rows.
         Dim Query As String = "Select Top " & Me.txtSN.Z_Val & " Code_M as [کد بیمار],Name_M +' '+ Fame_M as [نام بیمار],Olaviat as [اولویت],Date_M as [تاریخ ثبت نام],GR_Blode+GR_Erhash as [گروه خونی],dbo.Get_Child(Code_SL_Dializ) as [نوع دیالیز],dbo.Get_Bimar(Code_M,BGN) as [وضعیت],dbo.Get_Jame_Naghd(Code_M,'T_Bimaran') as [واریزی] "
-        Query += ",(Select Max(Date_NP) From N_Naghd Where N_Naghd.Code_M=  T_Bimaran.Code_M) as [اولین واریزی] "
+        Query += ",(Select Min(Date_NP) From N_Naghd Where N_Naghd.Code_M=  T_Bimaran.Code_M) as [اولین واریزی] "
         ' Quotes are doubled so the donor group can sit inside a SQL string literal.
         Query += " from T_Bimaran Where dbo.Get_Blode_Match(GR_Erhash + GR_Blode,'" & Replace(Blode, "'", "''") & "') = 1 "
         ' Only patients on dialysis or with a rejected transplant are listed.

@@ -5,6 +5,7 @@ Public Class frm_Event_Show
     Dim Time_Event_G
     Dim Code_Event_G As Long
     Dim Noe_Event_G As Event_Class.Event_Type
+    Dim Slide_In As Boolean
 
     Public Sub New(Code_Event As Long, Optional IS_Sub_Paraf As Boolean = False, Optional xTop As Integer = 0, Optional xLeft As Integer = 0)
         Me.Code_Event = Code_Event
@@ -19,6 +20,7 @@ Public Class frm_Event_Show
                 Me.Left = xLeft
             Else
                 ' Starts just below the working area so the timer can slide it up into view.
+                Slide_In = True
                 Me.Top = Screen.PrimaryScreen.WorkingArea.Height
                 Me.Left = Screen.PrimaryScreen.WorkingArea.Width - Me.Width
             End If
@@ -78,8 +80,8 @@ Public Class frm_Event_Show
     Private Sub frm_Event_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Timer1.Interval = 15
         ' Makes the first step at once instead of after one interval.
-        Timer1_Tick(Me.Timer1, e)
-        Me.Timer1.Enabled = True
+        If Slide_In Then Timer1_Tick(Me.Timer1, e)
+        Me.Timer1.Enabled = Slide_In
     End Sub
 
     Private Sub cmdExit_Click(sender As Object, e As EventArgs) Handles cmdExit.Click

@@ -68,6 +68,7 @@ Partial Public Class frm_G_Bimar
 
                     Dim ViewName_Chart As String = ESH_Public.Get_TMP_Name("C_Rpt_")
                     ESH_Data.Sql_Command(Me, " Create View " & ViewName_Chart & " AS SELECT T_Bimaran.* FROM T_Bimaran Where T_Bimaran.Code_M > 0 " & w)
+                    Try
                     If sender.name = CmdReport.Name Then
                         MDL_Form_Load(Me, New frm_Prv(ViewName_Chart, 2, Text), False)
                     Else
@@ -120,11 +121,16 @@ Partial Public Class frm_G_Bimar
                         Q &= " From " & ViewName_Chart & " AS T "
 
                         ESH_Data.Sql_Command(Me, Q)
+                        Try
                         Mdls_Report.MDL_Chart_Load(Me, ViewName, False, "نفر")
 
+                        Finally
                         ESH_Data.Sql_Command(Me, " Del_Filde " & ViewName)
+                        End Try
                     End If
+                    Finally
                     ESH_Data.Sql_Command(Me, " Del_Filde " & ViewName_Chart)
+                    End Try
                 Case CmdReport_Peyvand.Name
                     MDL_Form_Load(Me, New frm_G_Peyvand(" " & w), True)
                 Case CmdReport_Komak.Name

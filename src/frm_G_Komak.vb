@@ -48,7 +48,7 @@ Public Class frm_G_Komak
 
         ' TableName goes straight after "Where ... > 0", so it must be empty or start with " AND
         ' ". Nothing works the same as empty here.
-        Dim SQL2 As String = TableName
+        Dim SQL2 As String = If(TableName, "")
         If CHB_Contact.Checked = True Then
             ' XXCode, XXPrice and XXDate are placeholders. Each query below swaps in its own
             ' column names, so one filter serves both tables.
@@ -100,12 +100,14 @@ Public Class frm_G_Komak
             SQL &= " From " & MainTMP & " AS T "
 
             If ESH_Data.Sql_Command(Me, SQL, True, "", Nothing) = False Then
+                ESH_Data.Sql_Command(Me, " Del_Filde " & MainTMP, True, "", Nothing)
                 Exit Sub
             End If
 
             MDL_Chart_Load(Me, MyTmp, True, "ریال")
 
             If ESH_Data.Sql_Command(Me, " Del_Filde " & MyTmp, True, "", Nothing) = False Then
+                ESH_Data.Sql_Command(Me, " Del_Filde " & MainTMP, True, "", Nothing)
                 Exit Sub
             End If
         ElseIf sender.name = cmdSMS.Name Or sender.name = cmdEmail.Name Then

@@ -189,8 +189,13 @@ Public Class ReportTests
                                           End Sub)
                      b.CmdReport_Click(b.CmdReport_Komak, EventArgs.Empty)
                  End Sub)
+        ' From its shortcut, with no patient filter and no box ticked: every aid, old ones too.
+        Dim All As List(Of String) = Nothing
+        Open(Of frm_G_Komak)(Sub(g) All = Listed(Sub() g.CmdReport_Click(g.CmdReport, EventArgs.Empty)))
+        CType(Main.Panel1.Controls("Short_" & CInt(Z_SH.Noe_SMA.G_Komak)), Button).PerformClick()
         Done()
         Assert.Equal({"9301", "9302", "9351", "9353", "Preview"}, Rows)
+        Assert.Contains("9303", All)
         Assert.True(Chart)
         Assert.Equal({"09120009101", "09120009102", "09120009103"}, Mobiles.Split(","c).OrderBy(Function(x) x))
     End Sub

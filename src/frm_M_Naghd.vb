@@ -52,6 +52,7 @@ Public Class frm_M_Naghd
         If Me.Z_Price_Vahed.z_Price = 0 Then ESH_Error.EmptyError(Me.Z_Price_Vahed, Me.Label3.Text, "") : Exit Sub
         If Me.Z_Bimar.Check_Validate = False Then Exit Sub
         If Me.Z_Sl_Komak.Check_Validate = False Then Exit Sub
+        If Me.Checkbox2.Checked AndAlso Me.Z_SL_Khayer.Check_Validate = False Then Exit Sub
 
         ' DialogResult is set to Yes only when the save succeeds.
         If Me.S_Data Then

@@ -60,6 +60,7 @@ Public Class frm_N_Naghd
         End If
         If Z_Bimar.Check_Validate = False Then Exit Sub
         If Z_Sl_Komak.Check_Validate() = False Then Exit Sub
+        If Checkbox2.Checked AndAlso Z_SL_Khayer.Check_Validate = False Then Exit Sub
         ' DialogResult Yes closes the modal form and tells the caller the entry was saved.
         If S_Data() Then Me.DialogResult = Windows.Forms.DialogResult.Yes
     End Sub

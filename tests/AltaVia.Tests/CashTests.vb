@@ -239,6 +239,7 @@ Public Class CashTests
                                                                                          If Price = 250000 Then Save(f)
                                                                                          f.Z_SL_Madad.ID = 1461
                                                                                          f.Checkbox2.Checked = (Price = 150000)
+                                                                                         If f.Checkbox2.Checked Then Save(f)
                                                                                          f.Z_SL_Khayer.ID = 1442
                                                                                          Save(f)
                                                                                      End Sub)
@@ -246,7 +247,7 @@ Public Class CashTests
                                                    Open(Of frm_M_Naghd)(Item, Codes(1), Sub(f) Shown.Add(f.Checkbox2.Checked & " " & f.Z_SL_Khayer.ID & " " & f.Z_Price_Vahed.z_Price))
                                                End Sub)
                 Dim Father As String = If(Item Is M.Mt_A_Madad_B, "Hasan", "Reza")
-                Assert.Equal({"لطفا مددکار را وارد كنيد"}, Texts(Seen))
+                Assert.Equal({"لطفا مددکار را وارد كنيد", "لطفا نام خیر را وارد كنيد"}, Texts(Seen))
                 Assert.Equal({Father & " 0 0", Father & " 250000 250000", Father & " 400000", "True 1442 150000"}, Shown)
                 Dim Col As String = If(Item Is M.Mt_A_Madad_B, "Code_M", "Code_EH")
                 Assert.Equal("1", Harness.Find("Select Count(*) From M_Naghd Where " & Col & " = 1516 AND Code_SL_Khayer Is Null"))

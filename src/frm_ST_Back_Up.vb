@@ -57,9 +57,9 @@ Public Class frm_ST_Back_Up
         Dim exB As String = ".BAK"
         If Back_UP_Enc = True Then exB = ".EBF"
         ' Slashes become "_" in the name and "-" in the date; hour and minute are not zero-padded,
-        ' so "Db/A" at 9:05 gives "Db_A(date_9-5)".
+        ' so "Db/A" at 9:05 gives "Db_A(date_9-5).BAK" (or ".EBF" when encrypted).
         Name_Dore_Back = Replace(Back_Db_Name, "/", "_") & "(" & Replace(MeDate, "/", "-") _
-         & "_" & Now.Hour & "-" & Now.Minute & ")"
+         & "_" & Now.Hour & "-" & Now.Minute & ")" & exB
     End Function
     Private Sub CmdSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSelect.Click
         On Error GoTo L0

@@ -176,7 +176,8 @@ Public Class AdminTests
                                            End Sub)
             Assert.Equal(Dir, Path.GetDirectoryName(Proposed))
             Assert.StartsWith("AltaVia(", Path.GetFileName(Proposed))
-            Assert.True(File.Exists(Proposed & ".BAK"))
+            Assert.EndsWith(".BAK", Proposed)
+            Assert.True(File.Exists(Proposed))
             Assert.Contains("پشتيبانگيري با موفقيت انجام شد", Seen.Single)
         Finally
             F.Dispose()

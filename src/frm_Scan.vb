@@ -18,7 +18,7 @@ Public Class frm_Scan
         DisplayTwainDevices()
     End Sub
 
-    Private Sub Form1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Leave
+    Private Sub Form1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormClosed
         'Unload the Twain Source Manager
         oGdPictureImaging.TwainUnloadSourceManager(Handle)
 
@@ -64,16 +64,14 @@ Public Class frm_Scan
     End Sub
 
     Public Sub CmdSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdSave.Click
-        ' The temp file name is only used to find the temp folder.
-        Dim Directory As String = My.Computer.FileSystem.GetTempFileName()
-        Directory = My.Computer.FileSystem.GetFileInfo(Directory).Directory.FullName
-
-        Randomize()
-        ' Rnd() * 1000 rounded gives 0 to 1000, so a Rnd of 0.4567 yields SCN457.JPG.
-        Dim Name As String = Directory & "\" & "SCN" & Math.Round(Rnd() * 1000) & ".JPG"
+        ' The scan goes to the temp folder; each name carries a new GUID, so every save gets its own file.
+        Dim Name As String = IO.Path.Combine(IO.Path.GetTempPath, "SCN" & Guid.NewGuid().ToString("N") & ".JPG")
 
         ' This saves whatever the viewer shows, whether it was scanned or opened from a file.
-        Me.GdViewer1.SaveDocumentToJPEG(Name, 100)
+        If Me.GdViewer1.SaveDocumentToJPEG(Name, 100) <> GdPicture.GdPictureStatus.OK Then
+            MsgBox("Can't save the displayed image !")
+            Exit Sub
+        End If
 
         Me.Pictures = Name
         ' Setting DialogResult closes the modal dialog, which is what lets the constructor hand
@@ -138,8 +136,8 @@ Public Class frm_Scan
     End Sub
 
     Private Sub DisplayImage(ByVal ImageID As Integer)
-        Me.GdViewer1.DisplayFromGdPictureImage(ImageID)
         Me.GdViewer1.CloseDocument(True)
+        Me.GdViewer1.DisplayFromGdPictureImage(oGdPictureImaging.CreateClonedGdPictureImage(ImageID))
         System.Windows.Forms.Application.DoEvents()
     End Sub
 

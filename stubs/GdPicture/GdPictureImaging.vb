@@ -102,7 +102,15 @@ Namespace GdPicture
             End SyncLock
         End Function
 
+        Public Function CreateClonedGdPictureImage(ByVal ImageID As Integer) As Integer
+            Return Add_Image(New Bitmap(Images(ImageID)))
+        End Function
+
         Public Sub ReleaseGdPictureImage(ByVal ImageID As Integer)
+            Release(ImageID)
+        End Sub
+
+        Friend Shared Sub Release(ByVal ImageID As Integer)
             If Images.ContainsKey(ImageID) Then
                 Images(ImageID).Dispose()
                 Images.Remove(ImageID)

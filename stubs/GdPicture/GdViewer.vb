@@ -34,10 +34,16 @@ Namespace GdPicture
         ZoomModeCustom = 2
     End Enum
 
+    Public Enum GdPictureStatus
+        OK = 0
+        GenericError = 1
+    End Enum
+
     Public Class GdViewer
         Inherits UserControl
 
         Private Page As Bitmap
+        Private Shown_ID As Integer
         Private Offset As Point
         Private Drag_From As Point?
 
@@ -101,18 +107,21 @@ Namespace GdPicture
 
         Public Sub DisplayFromGdPictureImage(ByVal ImageID As Integer)
             Show_Page(New Bitmap(GdPictureImaging.Images(ImageID)))
+            Shown_ID = ImageID
         End Sub
 
-        ''' <summary>
-        ''' Closes the document the page came from (its file or imaging handle). The viewer draws its own copy,
-        ''' so the page stays on screen and can still be saved, as frm_Scan does right after this call.
-        ''' </summary>
+        ''' <summary>Empties the viewer; ForceDispose also releases the imaging handle it was showing.</summary>
         Public Sub CloseDocument(ByVal ForceDispose As Boolean)
+            If ForceDispose AndAlso Shown_ID <> 0 Then GdPictureImaging.Release(Shown_ID)
+            Shown_ID = 0
+            Show_Page(Nothing)
         End Sub
 
-        Public Sub SaveDocumentToJPEG(ByVal FilePath As String, ByVal Quality As Integer)
+        Public Function SaveDocumentToJPEG(ByVal FilePath As String, ByVal Quality As Integer) As GdPictureStatus
+            If Page Is Nothing Then Return GdPictureStatus.GenericError
             GdPictureImaging.Save_Jpeg(Page, FilePath, Quality)
-        End Sub
+            Return GdPictureStatus.OK
+        End Function
 
         Private Function Scale_Now() As Double
             If ZoomMode <> ViewerZoomMode.ZoomModeFitToViewer Then Return If(ZoomMode = ViewerZoomMode.ZoomMode100, 1, Zoom)

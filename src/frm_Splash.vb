@@ -31,6 +31,7 @@ Public NotInheritable Class frm_Splash
     End Sub
     Private Sub xTimer_Tick(ByVal Sender As Object, ByVal e As System.EventArgs)
         Sender.enabled = False
+        Sender.Dispose()
         Load_Main(ID_Order)
     End Sub
     ''' <summary>
@@ -91,6 +92,7 @@ Public NotInheritable Class frm_Splash
                             If Mdl_UserCheck(frm_ST_Load, Spl_com(1), Spl_com(2)) Then
                                 MdiMainForm.Show()
                                 Me.Close()
+                                Exit Function
                             End If
                         End If
                     End If

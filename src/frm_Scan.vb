@@ -18,7 +18,7 @@ Public Class frm_Scan
         DisplayTwainDevices()
     End Sub
 
-    Private Sub Form1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormClosed
+    Private Sub frm_Scan_FormClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.FormClosed
         'Unload the Twain Source Manager
         oGdPictureImaging.TwainUnloadSourceManager(Handle)
 

@@ -79,25 +79,25 @@ Public Class frm_Event
         Me.Dispose()
     End Sub
 
-    Dim xBool As Boolean
-    Dim xX, xY
+    Dim Dragging As Boolean
+    Dim Grab_X, Grab_Y
 
     Private Sub Label1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseDown
-        xBool = True
-        xX = e.X
-        xY = e.Y
+        Dragging = True
+        Grab_X = e.X
+        Grab_Y = e.Y
     End Sub
 
     Private Sub Label1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseMove
-        If xBool = True And e.Button = Windows.Forms.MouseButtons.Left Then
-            ' xX and xY hold the press point within the title, so the form keeps that offset under
+        If Dragging = True And e.Button = Windows.Forms.MouseButtons.Left Then
+            ' Grab_X and Grab_Y hold the press point within the title, so the form keeps that offset under
             ' the cursor.
-            Me.Left = Me.Left + e.X - xX
-            Me.Top = Me.Top + e.Y - xY
+            Me.Left = Me.Left + e.X - Grab_X
+            Me.Top = Me.Top + e.Y - Grab_Y
         End If
     End Sub
 
     Private Sub Label1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label1.MouseUp
-        xBool = False
+        Dragging = False
     End Sub
 End Class

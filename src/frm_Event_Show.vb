@@ -55,26 +55,26 @@ Public Class frm_Event_Show
     End Sub
 
 
-    Dim xBool As Boolean
-    Dim xX
-    Dim xY
-    Private Sub Label1_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblCaption.MouseDown
-        xBool = True
+    Dim Dragging As Boolean
+    Dim Grab_X
+    Dim Grab_Y
+    Private Sub lblCaption_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblCaption.MouseDown
+        Dragging = True
         ' Keeps the grab point in caption coordinates, so the form moves by how far the mouse
         ' moved from it.
-        xX = e.X
-        xY = e.Y
+        Grab_X = e.X
+        Grab_Y = e.Y
     End Sub
 
-    Private Sub Label1_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblCaption.MouseMove
-        If xBool And e.Button = Windows.Forms.MouseButtons.Left Then
-            Me.Left = Me.Left + e.X - xX
-            Me.Top = Me.Top + e.Y - xY
+    Private Sub lblCaption_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblCaption.MouseMove
+        If Dragging And e.Button = Windows.Forms.MouseButtons.Left Then
+            Me.Left = Me.Left + e.X - Grab_X
+            Me.Top = Me.Top + e.Y - Grab_Y
         End If
     End Sub
 
-    Private Sub Label1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblCaption.MouseUp
-        xBool = False
+    Private Sub lblCaption_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lblCaption.MouseUp
+        Dragging = False
     End Sub
 
     Private Sub frm_Event_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -1,4 +1,0 @@
-Partial Public Class MdiMainForm
-    Inherits ESH.Tools.Form
-
-End Class

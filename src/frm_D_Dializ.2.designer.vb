@@ -1,4 +1,0 @@
-Partial Class frm_D_Dializ
-    Inherits ESH.Tools.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frm_G_Bimar
-    Inherits ESH.Tools.Form
-
-End Class

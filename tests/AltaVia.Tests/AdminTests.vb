@@ -2,7 +2,7 @@ Imports System.Drawing
 Imports System.Linq
 Imports AltaVia
 
-' Jobs 64-73, the menu مديريت: users and permissions, own profile, settings, backup, restore, backup
+' The menu مديريت: users and permissions, own profile, settings, backup, restore, backup
 ' settings, SQL console, update, about, calendar of occasions; each opened from the main window's menu.
 ' Needs the database fixture; every test leaves admin/1234 and the Setting row as it found them.
 <Collection("Database")>
@@ -20,7 +20,7 @@ Public Class AdminTests
     End Function
 
     <Fact>
-    Public Sub Job64_New_User_Logs_In_With_Only_The_Boxes_Ticked_For_It()
+    Public Sub New_User_Logs_In_With_Only_The_Boxes_Ticked_For_It()
         Dim F As MdiMainForm = Main()
         Dim Code As String = ""
         Try
@@ -100,7 +100,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job65_Own_Password_Changes_After_The_Old_One_Is_Given()
+    Public Sub Own_Password_Changes_After_The_Old_One_Is_Given()
         Dim F As MdiMainForm = Main()
         Try
             Dim Seen = Harness.Boxes("OK", Sub()
@@ -126,7 +126,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job66_Settings_With_Logo_Head_The_Next_Report()
+    Public Sub Settings_With_Logo_Head_The_Next_Report()
         Dim F As MdiMainForm = Main()
         Try
             Harness.When_Open(Of frm_ST_Setting)(Sub(s)
@@ -156,7 +156,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job67_Back_Up_Now_Writes_The_File_In_The_Chosen_Folder()
+    Public Sub Back_Up_Now_Writes_The_File_In_The_Chosen_Folder()
         Dim F As MdiMainForm = Main()
         Dim Dir As String = Temp_Dir()
         Dim Proposed As String = ""
@@ -187,7 +187,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job68_Restore_Brings_Back_A_Row_Deleted_After_The_Backup()
+    Public Sub Restore_Brings_Back_A_Row_Deleted_After_The_Backup()
         Dim Data = MdlsPoblic.ESH_Data
         Dim Bak As String = Path.Combine(Temp_Dir(), "AltaVia.BAK")
         Data.Sql_Command(Nothing, "Insert into ST_Taghvim(Noe_STG,Date_STG,Noe_Tatil,Matn) values(0,'12/29',0,'Restore')")
@@ -212,7 +212,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job69_Backup_Settings_Drive_The_Encrypted_Backup_On_Exit()
+    Public Sub Backup_Settings_Drive_The_Encrypted_Backup_On_Exit()
         Dim F As MdiMainForm = Main()
         Dim Dir As String = Temp_Dir()
         Try
@@ -244,7 +244,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job70_SQL_Console_Opens_Only_With_Its_Password()
+    Public Sub SQL_Console_Opens_Only_With_Its_Password()
         Dim F As MdiMainForm = Main()
         Try
             Dim Answer = Sub(Pass As String) Harness.When_Open(Of Form)(Sub(i)
@@ -270,7 +270,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job71_Update_Shows_The_Program_And_Its_Version()
+    Public Sub Update_Shows_The_Program_And_Its_Version()
         Dim F As MdiMainForm = Main()
         Try
             Dim Text As String = ""
@@ -284,7 +284,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job72_About_Shows_The_Version_And_Company()
+    Public Sub About_Shows_The_Version_And_Company()
         Dim F As MdiMainForm = Main()
         Try
             F.Mt_ST_About.PerformClick()
@@ -299,7 +299,7 @@ Public Class AdminTests
     End Sub
 
     <Fact>
-    Public Sub Job73_Occasions_Refuse_A_Second_Entry_For_The_Same_Day()
+    Public Sub Occasions_Refuse_A_Second_Entry_For_The_Same_Day()
         Dim Seen As New List(Of String)
         Dim Add = Sub(Noe As Integer, Matn As String)
                       Harness.When_Open(Of frm_ST_Taghvim)(Sub(t)

@@ -2,7 +2,7 @@ Imports System.Drawing
 Imports System.Linq
 Imports AltaVia
 
-' Jobs 16-20, the menu عملیات: each screen opened by its menu item of the main window
+' The menu عملیات: each screen opened by its menu item of the main window
 ' (MDL_Form_SMA → frm_MSH → New/Edit → the kind's form), filled, saved, read back; the totals and
 ' balances the forms show are taken from a later New of the same person.
 <Collection("Database")>
@@ -87,7 +87,7 @@ Public Class CashTests
     End Sub
 
     <Fact>
-    Public Sub Job16_Cash_Aid_Words_Total_And_Last_Payment()
+    Public Sub Cash_Aid_Words_Total_And_Last_Payment()
         Using M = Menu()
             For Each Item In {M.Mt_A_Naghd, M.Mt_A_Naghd_Ehda}
                 Dim Codes As New List(Of Long), Shown As New List(Of String), Words As String = ""
@@ -126,7 +126,7 @@ Public Class CashTests
     End Sub
 
     <Fact>
-    Public Sub Job17_Drug_Vouchers_Three_Amounts_And_Image()
+    Public Sub Drug_Vouchers_Three_Amounts_And_Image()
         Using M = Menu()
             For Each Item In {M.Mt_A_Daro_B, M.Mt_A_Daro_Ehda}
                 Dim Code As Long, Shown As New List(Of String)
@@ -159,7 +159,7 @@ Public Class CashTests
     End Sub
 
     <Fact>
-    Public Sub Job18_Visit_Fees_From_The_Four_Payer_Kinds()
+    Public Sub Visit_Fees_From_The_Four_Payer_Kinds()
         Using M = Menu()
             Dim Codes As New List(Of Long), Shown As String = ""
             Dim Seen = Harness.Boxes("OK", Sub()
@@ -191,7 +191,7 @@ Public Class CashTests
     End Sub
 
     <Fact>
-    Public Sub Job19_Trust_Receipts_And_Payments_Move_The_Balance()
+    Public Sub Trust_Receipts_And_Payments_Move_The_Balance()
         Using M = Menu()
             For Each Items In {New ToolStripItem() {M.Mt_A_Daryaft_B, M.Mt_A_Pardakht_B}, New ToolStripItem() {M.Mt_A_Daryaft_E, M.Mt_A_Pardakht_E}}
                 Dim Codes As New List(Of Long), Shown As New List(Of String)
@@ -223,7 +223,7 @@ Public Class CashTests
     End Sub
 
     <Fact>
-    Public Sub Job20_Social_Work_Aid_With_And_Without_Benefactor()
+    Public Sub Social_Work_Aid_With_And_Without_Benefactor()
         Using M = Menu()
             For Each Item In {M.Mt_A_Madad_B, M.Mt_A_Madad_E}
                 Dim Codes As New List(Of Long), Shown As New List(Of String)

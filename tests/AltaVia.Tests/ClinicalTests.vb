@@ -1,7 +1,7 @@
 Imports System.Linq
 Imports AltaVia
 
-' Jobs 26-29, the menu آزمایشات و مشاوره ها: each screen opened as its menu item (or shortcut) opens it,
+' The menu آزمایشات و مشاوره ها: each screen opened as its menu item (or shortcut) opens it,
 ' Mdls_Amval.MDL_Form_SMA → frm_MSH → New/Edit → the kind's form, filled and saved, then the table read.
 <Collection("Database")>
 Public Class ClinicalTests

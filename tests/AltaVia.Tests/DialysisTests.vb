@@ -2,7 +2,7 @@ Imports System.Linq
 Imports System.Reflection
 Imports AltaVia
 
-' Jobs 35-40, the menu دیالیز: the dialysis session, appointments, the bulk schedule, the calendar,
+' The menu دیالیز: the dialysis session, appointments, the bulk schedule, the calendar,
 ' the store vouchers and the consumable items, each opened the way the program opens it (a menu item
 ' of the main window → MDL_Form_SMA → frm_MSH → New/Edit, or its own menu item / module call).
 ' Needs the database fixture; a doctor and two dialysis patients are put in first.
@@ -61,7 +61,7 @@ Public Class DialysisTests
     End Sub
 
     <Fact>
-    Public Sub Job35_Dialysis_Sessions_With_Supplies_Nurses_And_Scan_Are_Saved_Reopened_And_Printed()
+    Public Sub Dialysis_Sessions_With_Supplies_Nurses_And_Scan_Are_Saved_Reopened_And_Printed()
         Seed()
         Dim Code, Code2 As Long, Rows As New List(Of Integer), Back As String = ""
         ' The fields a session cannot be saved without (the insurance or free price aside).
@@ -161,7 +161,7 @@ Public Class DialysisTests
     End Sub
 
     <Fact>
-    Public Sub Job36_Appointment_On_A_Taken_Bed_Is_Refused()
+    Public Sub Appointment_On_A_Taken_Bed_Is_Refused()
         Seed()
         Run("Delete From D_Nobat Where Date_Nobat = '1405/02/10'")
         Dim Book = Sub(L As frm_MSH, Bimar As String, Takht As String)
@@ -199,7 +199,7 @@ Public Class DialysisTests
     End Sub
 
     <Fact>
-    Public Sub Job37_Two_Week_Schedule_On_Saturdays_And_Tuesdays_Makes_Four_Appointments()
+    Public Sub Two_Week_Schedule_On_Saturdays_And_Tuesdays_Makes_Four_Appointments()
         Seed()
         Run("Delete From D_Nobat Where Code_TM = 902")
         Harness.When_Open(Of frm_D_Nobat_M)(
@@ -228,7 +228,7 @@ Public Class DialysisTests
     End Sub
 
     <Fact>
-    Public Sub Job38_Calendar_Counts_The_Shifts_Lists_A_Shift_And_Returns_The_Day()
+    Public Sub Calendar_Counts_The_Shifts_Lists_A_Shift_And_Returns_The_Day()
         Seed()
         Run("Delete From D_Nobat Where Date_Nobat = '1405/04/20'; Insert Into D_Nobat (Date_Nobat,Time_Nobat,Shift,Code_TM,Num_Takht,Matn_Nobat,BGN,Code_User,Date_Update,Save_Setting) Select '1405/04/20',GetDate(),Shift,Code_TM,1,'',1,1,GetDate(),'' From (Select 1 as Shift,901 as Code_TM Union All Select 1,902 Union All Select 3,901) AS X")
         Dim Counts As String = "", Listed As Integer = -1, Picked As Object = Nothing
@@ -248,7 +248,7 @@ Public Class DialysisTests
     End Sub
 
     <Fact>
-    Public Sub Job39_Store_Balance_Follows_Receipt_Issue_And_Consumption()
+    Public Sub Store_Balance_Follows_Receipt_Issue_And_Consumption()
         Seed()
         Run("Delete From D_Havale_Dtl Where Code_Kala In (1,5)")
         Dim Balance = Function() Harness.Find("Select Ltrim(Sum(Case H.Noe_Havale When 1 Then D.Value Else -D.Value End)) From D_Havale H Inner Join D_Havale_Dtl D On H.Code_Havale = D.Code_Havale Where D.Code_Kala = 1")
@@ -308,7 +308,7 @@ Public Class DialysisTests
     End Sub
 
     <Fact>
-    Public Sub Job40_Consumable_Items_Are_Defined_And_Edited()
+    Public Sub Consumable_Items_Are_Defined_And_Edited()
         Seed()
         Run("Delete From D_Kala Where Name_Kala Like 'Filter%'")
         Dim Codes As New List(Of Long), Opened As String = ""

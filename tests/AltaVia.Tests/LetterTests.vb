@@ -2,7 +2,7 @@ Imports System.Linq
 Imports System.Reflection
 Imports AltaVia
 
-' Jobs 21-25, the menu دبیرخانه: letters opened by their menu items (a new letter directly, edits
+' The menu دبیرخانه: letters opened by their menu items (a new letter directly, edits
 ' through the list), copies through the letter's رونوشت button, attachments through the letter's
 ' attachment box, correspondents through their shortcut; then the tables read back.
 <Collection("Database")>
@@ -88,7 +88,7 @@ Public Class LetterTests
     End Function
 
     <Fact>
-    Public Sub Job21_Incoming_Letters_Saved_In_One_Transaction_Reopened_And_Deleted()
+    Public Sub Incoming_Letters_Saved_In_One_Transaction_Reopened_And_Deleted()
         Using M = Menu()
             Dim Pdf = Temp_File("Invite.pdf", "%PDF-1.4 invitation")
             Dim Codes As New List(Of Long), Shown As New List(Of String)
@@ -157,7 +157,7 @@ Public Class LetterTests
     End Function
 
     <Fact>
-    Public Sub Job22_Outgoing_Letters_With_Their_Word_Text_Reopened_And_Deleted()
+    Public Sub Outgoing_Letters_With_Their_Word_Text_Reopened_And_Deleted()
         Using M = Menu()
             Dim Codes As New List(Of Long), Shown As New List(Of String)
             Dim Seen = Harness.Boxes("Yes", Sub()
@@ -192,7 +192,7 @@ Public Class LetterTests
     End Sub
 
     <Fact>
-    Public Sub Job23_Carbon_Copies_Added_Edited_Removed()
+    Public Sub Carbon_Copies_Added_Edited_Removed()
         Using M = Menu()
             Dim Code As Long, Shown As New List(Of String)
             Dim Seen = Harness.Boxes("Yes", Sub()
@@ -230,7 +230,7 @@ Public Class LetterTests
     End Sub
 
     <Fact>
-    Public Sub Job24_Attachments_Added_Scanned_Removed_And_Saved_Out()
+    Public Sub Attachments_Added_Scanned_Removed_And_Saved_Out()
         Using M = Menu()
             Dim Pdf = Temp_File("Report.pdf", "%PDF-1.4 report")
             Dim Txt = Temp_File("Note.txt", "note")
@@ -273,7 +273,7 @@ Public Class LetterTests
     End Sub
 
     <Fact>
-    Public Sub Job25_Correspondents_From_Their_Shortcut()
+    Public Sub Correspondents_From_Their_Shortcut()
         Using M = Menu()
             Dim Shortcut As Control = M.Panel1.Controls("Short_" & CInt(Z_SH.Noe_SMA.AN_Contact))
             Dim Codes As New List(Of Long), Shown As String = ""

@@ -2,7 +2,7 @@ Imports System.Linq
 Imports System.Text
 Imports AltaVia
 
-' Jobs 52-63 (menu "سامانه اطلاع رسانی" and the work items), from the main window opened behind the
+' The menu "سامانه اطلاع رسانی" and the work items, from the main window opened behind the
 ' lock with admin logged in. The SMS gateway is the stand-in's folder (Inbox / Outbox), the mail server
 ' its Mail\Inbox and Mail\Outbox folders beside the program, chat the loopback link.
 ' Needs the database fixture (the SQL Server stand-in running, admin / 1234 logged in).
@@ -73,7 +73,7 @@ Public Class MessagingTests
     End Function
 
     <Fact>
-    Public Sub Job52_Gateway_Settings_Are_Saved()
+    Public Sub Gateway_Settings_Are_Saved()
         Dim F = Main()
         On_Open("frm_SMS_Internet", Sub(d)
                                        Box(d, 1).Text = "GW_Test"
@@ -92,7 +92,7 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
-    Public Sub Job53_Instant_SMS_Reaches_The_Gateway_And_Pops_Up()
+    Public Sub Instant_SMS_Reaches_The_Gateway_And_Pops_Up()
         Dim F = Main()
         F.Mt_SMS_SendOne.PerformClick()
         Dim S = Open_Form("frm_SMS_Send")
@@ -111,7 +111,7 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
-    Public Sub Job54_Outbox_Lists_Queued_And_Status_Marks_Delivered()
+    Public Sub Outbox_Lists_Queued_And_Status_Marks_Delivered()
         Dim F = Main()
         F.Z_SMS1.One_Send(F, Nothing, 0, "09120000541,09120000542", "صف ۵۴", 0, 0, 0)
         Press(Open_Form("frm_SMS_Send"), "ارسال")
@@ -129,7 +129,7 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
-    Public Sub Job55_Fetched_SMS_Are_Named_And_Listed()
+    Public Sub Fetched_SMS_Are_Named_And_Listed()
         Dim F = Main()
         Run("Delete From T_Doctor Where Code_Dr = 955")
         Run("Insert into T_Doctor (Code_Dr,Name_Dr,Fame_Dr,Mobile) values (955,N'سعید',N'پیامکی','09120000551')")
@@ -154,7 +154,7 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
-    Public Sub Job56_Sent_SMS_Report_Previews_The_Rows()
+    Public Sub Sent_SMS_Report_Previews_The_Rows()
         Dim F = Main()
         F.Z_SMS1.One_Send(F, Nothing, 0, "09120000561", "گزارش ۵۶", 0, 0, 0)
         Press(Open_Form("frm_SMS_Send"), "ارسال")
@@ -173,7 +173,7 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
-    Public Sub Job57_Group_SMS_To_A_Group_And_To_Ticked_Contacts()
+    Public Sub Group_SMS_To_A_Group_And_To_Ticked_Contacts()
         Dim F = Main()
         Run("Delete From T_Doctor Where Code_Dr In (957,958)")
         Run("Insert into T_Doctor (Code_Dr,Name_Dr,Fame_Dr,Mobile) values (957,N'الف',N'گروهی','09120000571'),(958,N'ب',N'گروهی','09120000572')")
@@ -220,7 +220,7 @@ Public Class MessagingTests
     End Function
 
     <Fact>
-    Public Sub Job58_Mail_Server_And_User_Account_Are_Saved()
+    Public Sub Mail_Server_And_User_Account_Are_Saved()
         Dim F = Main()
         On_Open("frm_Email_Setting", Sub(d)
                                          Box(d, 0).Text = "127.0.0.1"
@@ -243,7 +243,7 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
-    Public Sub Job59_Mail_Goes_To_The_Server_Is_Kept_As_Sent_And_Pops_Up()
+    Public Sub Mail_Goes_To_The_Server_Is_Kept_As_Sent_And_Pops_Up()
         Dim F = Main()
         Account("admin59@altavia.local")
         Dim Outbox = Path.Combine(Dir, "Mail", "Outbox")
@@ -256,7 +256,7 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
-    Public Sub Job60_Mails_In_The_Inbox_Are_Fetched_And_Listed()
+    Public Sub Mails_In_The_Inbox_Are_Fetched_And_Listed()
         Dim F = Main()
         Dim Inbox = Path.Combine(Dir, "Mail", "Inbox")
         Directory.CreateDirectory(Inbox)
@@ -282,7 +282,7 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
-    Public Sub Job61_Two_Chat_Panels_Talk_Over_Loopback()
+    Public Sub Two_Chat_Panels_Talk_Over_Loopback()
         Dim Got As New List(Of String)
         Dim Chats As New List(Of ESH.Chat.Z_Chat)
         Try
@@ -310,7 +310,7 @@ Public Class MessagingTests
     End Sub
 
     <Fact>
-    Public Sub Job62_A_Failed_Send_Pops_Up_The_Error()
+    Public Sub A_Failed_Send_Pops_Up_The_Error()
         Dim F = Main()
         Account("")
         Assert.Empty(Send_Mail(F, "c62@x.ir", "نامه ۶۲"))
@@ -337,7 +337,7 @@ Public Class MessagingTests
     End Function
 
     <Fact>
-    Public Sub Job63_A_Letter_Pops_Up_For_Its_User_And_Her_Referral_Reaches_Another()
+    Public Sub A_Letter_Pops_Up_For_Its_User_And_Her_Referral_Reaches_Another()
         Dim F = Main()
         Run("Delete From User_Setting Where Code_User In (901,902)")
         For Each U In {"901,'userb'", "902,'userc'"}

@@ -181,12 +181,12 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub Job6_Doctors()
+    Public Sub Doctors()
         Register(Of frm_T_Doctor)(Main.Mt_T_Doctor, "T_Doctor", "Code_Dr")
     End Sub
 
     <Fact>
-    Public Sub Job7_Hospitals()
+    Public Sub Hospitals()
         Register(Of frm_T_Hosbital)(Main.Mt_T_Hosbital, "T_Hosbital", "Code_HB")
     End Sub
 
@@ -194,7 +194,7 @@ Public Class RegisterTests
     ' transferred; the number of family members is a number. An empty box on the medical tab brings
     ' that tab up with the message.
     <Fact>
-    Public Sub Job8_Kidney_Patients()
+    Public Sub Kidney_Patients()
         Made(New frm_T_Doctor(0))
         Made(New frm_T_Hosbital(0))
         Register(Of frm_T_Bimar)(Main.Mt_T_Bimar, "T_Bimaran", "Code_M",
@@ -222,7 +222,7 @@ Public Class RegisterTests
 
     ' With a linked patient and every history box ticked, and without.
     <Fact>
-    Public Sub Job9_Donors()
+    Public Sub Donors()
         Made(New frm_T_Doctor(0))
         Made(New frm_T_Hosbital(0))
         Made(New frm_T_Bimar(0))
@@ -230,21 +230,21 @@ Public Class RegisterTests
     End Sub
 
     <Fact>
-    Public Sub Job10_Consent_Letters()
+    Public Sub Consent_Letters()
         Made(New frm_T_Doctor(0))
         Made(New frm_T_Ehda(0))
         Register(Of frm_T_Rezayat)(Main.Mt_T_Rezayat, "C_Rezayat", "Code_ER")
     End Sub
 
     <Fact>
-    Public Sub Job11_Brain_Dead_Donors()
+    Public Sub Brain_Dead_Donors()
         Register(Of frm_T_Jasad)(Main.Mt_P_Jasad, "T_Jasad", "Code_J")
     End Sub
 
     ' Enter in the national-code box: a wrong code is told, a right one is not. The patient type box
     ' (نوع بیمار) is left empty: no column of T_Bimar_M holds it.
     <Fact>
-    Public Sub Job12_Outpatients()
+    Public Sub Outpatients()
         Made(New frm_T_Doctor(0))
         Made(New frm_T_Hosbital(0))
         Register(Of frm_T_Bimar_M)(Main.Mt_P_Bimar_M, "T_Bimar_M", "Code_TM",
@@ -262,7 +262,7 @@ Public Class RegisterTests
     ' In the outpatients' list: the archive item on a row, ذخیره without a reason (refused), with a
     ' reason and a note; the row leaves the list.
     <Fact>
-    Public Sub Job13_Archive_With_Reason()
+    Public Sub Archive_With_Reason()
         Made(New frm_T_Doctor(0))
         Made(New frm_T_Hosbital(0))
         Dim Codes = {Made(New frm_T_Bimar_M(0)), Made(New frm_T_Bimar_M(0))}
@@ -289,7 +289,7 @@ Public Class RegisterTests
     ' received letter, lab, transplant, counselling and donor row shows each on its tab and prints the
     ' drugs, cash and transplant tabs; a patient without rows shows empty tabs and prints nothing.
     <Fact>
-    Public Sub Job14_Kardex()
+    Public Sub Kardex()
         Made(New frm_T_Doctor(0))
         Made(New frm_T_Hosbital(0))
         Dim Q As Long = Made(New frm_T_Bimar(0)), P As Long = Made(New frm_T_Bimar(0)), E As Long = Made(New frm_T_Ehda(0))
@@ -357,7 +357,7 @@ Public Class RegisterTests
 
     ' Every pick list of the registers offers the SUB_Child values of its category, in order.
     <Fact>
-    Public Sub Job15_Pick_Lists()
+    Public Sub Pick_Lists()
         For Each F As Form In {New frm_T_Doctor(0), New frm_T_Hosbital(0), New frm_T_Bimar(0), New frm_T_Ehda(0), New frm_T_Rezayat(0),
                                New frm_T_Jasad(0), New frm_T_Bimar_M(0), New frm_BGN("T_Bimar_M", "Code_TM", 0, "")}
             Using F

@@ -2,7 +2,7 @@ Imports System.Linq
 Imports System.Reflection
 Imports AltaVia
 
-' The Reports menu (jobs 41-51): each report opened as the program opens it (main menu, the patients
+' The Reports menu: each report opened as the program opens it (main menu, the patients
 ' report's buttons), its filters over rows entered here, the list in frm_Prv, the print preview, the
 ' chart, and no work view left behind. Needs the database fixture.
 <Collection("Database")>
@@ -129,7 +129,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Job41_Patients_Report_Filters_Lists_And_Opens_The_Kardex()
+    Public Sub Patients_Report_Filters_Lists_And_Opens_The_Kardex()
         Dim Rows As List(Of String) = Nothing, Kardex As String = "", Enabled As Boolean, Lists As New List(Of String)
         Patients(Sub(b)
                      b.CHB_C_Blod.Checked = True
@@ -155,7 +155,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Job42_Transplant_Report_Lists_Charts_And_Sends()
+    Public Sub Transplant_Report_Lists_Charts_And_Sends()
         Dim Rows As List(Of String) = Nothing, Chart As Boolean, Mobiles As String = "", Attached As String = ""
         Patients(Sub(b)
                      Open(Of frm_G_Peyvand)(Sub(g)
@@ -177,7 +177,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Job43_All_Aid_Report_Lists_Cash_And_Drug_Aid()
+    Public Sub All_Aid_Report_Lists_Cash_And_Drug_Aid()
         Dim Rows As List(Of String) = Nothing, Chart As Boolean, Mobiles As String = ""
         Patients(Sub(b)
                      Open(Of frm_G_Komak)(Sub(g)
@@ -201,7 +201,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Job44_Cash_Aid_Report()
+    Public Sub Cash_Aid_Report()
         Dim Rows As List(Of String) = Nothing
         Patients(Sub(b)
                      b.CHB_C_Blod.Checked = True
@@ -217,7 +217,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Job45_Drug_Voucher_Report()
+    Public Sub Drug_Voucher_Report()
         Dim Rows As List(Of String) = Nothing
         Patients(Sub(b)
                      Open(Of frm_G_Daro)(Sub(g)
@@ -233,7 +233,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Job46_Dialysis_Report()
+    Public Sub Dialysis_Report()
         Dim Rows As List(Of String) = Nothing
         Open(Of frm_G_Dializ)(Sub(g)
                                   g.CHB_Contact.Checked = True
@@ -248,7 +248,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Job47_Store_Report()
+    Public Sub Store_Report()
         Dim Rows As List(Of String) = Nothing
         Open(Of frm_G_Anbar)(Sub(g)
                                  g.CHB_Date.Checked = True
@@ -262,7 +262,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Job48_Dialysis_Store_Report_Carries_The_Balance()
+    Public Sub Dialysis_Store_Report_Carries_The_Balance()
         Dim Rows As List(Of String) = Nothing
         Open(Of frm_G_Anbar_Dializ)(Sub(g)
                                         g.CHB_Date.Checked = True
@@ -278,7 +278,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Job49_User_Activity_Report()
+    Public Sub User_Activity_Report()
         Dim Rows As List(Of String) = Nothing
         Open(Of frm_ST_G_User)(Sub(g)
                                    g.CHB_Delete.Checked = True
@@ -294,7 +294,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Job50_Print_Preview_And_Chart_Log_The_Report()
+    Public Sub Print_Preview_And_Chart_Log_The_Report()
         Dim Before As String = Find("Select Count(*) From User_Opr Where Noe_SU = 2")
         Dim Rows As List(Of String) = Nothing, Chart As Boolean
         Patients(Sub(b)
@@ -308,7 +308,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Job51_Patient_List_Exports_To_Csv()
+    Public Sub Patient_List_Exports_To_Csv()
         Dim File As String = IO.Path.Combine(IO.Path.GetTempPath, "ReportTests.csv")
         IO.File.Delete(File)
         Open(Of frm_MSH)(Sub(m)

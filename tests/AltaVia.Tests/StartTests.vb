@@ -3,7 +3,7 @@ Imports System.Linq
 Imports System.Reflection
 Imports AltaVia
 
-' Jobs 1-5 (start and log-in, schema upgrade, clock check, quit, shortcut panel), run from behind
+' Start and log-in, schema upgrade, clock check, quit, shortcut panel, run from behind
 ' the hardware lock: the splash's own start-up steps except the lock (which must refuse), then the
 ' first user of db/AltaVia.sql (admin / 1234) logs in through the splash's log-in panel.
 ' Needs the database fixture (the SQL Server stand-in running, Setting.ini beside the program).
@@ -38,7 +38,7 @@ Public Class StartTests
     End Function
 
     <Fact>
-    Public Sub Job1_Lock_Refuses_And_Behind_It_Admin_Logs_In_To_The_Main_Window()
+    Public Sub Lock_Refuses_And_Behind_It_Admin_Logs_In_To_The_Main_Window()
         Dim Lock As Boolean = True
         With_Boxes("OK", Sub() Lock = MdlsLock.Mdl_LockLoad(AltaVia.My.MyProject.Forms.frm_ST_Load))
         Assert.False(Lock)
@@ -59,7 +59,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Job2_Upgrade_Brings_The_Schema_To_1399_07_01()
+    Public Sub Upgrade_Brings_The_Schema_To_1399_07_01()
         Assert.Equal("1399/07/01", MdlsPoblic.ESH_Public.Mdl_DecryptStr(Find("Select UPD11 From Setting"), Mdls_Update.Update_Enc))
         ' D_Nobat from txt_PR_Nobat with the later Num_Takht; the list functions of the resources.
         Assert.Equal("0", Find("Select Count(*) From D_Nobat Where Num_Takht Is Null And Num_Takht Is Not Null"))
@@ -71,7 +71,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Job3_Clock_Agrees_With_The_Server_Without_Asking()
+    Public Sub Clock_Agrees_With_The_Server_Without_Asking()
         Dim Sync As Boolean = False
         With_Boxes("No", Sub() Sync = MdlsDate.MDL_Date_Sync())
         Assert.True(Sync)
@@ -79,7 +79,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Job4_Closing_Asks_And_Logs_Out()
+    Public Sub Closing_Asks_And_Logs_Out()
         Dim F As MdiMainForm = Logged_In_Main()
         Dim Before As Integer = Log_Count(ESH.Public.User.ZS_User_Log.Logout)
 
@@ -93,7 +93,7 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub Job5_Shortcut_Panel_Opens_Moves_Saves_Deletes_And_Resets()
+    Public Sub Shortcut_Panel_Opens_Moves_Saves_Deletes_And_Resets()
         Dim F As MdiMainForm = Logged_In_Main()
         Try
             Dim Count As Integer = F.Panel1.Controls.Count

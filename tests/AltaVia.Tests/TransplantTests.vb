@@ -1,7 +1,7 @@
 Imports System.Linq
 Imports AltaVia
 
-' Jobs 30-34, the menu پیوند: permits, transplants and rejections through their lists (MDL_Form_SMA →
+' The menu پیوند: permits, transplants and rejections through their lists (MDL_Form_SMA →
 ' frm_MSH → New), the offer of a donor to a hospital and the proposed list of candidates.
 <Collection("Database")>
 Public Class TransplantTests

@@ -99,16 +99,10 @@ Public Class frm_G_Komak
 
             SQL &= " From " & MainTMP & " AS T "
 
-            If ESH_Data.Sql_Command(Me, SQL, True, "", Nothing) = False Then
-                ESH_Data.Sql_Command(Me, " Del_Filde " & MainTMP, True, "", Nothing)
-                Exit Sub
-            End If
-
-            MDL_Chart_Load(Me, MyTmp, True, "ریال")
-
-            If ESH_Data.Sql_Command(Me, " Del_Filde " & MyTmp, True, "", Nothing) = False Then
-                ESH_Data.Sql_Command(Me, " Del_Filde " & MainTMP, True, "", Nothing)
-                Exit Sub
+            ' Whatever happens to the chart view, the main view is dropped below.
+            If ESH_Data.Sql_Command(Me, SQL, True, "", Nothing) Then
+                MDL_Chart_Load(Me, MyTmp, True, "ریال")
+                ESH_Data.Sql_Command(Me, " Del_Filde " & MyTmp, True, "", Nothing)
             End If
         ElseIf sender.name = cmdSMS.Name Or sender.name = cmdEmail.Name Then
             frm_G_Peyvand.Mail_SMS(Me, sender Is cmdSMS, MainTMP)

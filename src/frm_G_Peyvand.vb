@@ -139,16 +139,11 @@ Public Class frm_G_Peyvand
                 TMP_SQL &= ",dbo.Get_Child(Code_SL_Noe) as [" & Me.CHB_Peyvand.Text.Replace(":", "") & "]"
                 TMP_SQL &= ",Num_PV as [نوبت دیالیز]"
                 TMP_SQL &= " From " & Tmp_Code & " AS T "
-                If ESH_Data.Sql_Command(Me, TMP_SQL, True, "", Nothing) = False Then
-                    ESH_Data.Sql_Command(Me, " Del_Filde " & Tmp_Code, True, "", Nothing)
-                    Exit Sub
-                End If
-                MDL_Chart_Load(Me, Tmp_Code1, False, "نفر")
                 ' The chart view reads from Tmp_Code, so it is dropped first and Tmp_Code is
-                ' dropped last.
-                If ESH_Data.Sql_Command(Me, " Del_Filde " & Tmp_Code1, True, "", Nothing) = False Then
-                    ESH_Data.Sql_Command(Me, " Del_Filde " & Tmp_Code, True, "", Nothing)
-                    Exit Sub
+                ' dropped last, whatever happens to the chart view.
+                If ESH_Data.Sql_Command(Me, TMP_SQL, True, "", Nothing) Then
+                    MDL_Chart_Load(Me, Tmp_Code1, False, "نفر")
+                    ESH_Data.Sql_Command(Me, " Del_Filde " & Tmp_Code1, True, "", Nothing)
                 End If
             Case cmdSMS.Name, cmdEmail.Name
                 Mail_SMS(Me, sender Is cmdSMS, Tmp_Code)

@@ -67,7 +67,7 @@ Partial Public Class MdiMainForm
     End Sub
 
     Private Sub Mt_S_B_SQL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Mt_S_B_SQL.Click
-        If InputBox("Please Enter Pass:", Me.Text) = "<SQL_TOOL_PASSWORD>" Then
+        If InputBox("Please Enter Pass:", Me.Text) = My.Settings.SQL_Tool_Pass Then
             MDL_Form_Load(Me, New ESH.Tools.frm_ST_SQL(ESH_User.z_User.Code_User), True, True)
         End If
     End Sub

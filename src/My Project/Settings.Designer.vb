@@ -1,5 +1,6 @@
 Namespace My
-    ' The program's user settings: the colours of buttons and forms.
+    ' The program's settings: the colours of buttons and forms (per user), and the password of the
+    ' SQL tool, which a site sets in the program's .config file.
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
 
@@ -31,6 +32,14 @@ Namespace My
             Set(value As Global.System.Drawing.Color)
                 Me("Form_BackColor") = value
             End Set
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("<SQL_TOOL_PASSWORD>")>
+        Public ReadOnly Property SQL_Tool_Pass As String
+            Get
+                Return CType(Me("SQL_Tool_Pass"), String)
+            End Get
         End Property
     End Class
 

@@ -264,7 +264,18 @@ Public Class AdminTests
                                                        End Sub)
             F.Mt_S_B_SQL.PerformClick()
             Assert.Equal("admin", Name)
+
+            ' A site's own password (the program's SQL_Tool_Pass setting) takes the built-in one's place.
+            AltaVia.My.MySettings.Default("SQL_Tool_Pass") = "Site-9"
+            Dim Tried As String = "", Opened As String = ""
+            Harness.When_Open(Of ESH.Tools.frm_ST_SQL)(Sub(q) Opened = Tried)
+            For Each Tried In {"<SQL_TOOL_PASSWORD>", "Site-9"}
+                Answer(Tried)
+                F.Mt_S_B_SQL.PerformClick()
+            Next
+            Assert.Equal("Site-9", Opened)
         Finally
+            AltaVia.My.MySettings.Default.Reload()
             F.Dispose()
         End Try
     End Sub

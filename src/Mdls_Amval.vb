@@ -707,13 +707,13 @@ Module Mdls_Amval
         i = Z_SH.Noe_SMA.Visible_Email
         ESH_User.Short_z_Obj(i).zID_Sc = i
         ESH_User.Short_z_Obj(i).zName = "Visible_Email"
-        ESH_User.Short_z_Obj(i).zCaption = "مشاهده سامانه پیامک"
+        ESH_User.Short_z_Obj(i).zCaption = "مشاهده سامانه ایمیل"
         ESH_User.Short_z_Obj(i).Visible = False
 
         i = Z_SH.Noe_SMA.Visible_SMS
         ESH_User.Short_z_Obj(i).zID_Sc = i
         ESH_User.Short_z_Obj(i).zName = "Visible_SMS"
-        ESH_User.Short_z_Obj(i).zCaption = "مشاهده سامانه ایمیل"
+        ESH_User.Short_z_Obj(i).zCaption = "مشاهده سامانه پیامک"
         ESH_User.Short_z_Obj(i).Visible = False
 
         i = Z_SH.Noe_SMA.Visible_Chat

@@ -32,9 +32,10 @@ Public Class AdminTests
                                                                                     u.txtPass.Text = "77"
                                                                                     u.txtPass2.Text = "77"
                                                                                     u.cmbUser.SelectedIndex = 1
-                                                                                    For Each i In {Z_SH.Noe_SMA.ST_Setting, Z_SH.Noe_SMA.User_Report, Z_SH.Noe_SMA.Visible_Email}
+                                                                                    For Each i In {Z_SH.Noe_SMA.ST_Setting, Z_SH.Noe_SMA.User_Report}
                                                                                         CType(u.TabControl1.Controls.Find("C" & CInt(i), True)(0), CheckBox).Checked = True
                                                                                     Next
+                                                                                    u.TabControl1.TabPages.Cast(Of TabPage).SelectMany(Function(t) t.Controls.OfType(Of CheckBox)).Single(Function(c) c.Text = "مشاهده سامانه ایمیل").Checked = True
                                                                                     u.CmdSave_Click(u.CmdSave, EventArgs.Empty)
                                                                                 End Sub)
                                               L.cmdNew_Click(L.cmdNew, EventArgs.Empty)

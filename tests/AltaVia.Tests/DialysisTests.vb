@@ -158,6 +158,13 @@ Public Class DialysisTests
         Harness.When_Open(Of Form)(Sub(p) Pages = p.Controls.OfType(Of FlowLayoutPanel).Single.Controls.Count, Function(p) p.Text = "فرم دیالیز")
         Assert.Empty(Boxes(Sub() Mdls_Report.MDL_Print_Dializ(AltaVia.My.MyProject.Forms.frm_ST_Load, Code)))
         Assert.True(Pages > 0)
+
+        ' A session saved before the assistant-nurse column was added (NULL there) counts its one nurse.
+        Run("Update D_Dializ Set Code_SL_Nurse2 = NULL Where Code_Dializ = " & Code2)
+        Dim Cells As List(Of String) = Nothing
+        Harness.When_Open(Of Form)(Sub(p) Cells = ReportTests.Printed(p), Function(p) p.Text = "فرم دیالیز")
+        Assert.Empty(Boxes(Sub() Mdls_Report.MDL_Print_Dializ(AltaVia.My.MyProject.Forms.frm_ST_Load, Code2)))
+        Assert.Contains("تعداد پرستار: 1", Cells)
     End Sub
 
     <Fact>

@@ -86,7 +86,7 @@ Public Class ReportTests
     Private Titles As String, Cells As List(Of String)
 
     ' The cells that the preview window v prints: the lines its print document's page handler draws.
-    Private Shared Function Printed(ByVal v As Form) As List(Of String)
+    Friend Shared Function Printed(ByVal v As Form) As List(Of String)
         Dim Key = GetType(Control).GetField("ClickEvent", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
         Dim Handlers = CType(GetType(ComponentModel.Component).GetProperty("Events", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(v.Controls.OfType(Of Button).First), ComponentModel.EventHandlerList)
         Dim Doc = Captured(Of Drawing.Printing.PrintDocument)(Handlers(Key).Target)

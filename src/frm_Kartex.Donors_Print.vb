@@ -30,9 +30,9 @@ Partial Public Class frm_Kartex
                 ' An empty grid prints no report.
                 If MSH_Daro.Rows.Length = 0 Then Exit Sub
 
-                ' Price fills all three amount columns. If loading fails, the report is not
-                ' opened.
-                If ESH_Data.Open_Data(Me, DS_Print, "Select Code_DV as [شماره],Date_DV as [تاریخ],Code_M as [کد بیمار],dbo.Get_Name_Bimar(Code_M) as [بیمار] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_DrugStore) as [داروخانه],(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Noe) as [سرفصل],Price as [انجمن مبلغ],Price as [مبلغ داروخانه],Price as [مبلغ مددکاری],Matn_DV as [توضیحات] ,Code_User as [کد کاربر],Date_Edit as [آخرین تغییر]  FROM N_Daro Where Code_M = " & Code_M, , "حواله دارو") = False Then Exit Sub
+                ' The association, pharmacy and social-work shares fill the three amount columns.
+                ' If loading fails, the report is not opened.
+                If ESH_Data.Open_Data(Me, DS_Print, "Select Code_DV as [شماره],Date_DV as [تاریخ],Code_M as [کد بیمار],dbo.Get_Name_Bimar(Code_M) as [بیمار] ,(Select Name_SC From SUB_Child Where ID_SC = Code_SL_DrugStore) as [داروخانه],(Select Name_SC From SUB_Child Where ID_SC = Code_SL_Noe) as [سرفصل],Price as [انجمن مبلغ],Price_D as [مبلغ داروخانه],Price_M as [مبلغ مددکاری],Matn_DV as [توضیحات] ,Code_User as [کد کاربر],Date_Edit as [آخرین تغییر]  FROM N_Daro Where Code_M = " & Code_M, , "حواله دارو") = False Then Exit Sub
                 Mdls_Report.Mdl_Reprot_Load(Me, DS_Print, FileName, STR_SQL, " Where Code_M =" & Code_M, -1, 0, "-1", "", True, "T_Bimaran", "T_Bimar_M", "-1", "-1")
             Case "Peyvand"
                 FileName = "C_Peyvand"

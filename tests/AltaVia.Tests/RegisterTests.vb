@@ -298,6 +298,8 @@ Public Class RegisterTests
             Dim K = T.Split(","c)
             Assert.True(MdlsPoblic.ESH_Data.Sql_Command(Nothing, "Insert into " & K(0) & " (" & K(1) & ",Code_M," & K(2) & ") Select isnull(Max(" & K(1) & "),0)+1," & P & "," & If(K(2) = "Code_EH", E, 1) & " From " & K(0)))
         Next
+        Assert.True(MdlsPoblic.ESH_Data.Sql_Command(Nothing, "Update N_Daro Set Price_D = 7, Price_M = 8 Where Code_M = " & P))
+        Dim Cells As New List(Of String)
         Using N As New frm_A_Naghd(Z_SH.Noe_SMA.A_Naghd_Bimar)
             N.Show()
             For Each M In {P, Q}
@@ -318,6 +320,7 @@ Public Class RegisterTests
                         Dim Preview As Action(Of Form) = Sub(R)
                                                              Printed += 1
                                                              Assert.NotEmpty(All(R).OfType(Of PictureBox))
+                                                             Cells.AddRange(ReportTests.Printed(R))
                                                          End Sub
                         For Each Tp As TabPage In K.TabControl1.TabPages
                             K.TabControl1.SelectedTab = Tp
@@ -331,6 +334,9 @@ Public Class RegisterTests
                     End Sub, Sub() N.cmdKartex.PerformClick())
             Next
         End Using
+        ' The drug vouchers print each share in its own column.
+        Assert.Contains("مبلغ داروخانه: 7", Cells)
+        Assert.Contains("مبلغ مددکاری: 8", Cells)
     End Sub
 
     ' A new patient or donor under a taken code, or one whose code is changed to a taken one, is
